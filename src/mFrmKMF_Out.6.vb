@@ -1,0 +1,445 @@
+Option Strict Off
+Option Explicit On
+
+Imports clsCommDB
+Imports System.Data.OleDb
+Imports GrapeCity.ActiveReports.Export.Pdf.Section
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class mFrmKMF_Out
+	Inherits System.Windows.Forms.Form
+
+	''' <summary>
+	''' Copies the on-screen search criteria into gPara基本, one entry per item, using the same index
+	''' as gudt項目Data. Only items whose mintFlag is 1 are written. Every other entry keeps whatever
+	''' it held before this call; nothing here clears it. Each text box must hold a whole number
+	''' once its separators are removed. CLng throws on empty or non-numeric text, and on values
+	''' outside the Long range. Nothing here catches that, so the input has to be checked before
+	''' this runs.
+	''' </summary>
+	Private Sub sub検索条件設定()
+
+		'*****************************
+		'日付
+		'*****************************
+		If gudt項目Data(1).mintFlag = 1 Then
+			' When mintToTxtFlag is 1, the item is a from–to range: both boxes are read and
+			' blnWhereFlag is True. Otherwise only the From box is read and copied into both
+			' bounds, so the range covers one value, and blnWhereFlag is False. Bounds are stored
+			' as typed; a From larger than To is not swapped.
+			If gudt項目Data(1).mintToTxtFlag = 1 Then
+				gPara基本(1).blnWhereFlag = True
+				' Slashes are removed so the date becomes one number, yyyy/MM/dd giving yyyyMMdd.
+				' Numeric order matches calendar order only if month and day are zero-padded:
+				' "01/02" gives 102, but "1/2" gives 12.
+				gPara基本(1).lngFrom = CLng(Replace(txt01日付From.Text, "/", ""))
+				gPara基本(1).lngTo = CLng(Replace(txt01日付To.Text, "/", ""))
+			Else
+				gPara基本(1).blnWhereFlag = False
+				' In single-value mode the To box is ignored even if it has text, and the From
+				' value fills both bounds.
+				gPara基本(1).lngFrom = CLng(Replace(txt01日付From.Text, "/", ""))
+				gPara基本(1).lngTo = CLng(Replace(txt01日付From.Text, "/", ""))
+			End If
+		End If
+
+		'*****************************
+		'時間
+		'*****************************
+		If gudt項目Data(2).mintFlag = 1 Then
+			If gudt項目Data(2).mintToTxtFlag = 1 Then
+				gPara基本(2).blnWhereFlag = True
+				' Colons are removed, so 09:05 becomes 905 and 12:30 becomes 1230. Times then
+				' compare correctly as numbers only when minutes are always two digits.
+				gPara基本(2).lngFrom = CLng(Replace(txt02時間From.Text, ":", ""))
+				gPara基本(2).lngTo = CLng(Replace(txt02時間To.Text, ":", ""))
+			Else
+				gPara基本(2).blnWhereFlag = False
+				gPara基本(2).lngFrom = CLng(Replace(txt02時間From.Text, ":", ""))
+				gPara基本(2).lngTo = CLng(Replace(txt02時間From.Text, ":", ""))
+			End If
+		End If
+		'*****************************
+		'店舗
+		'*****************************
+		If gudt項目Data(3).mintFlag = 1 Then
+			If gudt項目Data(3).mintToTxtFlag = 1 Then
+				gPara基本(3).blnWhereFlag = True
+				' Codes are read as plain numbers, so leading zeros are lost: "007" and "7" both
+				' give 7. A fractional entry is rounded by CLng, for example 2.5 gives 2.
+				gPara基本(3).lngFrom = CLng(txt03店舗From.Text)
+				gPara基本(3).lngTo = CLng(txt03店舗To.Text)
+			Else
+				gPara基本(3).blnWhereFlag = False
+				gPara基本(3).lngFrom = CLng(txt03店舗From.Text)
+				gPara基本(3).lngTo = CLng(txt03店舗From.Text)
+			End If
+		End If
+		'*****************************
+		'大分類
+		'*****************************
+		If gudt項目Data(4).mintFlag = 1 Then
+			If gudt項目Data(4).mintToTxtFlag = 1 Then
+				gPara基本(4).blnWhereFlag = True
+				gPara基本(4).lngFrom = CLng(txt04大分類From.Text)
+				gPara基本(4).lngTo = CLng(txt04大分類To.Text)
+			Else
+				gPara基本(4).blnWhereFlag = False
+				gPara基本(4).lngFrom = CLng(txt04大分類From.Text)
+				gPara基本(4).lngTo = CLng(txt04大分類From.Text)
+			End If
+		End If
+		'*****************************
+		'分類
+		'*****************************
+		If gudt項目Data(5).mintFlag = 1 Then
+			If gudt項目Data(5).mintToTxtFlag = 1 Then
+				gPara基本(5).blnWhereFlag = True
+				gPara基本(5).lngFrom = CLng(txt05分類From.Text)
+				gPara基本(5).lngTo = CLng(txt05分類To.Text)
+			Else
+				gPara基本(5).blnWhereFlag = False
+				gPara基本(5).lngFrom = CLng(txt05分類From.Text)
+				gPara基本(5).lngTo = CLng(txt05分類From.Text)
+			End If
+		End If
+		'*****************************
+		'部門
+		'*****************************
+		If gudt項目Data(6).mintFlag = 1 Then
+			If gudt項目Data(6).mintToTxtFlag = 1 Then
+				gPara基本(6).blnWhereFlag = True
+				gPara基本(6).lngFrom = CLng(txt06部門From.Text)
+				gPara基本(6).lngTo = CLng(txt06部門To.Text)
+			Else
+				gPara基本(6).blnWhereFlag = False
+				gPara基本(6).lngFrom = CLng(txt06部門From.Text)
+				gPara基本(6).lngTo = CLng(txt06部門From.Text)
+			End If
+		End If
+		'*****************************
+		'仕入
+		'*****************************
+		If gudt項目Data(7).mintFlag = 1 Then
+			If gudt項目Data(7).mintToTxtFlag = 1 Then
+				gPara基本(7).blnWhereFlag = True
+				gPara基本(7).lngFrom = CLng(txt07仕入From.Text)
+				gPara基本(7).lngTo = CLng(txt07仕入To.Text)
+			Else
+				gPara基本(7).blnWhereFlag = False
+				gPara基本(7).lngFrom = CLng(txt07仕入From.Text)
+				gPara基本(7).lngTo = CLng(txt07仕入From.Text)
+			End If
+		End If
+		'*****************************
+		'メーカー
+		'*****************************
+		If gudt項目Data(8).mintFlag = 1 Then
+			If gudt項目Data(8).mintToTxtFlag = 1 Then
+				gPara基本(8).blnWhereFlag = True
+				gPara基本(8).lngFrom = CLng(txt08メーカーFrom.Text)
+				gPara基本(8).lngTo = CLng(txt08メーカーTo.Text)
+			Else
+				gPara基本(8).blnWhereFlag = False
+				gPara基本(8).lngFrom = CLng(txt08メーカーFrom.Text)
+				gPara基本(8).lngTo = CLng(txt08メーカーFrom.Text)
+			End If
+		End If
+		'*****************************
+		'クラス
+		'*****************************
+		If gudt項目Data(9).mintFlag = 1 Then
+			If gudt項目Data(9).mintToTxtFlag = 1 Then
+				gPara基本(9).blnWhereFlag = True
+				gPara基本(9).lngFrom = CLng(txt09クラスFrom.Text)
+				gPara基本(9).lngTo = CLng(txt09クラスTo.Text)
+			Else
+				gPara基本(9).blnWhereFlag = False
+				gPara基本(9).lngFrom = CLng(txt09クラスFrom.Text)
+				gPara基本(9).lngTo = CLng(txt09クラスFrom.Text)
+			End If
+		End If
+		'*****************************
+		'商品
+		'*****************************
+		If gudt項目Data(C_商品).mintFlag = 1 Then
+			If gudt項目Data(C_商品).mintToTxtFlag = 1 Then
+				gPara基本(C_商品).blnWhereFlag = True
+				' This index comes from a constant, like several items below. It must point to the
+				' same slot in both gudt項目Data and gPara基本.
+				gPara基本(C_商品).lngFrom = CLng(txt10商品From.Text)
+				gPara基本(C_商品).lngTo = CLng(txt10商品To.Text)
+			Else
+				gPara基本(C_商品).blnWhereFlag = False
+				gPara基本(C_商品).lngFrom = CLng(txt10商品From.Text)
+				gPara基本(C_商品).lngTo = CLng(txt10商品From.Text)
+			End If
+		End If
+		'*****************************
+		'担当者
+		'*****************************
+		If gudt項目Data(11).mintFlag = 1 Then
+			If gudt項目Data(11).mintToTxtFlag = 1 Then
+				gPara基本(11).blnWhereFlag = True
+				gPara基本(11).lngFrom = CLng(txt11担当From.Text)
+				gPara基本(11).lngTo = CLng(txt11担当To.Text)
+			Else
+				gPara基本(11).blnWhereFlag = False
+				gPara基本(11).lngFrom = CLng(txt11担当From.Text)
+				gPara基本(11).lngTo = CLng(txt11担当From.Text)
+			End If
+		End If
+		'*****************************
+		'顧客
+		'*****************************
+		If gudt項目Data(12).mintFlag = 1 Then
+			If gudt項目Data(12).mintToTxtFlag = 1 Then
+				gPara基本(12).blnWhereFlag = True
+				gPara基本(12).lngFrom = CLng(txt12顧客From.Text)
+				gPara基本(12).lngTo = CLng(txt12顧客To.Text)
+			Else
+				gPara基本(12).blnWhereFlag = False
+				gPara基本(12).lngFrom = CLng(txt12顧客From.Text)
+				gPara基本(12).lngTo = CLng(txt12顧客From.Text)
+			End If
+		End If
+		'*****************************
+		'客層
+		'*****************************
+		If gudt項目Data(13).mintFlag = 1 Then
+			If gudt項目Data(13).mintToTxtFlag = 1 Then
+				gPara基本(13).blnWhereFlag = True
+				gPara基本(13).lngFrom = CLng(txt13客層From.Text)
+				gPara基本(13).lngTo = CLng(txt13客層To.Text)
+			Else
+				gPara基本(13).blnWhereFlag = False
+				gPara基本(13).lngFrom = CLng(txt13客層From.Text)
+				gPara基本(13).lngTo = CLng(txt13客層From.Text)
+			End If
+		End If
+		'酒級
+		If gudt項目Data(C_酒級).mintFlag = 1 Then
+			If gudt項目Data(C_酒級).mintToTxtFlag = 1 Then
+				gPara基本(C_酒級).blnWhereFlag = True
+				gPara基本(C_酒級).lngFrom = CLng(txt14酒級From.Text)
+				gPara基本(C_酒級).lngTo = CLng(txt14酒級To.Text)
+			Else
+				gPara基本(C_酒級).blnWhereFlag = False
+				gPara基本(C_酒級).lngFrom = CLng(txt14酒級From.Text)
+				gPara基本(C_酒級).lngTo = CLng(txt14酒級From.Text)
+			End If
+		End If
+		'レジ番号
+		If gudt項目Data(C_レジ番号).mintFlag = 1 Then
+			If gudt項目Data(C_レジ番号).mintToTxtFlag = 1 Then
+				gPara基本(C_レジ番号).blnWhereFlag = True
+				gPara基本(C_レジ番号).lngFrom = CLng(txt15レジ番号From.Text)
+				gPara基本(C_レジ番号).lngTo = CLng(txt15レジ番号To.Text)
+			Else
+				gPara基本(C_レジ番号).blnWhereFlag = False
+				gPara基本(C_レジ番号).lngFrom = CLng(txt15レジ番号From.Text)
+				gPara基本(C_レジ番号).lngTo = CLng(txt15レジ番号From.Text)
+			End If
+		End If
+		'棚番号
+		If gudt項目Data(16).mintFlag = 1 Then
+			If gudt項目Data(16).mintToTxtFlag = 1 Then
+				gPara基本(16).blnWhereFlag = True
+				gPara基本(16).lngFrom = CLng(txt16棚番号From.Text)
+				gPara基本(16).lngTo = CLng(txt16棚番号To.Text)
+			Else
+				gPara基本(16).blnWhereFlag = False
+				gPara基本(16).lngFrom = CLng(txt16棚番号From.Text)
+				gPara基本(16).lngTo = CLng(txt16棚番号From.Text)
+			End If
+		End If
+		'端末番号
+		If gudt項目Data(17).mintFlag = 1 Then
+			If gudt項目Data(17).mintToTxtFlag = 1 Then
+				gPara基本(17).blnWhereFlag = True
+				gPara基本(17).lngFrom = CLng(txt17端末番号From.Text)
+				gPara基本(17).lngTo = CLng(txt17端末番号To.Text)
+			Else
+				gPara基本(17).blnWhereFlag = False
+				gPara基本(17).lngFrom = CLng(txt17端末番号From.Text)
+				gPara基本(17).lngTo = CLng(txt17端末番号From.Text)
+			End If
+		End If
+		'区分
+		If gudt項目Data(C_区分).mintFlag = 1 Then
+			If gudt項目Data(C_区分).mintToTxtFlag = 1 Then
+				gPara基本(C_区分).blnWhereFlag = True
+				gPara基本(C_区分).lngFrom = CLng(txt18区分From.Text)
+				gPara基本(C_区分).lngTo = CLng(txt18区分To.Text)
+			Else
+				gPara基本(C_区分).blnWhereFlag = False
+				gPara基本(C_区分).lngFrom = CLng(txt18区分From.Text)
+				gPara基本(C_区分).lngTo = CLng(txt18区分From.Text)
+			End If
+		End If
+		'振替区分
+		If gudt項目Data(C_振替区分).mintFlag = 1 Then
+			If gudt項目Data(C_振替区分).mintToTxtFlag = 1 Then
+				gPara基本(C_振替区分).blnWhereFlag = True
+				gPara基本(C_振替区分).lngFrom = CLng(txt19振替区分From.Text)
+				gPara基本(C_振替区分).lngTo = CLng(txt19振替区分To.Text)
+			Else
+				gPara基本(C_振替区分).blnWhereFlag = False
+				gPara基本(C_振替区分).lngFrom = CLng(txt19振替区分From.Text)
+				gPara基本(C_振替区分).lngTo = CLng(txt19振替区分From.Text)
+			End If
+		End If
+		'伝票番号
+		If gudt項目Data(C_伝票番号).mintFlag = 1 Then
+			If gudt項目Data(C_伝票番号).mintToTxtFlag = 1 Then
+				gPara基本(C_伝票番号).blnWhereFlag = True
+				gPara基本(C_伝票番号).lngFrom = CLng(txt20伝票番号From.Text)
+				gPara基本(C_伝票番号).lngTo = CLng(txt20伝票番号To.Text)
+			Else
+				gPara基本(C_伝票番号).blnWhereFlag = False
+				gPara基本(C_伝票番号).lngFrom = CLng(txt20伝票番号From.Text)
+				gPara基本(C_伝票番号).lngTo = CLng(txt20伝票番号From.Text)
+			End If
+		End If
+		'*****************************
+		'特売
+		'*****************************
+		If gudt項目Data(C_特売).mintFlag = 1 Then
+			If gudt項目Data(C_特売).mintToTxtFlag = 1 Then
+				gPara基本(C_特売).blnWhereFlag = True
+				gPara基本(C_特売).lngFrom = CLng(txt21特売From.Text)
+				gPara基本(C_特売).lngTo = CLng(txt21特売To.Text)
+			Else
+				gPara基本(C_特売).blnWhereFlag = False
+				gPara基本(C_特売).lngFrom = CLng(txt21特売From.Text)
+				gPara基本(C_特売).lngTo = CLng(txt21特売From.Text)
+			End If
+		End If
+		'委託
+		If gudt項目Data(22).mintFlag = 1 Then
+			If gudt項目Data(22).mintToTxtFlag = 1 Then
+				gPara基本(22).blnWhereFlag = True
+				gPara基本(22).lngFrom = CLng(txt22委託From.Text)
+				gPara基本(22).lngTo = CLng(txt22委託To.Text)
+			Else
+				gPara基本(22).blnWhereFlag = False
+				gPara基本(22).lngFrom = CLng(txt22委託From.Text)
+				gPara基本(22).lngTo = CLng(txt22委託From.Text)
+			End If
+		End If
+		'移動先店舗
+		If gudt項目Data(C_移動先店舗).mintFlag = 1 Then
+			If gudt項目Data(C_移動先店舗).mintToTxtFlag = 1 Then
+				gPara基本(C_移動先店舗).blnWhereFlag = True
+				gPara基本(C_移動先店舗).lngFrom = CLng(txt23移動先店舗From.Text)
+				gPara基本(C_移動先店舗).lngTo = CLng(txt23移動先店舗To.Text)
+			Else
+				gPara基本(C_移動先店舗).blnWhereFlag = False
+				gPara基本(C_移動先店舗).lngFrom = CLng(txt23移動先店舗From.Text)
+				gPara基本(C_移動先店舗).lngTo = CLng(txt23移動先店舗From.Text)
+			End If
+		End If
+
+		'年月
+		If gudt項目Data(C_年月).mintFlag = 1 Then
+			If gudt項目Data(C_年月).mintToTxtFlag = 1 Then
+				gPara基本(C_年月).blnWhereFlag = True
+				' Year-month yyyy/MM becomes a six-digit yyyyMM number. It is comparable only with
+				' other six-digit values, not with the eight-digit dates above.
+				gPara基本(C_年月).lngFrom = CLng(Replace(txt24年月From.Text, "/", ""))
+				gPara基本(C_年月).lngTo = CLng(Replace(txt24年月To.Text, "/", ""))
+			Else
+				gPara基本(C_年月).blnWhereFlag = False
+				gPara基本(C_年月).lngFrom = CLng(Replace(txt24年月From.Text, "/", ""))
+				gPara基本(C_年月).lngTo = CLng(Replace(txt24年月From.Text, "/", ""))
+			End If
+		End If
+		'伝票日付
+		If gudt項目Data(C_伝票日付).mintFlag = 1 Then
+			If gudt項目Data(C_伝票日付).mintToTxtFlag = 1 Then
+				gPara基本(C_伝票日付).blnWhereFlag = True
+				' Same slash stripping as the main date, so the same zero-padding rule applies to
+				' this field.
+				gPara基本(C_伝票日付).lngFrom = CLng(Replace(txt25伝票日付From.Text, "/", ""))
+				gPara基本(C_伝票日付).lngTo = CLng(Replace(txt25伝票日付To.Text, "/", ""))
+			Else
+				gPara基本(C_伝票日付).blnWhereFlag = False
+				gPara基本(C_伝票日付).lngFrom = CLng(Replace(txt25伝票日付From.Text, "/", ""))
+				gPara基本(C_伝票日付).lngTo = CLng(Replace(txt25伝票日付From.Text, "/", ""))
+			End If
+		End If
+		'入荷日付
+		If gudt項目Data(C_入荷日付).mintFlag = 1 Then
+			If gudt項目Data(C_入荷日付).mintToTxtFlag = 1 Then
+				gPara基本(C_入荷日付).blnWhereFlag = True
+				gPara基本(C_入荷日付).lngFrom = CLng(Replace(txt26入荷日付From.Text, "/", ""))
+				gPara基本(C_入荷日付).lngTo = CLng(Replace(txt26入荷日付To.Text, "/", ""))
+			Else
+				gPara基本(C_入荷日付).blnWhereFlag = False
+				gPara基本(C_入荷日付).lngFrom = CLng(Replace(txt26入荷日付From.Text, "/", ""))
+				gPara基本(C_入荷日付).lngTo = CLng(Replace(txt26入荷日付From.Text, "/", ""))
+			End If
+		End If
+		'発注日付
+		If gudt項目Data(C_発注日付).mintFlag = 1 Then
+			If gudt項目Data(C_発注日付).mintToTxtFlag = 1 Then
+				gPara基本(C_発注日付).blnWhereFlag = True
+				gPara基本(C_発注日付).lngFrom = CLng(Replace(txt27発注日付From.Text, "/", ""))
+				gPara基本(C_発注日付).lngTo = CLng(Replace(txt27発注日付To.Text, "/", ""))
+			Else
+				gPara基本(C_発注日付).blnWhereFlag = False
+				gPara基本(C_発注日付).lngFrom = CLng(Replace(txt27発注日付From.Text, "/", ""))
+				gPara基本(C_発注日付).lngTo = CLng(Replace(txt27発注日付From.Text, "/", ""))
+			End If
+		End If
+		' -----------------
+		'   ダミー設定
+		'     用途変更時
+		' -----------------
+		'ダミー1
+
+		If gudt項目Data(C_ダミー1).mintFlag = 1 Then
+			If gudt項目Data(C_ダミー1).mintToTxtFlag = 1 Then
+				gPara基本(C_ダミー1).blnWhereFlag = True
+				' No text box is read for this item. Both bounds are always 0, and only
+				' blnWhereFlag differs between the two branches.
+				gPara基本(C_ダミー1).lngFrom = 0
+				gPara基本(C_ダミー1).lngTo = 0
+			Else
+				gPara基本(C_ダミー1).blnWhereFlag = False
+				gPara基本(C_ダミー1).lngFrom = 0
+				gPara基本(C_ダミー1).lngTo = 0
+			End If
+		End If
+		'ダミー2
+		If gudt項目Data(C_ダミー2).mintFlag = 1 Then
+			If gudt項目Data(C_ダミー2).mintToTxtFlag = 1 Then
+				gPara基本(C_ダミー2).blnWhereFlag = True
+				' Same as ダミー1: both bounds are fixed at 0 whatever is on screen.
+				gPara基本(C_ダミー2).lngFrom = 0
+				gPara基本(C_ダミー2).lngTo = 0
+			Else
+				gPara基本(C_ダミー2).blnWhereFlag = False
+				gPara基本(C_ダミー2).lngFrom = 0
+				gPara基本(C_ダミー2).lngTo = 0
+			End If
+		End If
+		'ダミー3
+		If gudt項目Data(C_ダミー3).mintFlag = 1 Then
+			If gudt項目Data(C_ダミー3).mintToTxtFlag = 1 Then
+				gPara基本(C_ダミー3).blnWhereFlag = True
+				' Unlike ダミー1 and ダミー2, this item reads its own text boxes. It follows the same
+				' range or single-value rule as the regular items.
+				gPara基本(C_ダミー3).lngFrom = CLng(txt30ダミー3From.Text)
+				gPara基本(C_ダミー3).lngTo = CLng(txt30ダミー3To.Text)
+			Else
+				gPara基本(C_ダミー3).blnWhereFlag = False
+				gPara基本(C_ダミー3).lngFrom = CLng(txt30ダミー3From.Text)
+				gPara基本(C_ダミー3).lngTo = CLng(txt30ダミー3From.Text)
+			End If
+		End If
+
+
+	End Sub
+
+End Class
