@@ -319,10 +319,12 @@ Partial Public Class mFrmKMF_Out
                 ' gintPrintType must be set before ShowDialog. The values are 1 for F5, 2 for F6
                 ' and 3 for PDF.
                 gintPrintType = 1
+                sub検索条件設定()
                 obj.ShowDialog()
                 obj = Nothing
             Case 6
                 gintPrintType = 2
+                sub検索条件設定()
                 obj.ShowDialog()
                 obj = Nothing
             Case 7 'PDF出力
@@ -334,6 +336,7 @@ Partial Public Class mFrmKMF_Out
 
                 Else
                     gintPrintType = 3
+                    sub検索条件設定()
                     obj.ShowDialog()
                     obj = Nothing
                 End If
@@ -345,6 +348,11 @@ Partial Public Class mFrmKMF_Out
                 ' mblnOutFlag is set only after subOutData_Set returns.
                 subOutData_Set()
                 mblnOutFlag = True
+            Case 13
+                subTANTO_Get(True)
+            Case 17
+                Dim frm設定 As New FrmKMF_Out_設定
+                frm設定.Show()
         End Select
         ' e is passed ByVal, so this only clears the local copy.
         e = Nothing
