@@ -109,7 +109,7 @@ Partial Public Class mFrmKMF_Out
                                 msgOut_1 = msgbuf1 & vbNewLine &
                                            msgbuf3 & Format(gDBTable.Rows.Count, "0000000") & msgbuf4 &
                                            vbNewLine &
-                                           msgbuf4 & vbNewLine &
+                                           msgbuf2 & vbNewLine &
                                            msgbuf5
 
 

@@ -143,6 +143,38 @@ Public Module UI
 
 End Module
 
+''' <summary>Starts and drives the screen as a user does: Sub Main's start, then the function keys.</summary>
+Public Module Screen
+
+    ''' <summary>The stand-alone start of Sub Main, with the message loop run until the start search is over.</summary>
+    Public Function Start(dlg As Dialogs) As FrmKMF_Out.mFrmKMF_Out
+        Dim frm As New FrmKMF_Out.mFrmKMF_Out
+        frm.CommDB = New clsCommDB.mclsCommDB
+        Dim shown As Boolean
+        AddHandler frm.Shown, Sub() shown = True
+        frm.Show()
+        Assert.True(Pump(Function() shown AndAlso Not ModalOpen() AndAlso dlg.Quiet > 300))
+        Return frm
+    End Function
+
+    ''' <summary>Presses function key n on the screen's panel and waits until its dialogs are answered.</summary>
+    Public Sub Press(frm As Form, n As Integer, dlg As Dialogs)
+        Find(Of cntFkeyPanel86.cntFkeyPanel86)(frm, "CntFP").cntFkey_Down_Chk(n)
+        Assert.True(Pump(Function() Not ModalOpen() AndAlso dlg.Quiet > 300))
+    End Sub
+
+    ''' <summary>The customer codes in the grid, in its order.</summary>
+    Public Function GridCodes(frm As Form) As Long()
+        Return Find(Of DataGridView)(frm, "dgvBody").Rows.Cast(Of DataGridViewRow).Select(Function(r) CLng(r.Cells("CCD").Value)).ToArray()
+    End Function
+
+    ''' <summary>The labels of the enabled keys of the panel's row.</summary>
+    Public Function EnabledKeys(frm As Form) As String
+        Return String.Join("|", From i In Enumerable.Range(1, 12) Let k = Find(Of Label)(frm, "lblKey" & i) Where k.Enabled Select k.Text.Replace(vbCrLf, " "))
+    End Function
+
+End Module
+
 ''' <summary>
 ''' Answers the modal dialogs the program opens, from a timer that runs inside their message loop:
 ''' message boxes are recorded and answered with MsgAnswer, other dialogs go to OnDialog.
