@@ -118,7 +118,7 @@ Partial Public Class mFrmKMF_Out
         txt16棚番号To.Text = CStr(gudt項目Data(16).mlngInitTo)
         txt17端末番号To.Text = CStr(gudt項目Data(17).mlngInitTo)
         ' 18:区分
-        txt18区分To.Text = CStr(gudt項目Data(17).mlngInitTo)
+        txt18区分To.Text = CStr(gudt項目Data(C_区分).mlngInitTo)
         ' 19:振替区分
         txt19振替区分To.Text = CStr(gudt項目Data(C_振替区分).mlngInitTo)
         ' 20:伝票番号

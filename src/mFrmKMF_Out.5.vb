@@ -176,7 +176,7 @@ Partial Public Class mFrmKMF_Out
                 Exit Sub
             End If
         ElseIf e.KeyCode = System.Windows.Forms.Keys.Up Then
-            If Me.ActiveControl.Name = "mTxtBox" Then
+            If Me.ActiveControl Is mTxtBox Then
                 mblnChk_Cancel = True
             End If
             Call Me.SelectNextControl(Me.ActiveControl, False, True, True, True)

@@ -325,7 +325,7 @@ Partial Public Class mFrmKMF_Out
         mblnChk_Cancel = False
     End Sub
 
-    Private Sub txt18区分To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt18区分From.LostFocus
+    Private Sub txt18区分To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt18区分To.LostFocus
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
         If Not (mblnChk_Cancel = True Or txt18区分To.NnsErrValue = True) Then

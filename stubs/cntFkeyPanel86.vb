@@ -29,6 +29,7 @@ Namespace cntFkeyPanel86
 
         Public Sub New()
             Size = New Size(792, 92)
+            mlblMsg.Name = "lblMsg"
             mlblMsg.SetBounds(4, 2, 600, 22)
             mlblMsg.TextAlign = ContentAlignment.MiddleLeft
             mlblMsg.ForeColor = Color.Red

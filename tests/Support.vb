@@ -53,6 +53,11 @@ Public Module TestDB
         Return xml.Replace(",1,0,9999999999999,13,0,顧客コード", "," & 1 & "," & from & "," & [to] & ",13,0,顧客コード")
     End Function
 
+    ''' <summary>Shows a hidden item of the screen definition xml on row y, tab index index, with its master lookup.</summary>
+    Public Function ShowItem(xml As String, tag As String, y As Integer, index As Integer) As String
+        Return xml.Replace(">" & tag & "," & tag & ",0,0,0,0,0,1,0,", ">" & tag & "," & tag & ",1,0,10," & y & "," & index & ",1,1,")
+    End Function
+
     Public Sub AddCustomer(ccd As Long, nm As String, Optional kana As String = "", Optional kaisya As Integer = 1)
         Exec("INSERT INTO KMF (KAISYA, CCD, CD, NM, KANA, TEL, ZIPCD, ADDR1, NYUKAI) VALUES (@p0, @p1, @p1, @p2, @p3, '03-1234-5678', '100-0001', '東京都千代田区', 20240401)",
              kaisya, ccd, nm, kana)
@@ -161,6 +166,28 @@ Public Module Screen
     Public Sub Press(frm As Form, n As Integer, dlg As Dialogs)
         Find(Of cntFkeyPanel86.cntFkeyPanel86)(frm, "CntFP").cntFkey_Down_Chk(n)
         Assert.True(Pump(Function() Not ModalOpen() AndAlso dlg.Quiet > 300))
+    End Sub
+
+    ''' <summary>A key pressed in control c, through its window procedure: the form's KeyDown (KeyPreview), then the control's.</summary>
+    Public Sub KeyDown(c As Control, key As Keys)
+        Dim m As Message = Message.Create(c.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {m})
+        Pump(200)
+    End Sub
+
+    ''' <summary>Moves the cursor to control c, so that the control that had it is left.</summary>
+    Public Sub FocusTo(c As Control)
+        c.Focus()
+        Pump(200)
+    End Sub
+
+    ''' <summary>Chooses the row whose code is cd in the open master picker and presses Enter; Nothing presses Escape.</summary>
+    Public Sub Pick(picker As Form, cd As String)
+        Dim grid As DataGridView = picker.Controls.OfType(Of DataGridView).Single()
+        If cd IsNot Nothing Then
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("CD").Value.ToString() = cd).Cells(1)
+        End If
+        KeyDown(grid, If(cd Is Nothing, Keys.Escape, Keys.Enter))
     End Sub
 
     ''' <summary>The customer codes in the grid, in its order.</summary>
