@@ -53,6 +53,8 @@ Public Class FrmKMF_Out_設定
         gobjPassWord.ShowDialog()
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
+            ' Mono ignores Close on a disabled form, so the form is enabled only to be closed.
+            Me.Enabled = True
             Me.Close()
         End If
 

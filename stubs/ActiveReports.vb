@@ -129,15 +129,15 @@ Namespace GrapeCity.ActiveReports.Document.Section
         Public Width, Height As Single
         Public ReadOnly Items As New List(Of PageItem)
 
-        ''' <summary>Draws the page in points, its top left corner at (sngLeft, sngTop).</summary>
-        Public Sub Draw(ByVal g As Graphics, ByVal sngLeft As Single, ByVal sngTop As Single)
-            g.PageUnit = GraphicsUnit.Point
+        ''' <summary>Draws the page on g, whose world unit is the point, from its origin.</summary>
+        Public Sub Draw(ByVal g As Graphics)
             For Each itmText As PageItem In Items
                 Using sfmAlign As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.Character,
                                                          .FormatFlags = StringFormatFlags.NoWrap,
-                                                         .Alignment = CType(itmText.Alignment, StringAlignment)}
-                    g.DrawString(itmText.Text, itmText.Font, Brushes.Black,
-                                 New RectangleF(sngLeft + itmText.Bounds.X * 72, sngTop + itmText.Bounds.Y * 72,
+                                                         .Alignment = CType(itmText.Alignment, StringAlignment)},
+                      fntWorld As New Font(itmText.Font.FontFamily, itmText.Font.SizeInPoints, itmText.Font.Style, GraphicsUnit.World)
+                    g.DrawString(itmText.Text, fntWorld, Brushes.Black,
+                                 New RectangleF(itmText.Bounds.X * 72, itmText.Bounds.Y * 72,
                                                 itmText.Bounds.Width * 72, itmText.Bounds.Height * 72), sfmAlign)
                 End Using
             Next
@@ -162,7 +162,9 @@ Namespace GrapeCity.ActiveReports.Document
                 pdcDocument.DefaultPageSettings.Landscape = Landscape
                 AddHandler pdcDocument.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
-                        Pages(intPage).Draw(e.Graphics, -e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
+                        Pages(intPage).Draw(e.Graphics)
                         intPage += 1
                         e.HasMorePages = intPage < Pages.Count
                     End Sub
@@ -262,8 +264,11 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
                 Dim rctPage As New Rectangle(C_GAP + AutoScrollPosition.X, intTop, CInt(pgeItem.Width * C_DPI), CInt(pgeItem.Height * C_DPI))
                 If rctPage.IntersectsWith(e.ClipRectangle) Then
                     e.Graphics.FillRectangle(Brushes.White, rctPage)
-                    pgeItem.Draw(e.Graphics, rctPage.X * 72 / e.Graphics.DpiX, rctPage.Y * 72 / e.Graphics.DpiY)
-                    e.Graphics.PageUnit = GraphicsUnit.Pixel
+                    Dim stsSaved As Drawing2D.GraphicsState = e.Graphics.Save()
+                    e.Graphics.TranslateTransform(rctPage.X, rctPage.Y)
+                    e.Graphics.ScaleTransform(e.Graphics.DpiX / 72, e.Graphics.DpiY / 72)
+                    pgeItem.Draw(e.Graphics)
+                    e.Graphics.Restore(stsSaved)
                 End If
                 intTop += rctPage.Height + C_GAP
             Next

@@ -39,7 +39,7 @@ Public Module TestDB
         IO.File.WriteAllText(IO.Path.Combine(OutDir, "INI", "CommDB.xml"),
             "<CommDB><XmlDBUser>kmf</XmlDBUser><XmlDBPassword>kmf</XmlDBPassword><XmlDBName>kmf_test</XmlDBName>" &
             "<XmlSYS_TYPE>1</XmlSYS_TYPE><XmlSYSTEM_DIR>" & sysDir.TrimEnd("/"c) & "</XmlSYSTEM_DIR>" &
-            "<Xml会社>1</Xml会社><Xml担当者>1</Xml担当者><XmlSuperPassWord>4321</XmlSuperPassWord>" &
+            "<Xml会社>1</Xml会社><Xml担当者>1</Xml担当者>" &
             "<XmlCSV_WRITE_PATH>/tmp</XmlCSV_WRITE_PATH><XmlPDF_PATH>/tmp</XmlPDF_PATH><Xmlプリンター>KMF_PDF</Xmlプリンター></CommDB>")
         'マスタ表は一度だけ読まれるので、空にして次の画面に読み直させる
         For Each name As String In {"gdtbTenpo", "gdtbDbnri", "gdtbBunri", "gdtbBumon", "gdtbSiire", "gdtbMaker", "gdtbClass", "gdtbTanto", "gdtbRegmf", "gdtbSname"}
