@@ -31,9 +31,6 @@ Public Class mFrmRptPrint
         subReport作成()
         mrptReport.Run()
         vwrReport.Document = mrptReport.Document
-    End Sub
-
-    Private Sub mFrmRptPrint_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Select Case gintPrintType
             Case 2 '即印字
                 mrptReport.Document.Printer.PrinterName = gstriniプリンター

@@ -31,18 +31,11 @@ Namespace clsKMF
 
         ''' <summary>Reads the name of customer mudtKMF(0) (company and customer code); False when not read.</summary>
         Public Function fnc顧客_get() As Boolean
-            Try
-                Using cmd As New MySqlCommand("SELECT NM FROM KMF WHERE KAISYA = @KAISYA AND CCD = @CCD", mcnnMate)
-                    cmd.Parameters.AddWithValue("@KAISYA", mudtKMF(0).mintKAISYA)
-                    cmd.Parameters.AddWithValue("@CCD", mudtKMF(0).mlngCCD)
-                    Dim objNM As Object = cmd.ExecuteScalar()
-                    If objNM Is Nothing Then Return False
-                    mudtKMF(0).mstrNM = If(IsDBNull(objNM), "", CStr(objNM))
-                    Return True
-                End Using
-            Catch ex As Exception When TypeOf ex Is MySqlException OrElse TypeOf ex Is InvalidOperationException
-                Return False
-            End Try
+            Dim strNM As String = cls共通処理.mclsMaster.fncNM_Get(mcnnMate, "SELECT NM FROM KMF WHERE KAISYA = @KAISYA AND CCD = @CD",
+                                                             mudtKMF(0).mintKAISYA, 0, mudtKMF(0).mlngCCD)
+            If strNM Is Nothing Then Return False
+            mudtKMF(0).mstrNM = strNM
+            Return True
         End Function
     End Class
 
@@ -64,19 +57,11 @@ Namespace clsSYOHN
 
         ''' <summary>Reads the name of product mudtSYOHN(0) (company, store and product code); False when not read.</summary>
         Public Function fnc商品_get() As Boolean
-            Try
-                Using cmd As New MySqlCommand("SELECT NM FROM SYOHN WHERE KAISYA = @KAISYA AND TENPO = @TENPO AND CD = @CD", mcnnMate)
-                    cmd.Parameters.AddWithValue("@KAISYA", mudtSYOHN(0).mintKAISYA)
-                    cmd.Parameters.AddWithValue("@TENPO", mudtSYOHN(0).mintTENPO)
-                    cmd.Parameters.AddWithValue("@CD", mudtSYOHN(0).mlngCD)
-                    Dim objNM As Object = cmd.ExecuteScalar()
-                    If objNM Is Nothing Then Return False
-                    mudtSYOHN(0).mstrNM = If(IsDBNull(objNM), "", CStr(objNM))
-                    Return True
-                End Using
-            Catch ex As Exception When TypeOf ex Is MySqlException OrElse TypeOf ex Is InvalidOperationException
-                Return False
-            End Try
+            Dim strNM As String = cls共通処理.mclsMaster.fncNM_Get(mcnnMate, "SELECT NM FROM SYOHN WHERE KAISYA = @KAISYA AND TENPO = @TENPO AND CD = @CD",
+                                                             mudtSYOHN(0).mintKAISYA, mudtSYOHN(0).mintTENPO, mudtSYOHN(0).mlngCD)
+            If strNM Is Nothing Then Return False
+            mudtSYOHN(0).mstrNM = strNM
+            Return True
         End Function
     End Class
 

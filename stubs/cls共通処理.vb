@@ -30,6 +30,23 @@ Namespace cls共通処理
             End Using
             Return True
         End Function
+
+        ''' <summary>The name NM that strSQL reads by @KAISYA, @TENPO and @CD; Nothing when it is not read.</summary>
+        Friend Shared Function fncNM_Get(ByVal cnnMate As MySqlConnection, ByVal strSQL As String,
+                                         ByVal intKaisya As Integer, ByVal intTenpo As Integer, ByVal lngCD As Long) As String
+            Try
+                Using cmd As New MySqlCommand(strSQL, cnnMate)
+                    cmd.Parameters.AddWithValue("@KAISYA", intKaisya)
+                    cmd.Parameters.AddWithValue("@TENPO", intTenpo)
+                    cmd.Parameters.AddWithValue("@CD", lngCD)
+                    Dim objNM As Object = cmd.ExecuteScalar()
+                    If objNM Is Nothing Then Return Nothing
+                    Return If(IsDBNull(objNM), "", CStr(objNM))
+                End Using
+            Catch ex As Exception When TypeOf ex Is MySqlException OrElse TypeOf ex Is InvalidOperationException
+                Return Nothing
+            End Try
+        End Function
     End Class
 
 End Namespace

@@ -89,6 +89,8 @@ Namespace cntFkeyPanel86
         Private Sub subFkey_Raise(ByVal intKey As Integer)
             If intKey >= 1 AndAlso intKey <= C_KEYS AndAlso mcntFPintF_FUNC(0) AndAlso mcntFPintF_FUNC(intKey) Then
                 RaiseEvent cntFkey_Down(intKey)
+                'the key's dialog may have taken the release of Shift
+                If Not IsDisposed Then cntsubFP_Disp(1)
             End If
         End Sub
 

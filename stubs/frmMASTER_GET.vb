@@ -1,6 +1,7 @@
 ' Working replacement of the maker's master picker form (frmMASTER_GET), written for this
 ' project from what FrmKMF_Out calls: it lists the code and name of one master table of the
-' company, read from MariaDB, and hands back the row the user chose.
+' company, read from MariaDB, and hands back the row the user chose. Also here: the password
+' dialog (cls画面.frmPassWord) and the plain stand-in of the monitor detail form (Frmモニター明細).
 Imports MySqlConnector
 
 Namespace frmMASTER_GET
@@ -18,7 +19,7 @@ Namespace frmMASTER_GET
         Public Sub New()
             Text = "マスタ検索"
             ClientSize = New Size(420, 360)
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
             KeyPreview = True
             With dgvList
                 .Dock = DockStyle.Fill
