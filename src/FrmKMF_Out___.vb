@@ -49,7 +49,7 @@ Public Class FrmKMF_Out_設定
     Private Sub sub処理開始()
 
         ' The password dialog opens after the key panel is drawn. A mismatch with the supervisor
-        ' password closes the form, and nothing here enables the form.
+        ' password closes the form, and nothing here enables the form for use.
         gobjPassWord.ShowDialog()
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")

@@ -18,7 +18,7 @@ Public Class mFrmRptPrint
         {"TEL", 6, 1.3F, ""}, {"ZIPCD", 11, 0.9F, ""}, {"ADDR1", 12, 2.7F, ""}}
 
     Private ReadOnly mrptReport As New SectionReport With {.Landscape = True}
-    Friend ReadOnly vwrReport As New GrapeCity.ActiveReports.Viewer.Win.Viewer With {.Dock = DockStyle.Fill}
+    Private ReadOnly vwrReport As New GrapeCity.ActiveReports.Viewer.Win.Viewer With {.Dock = DockStyle.Fill}
 
     Public Sub New()
         Me.Text = gHeaderTitle
