@@ -114,40 +114,21 @@ Namespace cntFkeyPanel86
     Public Module CntFP
 
         Private mcntPanel As cntFkeyPanel86
+        ''' <summary>The arrays of the panel in use: setting an element sets the panel's.</summary>
+        Public mcntFPintF_FUNC() As Boolean
+        Public mcntFPstrL_NAME() As String
+        Public mcntFPstrB_NAME() As String
+        Public mcntFPcolBColor() As Color
+        Public mcntFPcolFColor() As Color
 
         Friend Sub subRegister(ByVal cntPanel As cntFkeyPanel86)
             mcntPanel = cntPanel
+            mcntFPintF_FUNC = cntPanel.mcntFPintF_FUNC
+            mcntFPstrL_NAME = cntPanel.mcntFPstrL_NAME
+            mcntFPstrB_NAME = cntPanel.mcntFPstrB_NAME
+            mcntFPcolBColor = cntPanel.mcntFPcolBColor
+            mcntFPcolFColor = cntPanel.mcntFPcolFColor
         End Sub
-
-        Public ReadOnly Property mcntFPintF_FUNC As Boolean()
-            Get
-                Return mcntPanel.mcntFPintF_FUNC
-            End Get
-        End Property
-
-        Public ReadOnly Property mcntFPstrL_NAME As String()
-            Get
-                Return mcntPanel.mcntFPstrL_NAME
-            End Get
-        End Property
-
-        Public ReadOnly Property mcntFPstrB_NAME As String()
-            Get
-                Return mcntPanel.mcntFPstrB_NAME
-            End Get
-        End Property
-
-        Public ReadOnly Property mcntFPcolBColor As Color()
-            Get
-                Return mcntPanel.mcntFPcolBColor
-            End Get
-        End Property
-
-        Public ReadOnly Property mcntFPcolFColor As Color()
-            Get
-                Return mcntPanel.mcntFPcolFColor
-            End Get
-        End Property
 
         Public Property mcntFPstrMsg As String
             Get
