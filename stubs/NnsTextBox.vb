@@ -123,7 +123,7 @@ Namespace NnsTextBox
                 If Not fncCharAllowed(chrText) Then Return False
             Next
             If mblnTextMode Then Return True
-            Dim strDigits As String = strText.Replace("/", "").Replace(":", "").Replace(",", "")
+            Dim strDigits As String = fncDigits(strText)
             Dim decValue As Decimal
             If Not Decimal.TryParse(strDigits, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, decValue) Then Return False
             Select Case mintDateDigits
@@ -140,6 +140,11 @@ Namespace NnsTextBox
             Return True
         End Function
 
+        ''' <summary>The text without the date, time and thousands separators.</summary>
+        Private Shared Function fncDigits(ByVal strText As String) As String
+            Return strText.Replace("/", "").Replace(":", "").Replace(",", "")
+        End Function
+
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
             If NnsSelAll Then SelectAll()
@@ -149,7 +154,7 @@ Namespace NnsTextBox
         Protected Overrides Sub OnLostFocus(e As EventArgs)
             If Text = "" AndAlso NnsDefault <> "" Then Text = NnsDefault
             If Text <> "" AndAlso Not NnsErrValue AndAlso Not mblnTextMode AndAlso NnsFormat <> "" Then
-                Text = Format(CDec(Text.Replace("/", "").Replace(":", "").Replace(",", "")), NnsFormat)
+                Text = Format(CDec(fncDigits(Text)), NnsFormat)
             End If
             MyBase.OnLostFocus(e)
         End Sub

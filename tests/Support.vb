@@ -50,7 +50,7 @@ Public Module TestDB
     ''' <summary>The shipped screen definition with the customer range From to To.</summary>
     Public Function ScreenWithRange(from As Long, [to] As Long) As String
         Dim xml As String = IO.File.ReadAllText(IO.Path.Combine(OutDir, "INI", "KMF_Out.xml"), Text.Encoding.GetEncoding("Shift_JIS"))
-        Return xml.Replace(",1,0,9999999999999,13,0,顧客コード", "," & 1 & "," & from & "," & [to] & ",13,0,顧客コード")
+        Return xml.Replace(",1,0,9999999999999,13,0,顧客コード", ",1," & from & "," & [to] & ",13,0,顧客コード")
     End Function
 
     ''' <summary>Shows a hidden item of the screen definition xml on row y, tab index index, with its master lookup.</summary>
