@@ -48,13 +48,12 @@ Public Class FrmKMF_Out_設定
 
     Private Sub sub処理開始()
 
-        ' The password dialog opens after the key panel is drawn. A mismatch with the supervisor
-        ' password closes the form, and nothing here enables the form for use.
+        ' The password dialog opens after the key panel is drawn. The form, disabled in the
+        ' designer, is enabled for use; a mismatch with the supervisor password closes it.
         gobjPassWord.ShowDialog()
+        Me.Enabled = True
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
-            ' Mono ignores Close on a disabled form, so the form is enabled only to be closed.
-            Me.Enabled = True
             Me.Close()
         End If
 

@@ -321,11 +321,13 @@ Partial Public Class mFrmKMF_Out
                 gintPrintType = 1
                 sub検索条件設定()
                 obj.ShowDialog()
+                obj.Dispose()
                 obj = Nothing
             Case 6
                 gintPrintType = 2
                 sub検索条件設定()
                 obj.ShowDialog()
+                obj.Dispose()
                 obj = Nothing
             Case 7 'PDF出力
                 Dim intPDFstatus As Integer
@@ -338,6 +340,7 @@ Partial Public Class mFrmKMF_Out
                     gintPrintType = 3
                     sub検索条件設定()
                     obj.ShowDialog()
+                    obj.Dispose()
                     obj = Nothing
                 End If
             Case 8
@@ -604,15 +607,15 @@ Partial Public Class mFrmKMF_Out
     End Sub
 
     Private Sub subCbo09クラス_FT_Set()
-        ' Both lists are bound to the same DataTable with no separate binding context. WinForms
-        ' then gives them one current position, so choosing in one can move the other.
+        ' Both lists show the class table; the To list has its own view of it, so each keeps its
+        ' own current position.
         With cbo09クラス_F
-            .DataSource = gdtbMaker
+            .DataSource = gdtbClass
             .DisplayMember = "NM"
         End With
 
         With cbo09クラス_T
-            .DataSource = gdtbMaker
+            .DataSource = New DataView(gdtbClass)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -620,8 +623,8 @@ Partial Public Class mFrmKMF_Out
     Private Sub cbo09クラス_F_DropDown(sender As Object, e As EventArgs) Handles cbo09クラス_F.DropDown
 
         With cbo09クラス_F
-            ' Position and width are saved here because both DropDownClosed and
-            ' SelectionChangeCommitted restore them.
+            ' Position and width are saved here because DropDownClosed restores them, and so
+            ' does SelectionChangeCommitted while the list is open.
             intSaveClassLeft = .Left
             intSaveClassSize = .Width
             ' The list is widened to the left edge of txt09クラスFrom while its right edge stays put.
@@ -647,7 +650,7 @@ Partial Public Class mFrmKMF_Out
         ' order as the list shown.
         With gdtbClass.Rows(cbo09クラス_F.SelectedIndex)
             With cbo09クラス_F
-                .SetBounds(intSaveClassLeft, .Top, intSaveClassSize, .Height)
+                If .DroppedDown Then .SetBounds(intSaveClassLeft, .Top, intSaveClassSize, .Height)
                 .Refresh()
             End With
             ' A DBNull CD makes CLng throw. "####0" keeps at least one digit, so 0 shows as "0"

@@ -56,12 +56,13 @@ Partial Public Class mFrmKMF_Out
 
     Private Sub cbo09クラス_T_SelectionChangeCommited(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo09クラス_T.SelectionChangeCommitted
 
-        With gdtbClass.Rows(Me.cbo09クラス_F.SelectedIndex)
+        With gdtbClass.Rows(Me.cbo09クラス_T.SelectedIndex)
 
             With Me.cbo09クラス_T
 
-                ' The saved bounds are restored here as well as in DropDownClosed.
-                .SetBounds(Me.intSaveClassLeft, .Top, Me.intSaveClassSize, .Height)
+                ' While the list is open, the saved bounds are restored here as well as in
+                ' DropDownClosed.
+                If .DroppedDown Then .SetBounds(Me.intSaveClassLeft, .Top, Me.intSaveClassSize, .Height)
 
                 '描画
                 .Refresh()
@@ -94,11 +95,11 @@ Partial Public Class mFrmKMF_Out
 
                 '店舗-FROMコンボボックス
                 Me.cbo03店舗_F.DataSource = gdtbTenpo
-                ' From and To bind the same table under the form's BindingContext, so they share
-                ' one current position. Choosing in one moves the other.
+                ' The To list is bound to its own view of the table, so From and To each keep
+                ' their own current position.
                 Me.cbo03店舗_F.DisplayMember = "NM"
                 '店舗-TOコンボボックス
-                Me.cbo03店舗_T.DataSource = gdtbTenpo
+                Me.cbo03店舗_T.DataSource = New DataView(gdtbTenpo)
                 Me.cbo03店舗_T.DisplayMember = "NM"
 
             End If
@@ -114,7 +115,7 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo04大分類_F.DataSource = gdtbDbnri
                 Me.cbo04大分類_F.DisplayMember = "NM"
                 '大分類-TOコンボボックス
-                Me.cbo04大分類_T.DataSource = gdtbDbnri
+                Me.cbo04大分類_T.DataSource = New DataView(gdtbDbnri)
                 Me.cbo04大分類_T.DisplayMember = "NM"
 
             End If
@@ -130,7 +131,7 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo05分類_F.DataSource = gdtbBunri
                 Me.cbo05分類_F.DisplayMember = "NM"
                 '分類-TOコンボボックス
-                Me.cbo05分類_T.DataSource = gdtbBunri
+                Me.cbo05分類_T.DataSource = New DataView(gdtbBunri)
                 Me.cbo05分類_T.DisplayMember = "NM"
 
             End If
@@ -146,7 +147,7 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo06部門_F.DataSource = gdtbBumon
                 Me.cbo06部門_F.DisplayMember = "NM"
                 '部門-TOコンボボックス
-                Me.cbo06部門_T.DataSource = gdtbBumon
+                Me.cbo06部門_T.DataSource = New DataView(gdtbBumon)
                 Me.cbo06部門_T.DisplayMember = "NM"
 
             End If
@@ -162,7 +163,7 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo07仕入_F.DataSource = gdtbSiire
                 Me.cbo07仕入_F.DisplayMember = "NM"
                 '仕入-TOコンボボックス
-                Me.cbo07仕入_T.DataSource = gdtbSiire
+                Me.cbo07仕入_T.DataSource = New DataView(gdtbSiire)
                 Me.cbo07仕入_T.DisplayMember = "NM"
 
             End If
@@ -178,7 +179,7 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo08メーカー_F.DataSource = gdtbMaker
                 Me.cbo08メーカー_F.DisplayMember = "NM"
                 'メーカー-TOコンボボックス
-                Me.cbo08メーカー_T.DataSource = gdtbMaker
+                Me.cbo08メーカー_T.DataSource = New DataView(gdtbMaker)
                 Me.cbo08メーカー_T.DisplayMember = "NM"
 
             End If
@@ -194,8 +195,8 @@ Partial Public Class mFrmKMF_Out
                 Me.cbo09クラス_F.DataSource = gdtbClass
                 Me.cbo09クラス_F.DisplayMember = "NM"
 
-                ' The class To list shares gdtbClass with the From list in the same way.
-                Me.cbo09クラス_T.DataSource = gdtbClass
+                ' The class To list has its own view of gdtbClass in the same way.
+                Me.cbo09クラス_T.DataSource = New DataView(gdtbClass)
                 Me.cbo09クラス_T.DisplayMember = "NM"
 
             End If

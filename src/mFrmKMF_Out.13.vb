@@ -14,7 +14,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
 
         End With
         With cbo08メーカー_T
-            .DataSource = gdtbMaker
+            .DataSource = New DataView(gdtbMaker)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -51,9 +51,9 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbMaker.Rows(Me.cbo08メーカー_F.SelectedIndex) '行を取得
 
         With cbo08メーカー_F
-            ' Bounds are restored here as well as in DropDownClosed. Both read the same saved
-            ' pair, so running both still leaves the list at its original size.
-            .SetBounds(intSaveMakerLeft, .Top, intSaveMakerSize, .Height)
+            ' While the list is open, bounds are restored here as well as in DropDownClosed. Both
+            ' read the same saved pair, so running both still leaves the list at its original size.
+            If .DroppedDown Then .SetBounds(intSaveMakerLeft, .Top, intSaveMakerSize, .Height)
             .Refresh()
         End With
 
@@ -89,7 +89,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbMaker.Rows(Me.cbo08メーカー_T.SelectedIndex) '行を取得
 
         With cbo08メーカー_T
-            .SetBounds(intSaveMakerLeft, .Top, intSaveMakerSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveMakerLeft, .Top, intSaveMakerSize, .Height)
             .Refresh()
         End With
         Me.txt08メーカーTo.Text = Format(CInt(drv("CD")), "####0")
@@ -108,7 +108,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
 
         With cbo07仕入_T
-            .DataSource = gdtbSiire
+            .DataSource = New DataView(gdtbSiire)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbSiire.Rows(Me.cbo07仕入_F.SelectedIndex) '行を取得
 
         With cbo07仕入_F
-            .SetBounds(intSaveSiireLeft, .Top, intSaveSiireSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveSiireLeft, .Top, intSaveSiireSize, .Height)
             .Refresh()
         End With
 
@@ -169,7 +169,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbSiire.Rows(Me.cbo07仕入_T.SelectedIndex) '行を取得
 
         With cbo07仕入_T
-            .SetBounds(intSaveSiireLeft, .Top, intSaveSiireSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveSiireLeft, .Top, intSaveSiireSize, .Height)
             .Refresh()
         End With
 
@@ -189,7 +189,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
 
         With cbo05分類_T
-            .DataSource = gdtbBunri
+            .DataSource = New DataView(gdtbBunri)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -217,7 +217,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbBunri.Rows(Me.cbo05分類_F.SelectedIndex) '行を取得
 
         With cbo05分類_F
-            .SetBounds(intSaveBunriLeft, .Top, intSaveBunriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveBunriLeft, .Top, intSaveBunriSize, .Height)
             .Refresh()
         End With
 
@@ -247,7 +247,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbBunri.Rows(Me.cbo05分類_T.SelectedIndex) '行を取得
 
         With cbo05分類_T
-            .SetBounds(intSaveBunriLeft, .Top, intSaveBunriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveBunriLeft, .Top, intSaveBunriSize, .Height)
             .Refresh()
         End With
         Me.txt05分類To.Text = Format(CInt(drv("CD")), "####0")
@@ -265,7 +265,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
 
         With cbo04大分類_T
-            .DataSource = gdtbDbnri
+            .DataSource = New DataView(gdtbDbnri)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -294,7 +294,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
 
 
         With cbo04大分類_F
-            .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.txt04大分類From.Text = Format(CLng(drv("CD")), "####0")
@@ -323,7 +323,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbDbnri.Rows(Me.cbo04大分類_T.SelectedIndex) '行を取得
 
         With cbo04大分類_T
-            .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.txt04大分類To.Text = Format(CInt(drv("CD")), "####0")
@@ -340,7 +340,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
 
         With cbo03店舗_T
-            .DataSource = gdtbTenpo
+            .DataSource = New DataView(gdtbTenpo)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -369,7 +369,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
 
 
         With cbo03店舗_F
-            .SetBounds(intSaveTenpoLeft, .Top, intSaveTenpoSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveTenpoLeft, .Top, intSaveTenpoSize, .Height)
             .Refresh()
         End With
 
@@ -401,7 +401,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbTenpo.Rows(Me.cbo03店舗_T.SelectedIndex) '行を取得
 
         With cbo03店舗_T
-            .SetBounds(intSaveTenpoLeft, .Top, intSaveTenpoSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveTenpoLeft, .Top, intSaveTenpoSize, .Height)
             .Refresh()
         End With
 

@@ -22,9 +22,9 @@ Partial Public Class mFrmKMF_Out
 
         '期間From
         txt01日付From.Text = CStr(Format(gudt項目Data(1).mlngInitFrom, "0000/00/00"))
-        ' The first four characters are read as an hour and minute. For example, 123045 gives
-        ' "1230", which shows as 12:30.
-        txt02時間From.Text = CStr(Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00"))
+        ' The first four of six digits are read as an hour and minute. For example, 93045 gives
+        ' "0930", which shows as 09:30.
+        txt02時間From.Text = CStr(Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00"))
         'MOD  2017/05/16
         '店舗の初期処理に修正
         If gintIni店舗 = 99999 Or gintIni店舗 = 0 Then
@@ -89,7 +89,7 @@ Partial Public Class mFrmKMF_Out
 
         '期間To
         txt01日付To.Text = CStr(Format(gudt項目Data(1).mlngInitTo, "0000/00/00"))
-        txt02時間To.Text = CStr(Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00"))
+        txt02時間To.Text = CStr(Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00"))
         'MOD START 2017/05/16
 
         '店舗コードが99999の場合は全店

@@ -202,8 +202,8 @@ Partial Public Class mFrmKMF_Out
                         End If
                         txt02時間From.NnsMaxByte = .mintNnsMaxByte
                         txt02時間To.NnsMaxByte = .mintNnsMaxByte
-                        txt02時間From.NnsMaxByte = .mintNnsMaxByte
-                        txt02時間To.NnsMaxByte = .mintNnsMaxByte
+                        txt02時間From.MaxLength = .mintNnsMaxByte
+                        txt02時間To.MaxLength = .mintNnsMaxByte
                         txt02時間From.Tag = 2 'テキストボックスの種別を保存
                         txt02時間To.Tag = 2 'テキストボックスの種別を保存
 
@@ -344,6 +344,7 @@ Partial Public Class mFrmKMF_Out
                         txt04大分類To.Left = .mintPosX + C_Left_ToTx
                         cbo04大分類_T.Left = .mintPosX + C_Left_ToCm
                         lbl04大分類NmTo.Left = .mintPosX + C_Left_ToNm
+                        lbl04大分類Note.Left = .mintPosX + C_Left_FrTx
                         lbl04大分類.Top = .mintPosY
                         txt04大分類From.Top = .mintPosY
                         cbo04大分類_F.Top = .mintPosY
@@ -2428,7 +2429,7 @@ Partial Public Class mFrmKMF_Out
                         txt30ダミー3From.MaxLength = .mintNnsMaxByte
                         txt30ダミー3To.MaxLength = .mintNnsMaxByte
                         txt30ダミー3From.Tag = C_ダミー3 'テキストボックスの種別を保存
-                        txt30ダミー3From.Tag = C_ダミー3 'テキストボックスの種別を保存
+                        txt30ダミー3To.Tag = C_ダミー3 'テキストボックスの種別を保存
                         If intStartLine > txt30ダミー3From.Top Then
                             intStartLine = txt30ダミー3From.Top
                         End If

@@ -15,7 +15,7 @@ Partial Public Class mFrmKMF_Out
             .DisplayMember = "NM"
         End With
         With cbo06部門_T
-            .DataSource = gdtbBumon
+            .DataSource = New DataView(gdtbBumon)
             .DisplayMember = "NM"
         End With
     End Sub
@@ -43,8 +43,9 @@ Partial Public Class mFrmKMF_Out
         Dim drwFind As DataRow
         drwFind = gdtbBumon.Rows(cbo06部門_F.SelectedIndex)
         With cbo06部門_F
-            ' Restores the bounds saved by DropDown before the code and name fields are filled.
-            .SetBounds(intSaveBumonLeft, .Top, intSaveBumonSize, .Height)
+            ' While the list is open, restores the bounds saved by DropDown before the code and name
+            ' fields are filled.
+            If .DroppedDown Then .SetBounds(intSaveBumonLeft, .Top, intSaveBumonSize, .Height)
             .Refresh()
         End With
         ' CD is an Integer column, so the Long conversion always fits. "####0" prints no leading
@@ -72,7 +73,7 @@ Partial Public Class mFrmKMF_Out
         Dim drwFind As DataRow
         drwFind = gdtbBumon.Rows(cbo06部門_T.SelectedIndex)
         With cbo06部門_T
-            .SetBounds(intSaveBumonLeft, .Top, intSaveBumonSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveBumonLeft, .Top, intSaveBumonSize, .Height)
             .Refresh()
         End With
         ' The Integer conversion matches the column type set in subGetBumonNM.

@@ -506,7 +506,7 @@ Partial Class mFrmKMF_Out
         Me.txt24年月To.NnsDefault = ""
         Me.txt24年月To.NnsErrValue = False
         Me.txt24年月To.NnsExitCheck = True
-        Me.txt24年月To.NnsFormat = "00000/00"
+        Me.txt24年月To.NnsFormat = "0000/00"
         Me.txt24年月To.NnsMaxByte = 8
         Me.txt24年月To.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txt24年月To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})

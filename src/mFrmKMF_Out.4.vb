@@ -39,9 +39,9 @@ Partial Public Class mFrmKMF_Out
             'データベースオープン
             If gobjCommDB.pfcDBOpen = False Then
                 MsgBox("データベースに接続できませんでした。強制終了いたします。")
-                ' Exit Sub skips sharing the connection and reading the settings below, so nothing
-                ' after this point is set up.
+                ' The form closes, as when the start fails above; nothing after this point is set up.
                 gbln強制終了 = True
+                Call Me.Close()
                 Exit Sub
             End If
 
@@ -198,6 +198,8 @@ Partial Public Class mFrmKMF_Out
     End Sub
 
     Private Sub FrmKMF_Out_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Mono raises Shown even for a form that Load has closed.
+        If Me.IsDisposed Then Exit Sub
         ' Slots 1 to 30 hold the From boxes and slots 31 to 60 the To boxes. The To box for item n
         ' sits at n + 30, so any named constant used as an index must match that position.
         cntTextBox(1) = txt01日付From

@@ -27,7 +27,7 @@ Partial Class mFrmKMF_Out
         Me.txt25伝票日付From.NnsDefault = ""
         Me.txt25伝票日付From.NnsErrValue = False
         Me.txt25伝票日付From.NnsExitCheck = True
-        Me.txt25伝票日付From.NnsFormat = "00000/00/00"
+        Me.txt25伝票日付From.NnsFormat = "0000/00/00"
         Me.txt25伝票日付From.NnsMaxByte = 13
         Me.txt25伝票日付From.NnsMaxValue = System.Decimal.Parse("9999999999999")
         Me.txt25伝票日付From.NnsMinValue = System.Decimal.Parse("0")

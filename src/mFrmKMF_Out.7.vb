@@ -120,9 +120,9 @@ Partial Public Class mFrmKMF_Out
         'Nnsタグでチェックされてエラーの場合はチェックしない
         If (mblnChk_Cancel = True) Or (txt02時間From.NnsErrValue = True) Then
         ElseIf Me.txt02時間From.Text = Nothing Then
-            ' Only the first four characters of the start time are used, e.g. "123456" gives 1234
-            ' and shows "12:34".
-            Me.txt02時間From.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+            ' Only the first four of the six start-time digits are used, e.g. 93045 gives 0930
+            ' and shows "09:30".
+            Me.txt02時間From.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
             Me.txt02時間From.Focus()
             mblnERR_On = True
         End If
@@ -142,7 +142,7 @@ Partial Public Class mFrmKMF_Out
         If (mblnChk_Cancel = True) Or (txt02時間To.NnsErrValue = True) Then
         Else
             If Me.txt02時間To.Text = Nothing Then
-                Me.txt02時間To.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+                Me.txt02時間To.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
                 Me.txt02時間To.Focus()
                 mblnERR_On = True
             End If
@@ -267,9 +267,8 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
 
-        ' Codes compare as text, so "9" sorts after "10": From 9 with To 10 is reported as
-        ' reversed unless both have the same width.
-        If Me.txt03店舗From.Text > Me.txt03店舗To.Text Then
+        ' Codes compare as numbers, so From 9 with To 10 is in order whatever their widths.
+        If Val(Me.txt03店舗From.Text) > Val(Me.txt03店舗To.Text) Then
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If
@@ -373,8 +372,8 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
 
-        ' Text comparison, so both codes need the same width for the order to follow the numbers.
-        If Me.txt04大分類From.Text > Me.txt04大分類To.Text Then
+        ' Numeric comparison, so codes of different widths keep the order of their numbers.
+        If Val(Me.txt04大分類From.Text) > Val(Me.txt04大分類To.Text) Then
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If
@@ -478,8 +477,8 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
 
-        ' Text comparison, so both codes need the same width for the order to follow the numbers.
-        If Me.txt05分類From.Text > Me.txt05分類To.Text Then
+        ' Numeric comparison, so codes of different widths keep the order of their numbers.
+        If Val(Me.txt05分類From.Text) > Val(Me.txt05分類To.Text) Then
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If
@@ -579,8 +578,8 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
 
-        ' Text comparison, so both codes need the same width for the order to follow the numbers.
-        If Me.txt06部門From.Text > Me.txt06部門To.Text Then
+        ' Numeric comparison, so codes of different widths keep the order of their numbers.
+        If Val(Me.txt06部門From.Text) > Val(Me.txt06部門To.Text) Then
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If
@@ -682,8 +681,8 @@ Partial Public Class mFrmKMF_Out
         End If
 
 
-        ' Text comparison, so both codes need the same width for the order to follow the numbers.
-        If Me.txt07仕入From.Text > Me.txt07仕入To.Text Then
+        ' Numeric comparison, so codes of different widths keep the order of their numbers.
+        If Val(Me.txt07仕入From.Text) > Val(Me.txt07仕入To.Text) Then
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If

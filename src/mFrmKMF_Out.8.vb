@@ -64,7 +64,7 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
         '画面移動不可の場合の戻り処理
-        If Me.txt08メーカーFrom.Text > Me.txt08メーカーTo.Text Then
+        If Val(Me.txt08メーカーFrom.Text) > Val(Me.txt08メーカーTo.Text) Then
             With gobjCommDB
                 ' If message 16,16 cannot be read, mcntFPstrMsg keeps its previous text, and
                 ' that text is what cntsubFP_Disp(5) shows.
@@ -161,7 +161,7 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
         '画面移動不可の場合の戻り処理
-        If Me.txt09クラスFrom.Text > Me.txt09クラスTo.Text Then
+        If Val(Me.txt09クラスFrom.Text) > Val(Me.txt09クラスTo.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) = True Then
                     CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -333,7 +333,7 @@ Partial Public Class mFrmKMF_Out
         End If
         ' 1.終了コードに開始コードより少ない値は設定できない
         '画面移動不可の場合の戻り処理
-        If Me.txt10商品From.Text > Me.txt10商品To.Text Then
+        If Val(Me.txt10商品From.Text) > Val(Me.txt10商品To.Text) Then
 
             With gobjCommDB
                 If .FncGET_MSG(16, 16) = True Then
@@ -426,7 +426,7 @@ Partial Public Class mFrmKMF_Out
                 Me.lbl11担当NmTo.Text = row.Item("NM").ToString
             End If
         End If
-        If Me.txt11担当From.Text > Me.txt11担当To.Text Then
+        If Val(Me.txt11担当From.Text) > Val(Me.txt11担当To.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) = True Then
                     CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -533,7 +533,7 @@ Partial Public Class mFrmKMF_Out
         End If
         ' 1.終了コードに開始コードより少ない値は設定できない
         '画面移動不可の場合の戻り処理
-        If Me.txt12顧客From.Text > Me.txt12顧客To.Text Then
+        If Val(Me.txt12顧客From.Text) > Val(Me.txt12顧客To.Text) Then
 
             With gobjCommDB
                 If .FncGET_MSG(16, 16) = True Then
@@ -589,7 +589,7 @@ Partial Public Class mFrmKMF_Out
             End If
             ' 1.終了コードに開始コードより少ない値は設定できない
             '画面移動不可の場合の戻り処理
-            If Me.txt13客層From.Text > Me.txt13客層To.Text Then
+            If Val(Me.txt13客層From.Text) > Val(Me.txt13客層To.Text) Then
 
                 With gobjCommDB
                     If .FncGET_MSG(16, 16) = True Then
@@ -645,7 +645,7 @@ Partial Public Class mFrmKMF_Out
             End If
             ' 1.終了コードに開始コードより少ない値は設定できない
             '画面移動不可の場合の戻り処理
-            If Me.txt14酒級From.Text > Me.txt14酒級To.Text Then
+            If Val(Me.txt14酒級From.Text) > Val(Me.txt14酒級To.Text) Then
 
                 With gobjCommDB
                     If .FncGET_MSG(16, 16) = True Then

@@ -179,11 +179,11 @@ Partial Public Class mFrmKMF_Out
         End If
 
         'レジ番号(FROM)と(TO)の大小チェック
-        If Me.txt15レジ番号From.Text > Me.txt15レジ番号To.Text Then
+        If Val(Me.txt15レジ番号From.Text) > Val(Me.txt15レジ番号To.Text) Then
             ' The range check sits outside the HOME and cancel branches, so it runs on every lost
-            ' focus of this box, even after a default was just filled in. It compares text, not
-            ' numbers: "0100" is less than "0200", but "9" is greater than "10". If FncGET_MSG
-            ' returns False, whatever mcntFPstrMsg already held is shown.
+            ' focus of this box, even after a default was just filled in. It compares numbers, so
+            ' "9" is less than "10". If FncGET_MSG returns False, whatever mcntFPstrMsg already
+            ' held is shown.
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If
@@ -238,8 +238,8 @@ Partial Public Class mFrmKMF_Out
             End If
             '-----------------------------------------------------------------------
             '棚番号(FROM)と(TO)の大小チェック
-            If Me.txt16棚番号From.Text > Me.txt16棚番号To.Text Then
-                ' The same text comparison and message rule apply as for the register range.
+            If Val(Me.txt16棚番号From.Text) > Val(Me.txt16棚番号To.Text) Then
+                ' The same numeric comparison and message rule apply as for the register range.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
@@ -288,9 +288,8 @@ Partial Public Class mFrmKMF_Out
             End If
             '-----------------------------------------------------------------------
             '端末番号(FROM)と(TO)の大小チェック
-            If Me.txt17端末番号From.Text > Me.txt17端末番号To.Text Then
-                ' Same text comparison as the other ranges: values order correctly only when both
-                ' have the same width.
+            If Val(Me.txt17端末番号From.Text) > Val(Me.txt17端末番号To.Text) Then
+                ' Same numeric comparison as the other ranges.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
@@ -337,7 +336,7 @@ Partial Public Class mFrmKMF_Out
             End If
             '-----------------------------------------------------------------------
             '区分(FROM)と(TO)の大小チェック
-            If Me.txt18区分From.Text > Me.txt18区分To.Text Then
+            If Val(Me.txt18区分From.Text) > Val(Me.txt18区分To.Text) Then
                 ' If FncGET_MSG returns False, the previous message text is shown again.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -385,7 +384,7 @@ Partial Public Class mFrmKMF_Out
             End If
             '-----------------------------------------------------------------------
             '振替区分(FROM)と(TO)の大小チェック
-            If Me.txt19振替区分From.Text > Me.txt19振替区分To.Text Then
+            If Val(Me.txt19振替区分From.Text) > Val(Me.txt19振替区分To.Text) Then
                 ' The range check runs only when the cancel flag and NnsErrValue are both clear.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -433,9 +432,9 @@ Partial Public Class mFrmKMF_Out
             End If
             '-----------------------------------------------------------------------
             '伝票番号(FROM)と(TO)の大小チェック
-            If Me.txt20伝票番号From.Text > Me.txt20伝票番号To.Text Then
-                ' This is a text comparison, so slip numbers order correctly only when both have
-                ' the same number of digits.
+            If Val(Me.txt20伝票番号From.Text) > Val(Me.txt20伝票番号To.Text) Then
+                ' This is a numeric comparison, so slip numbers of any number of digits order
+                ' correctly.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
@@ -531,7 +530,7 @@ Partial Public Class mFrmKMF_Out
             '-----------------------------------------------------------------------
             '委託(FROM)と(TO)の大小チェック
             If Me.txt22委託From.Text > Me.txt22委託To.Text Then
-                ' Same text comparison and message rule as the other ranges.
+                ' Single digits compare as text, with the same message rule as the other ranges.
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
@@ -644,10 +643,10 @@ Partial Public Class mFrmKMF_Out
         End If
 
         '移動先店舗(FROM)と(TO)の大小チェック
-        If Me.txt23移動先店舗From.Text > Me.txt23移動先店舗To.Text Then
+        If Val(Me.txt23移動先店舗From.Text) > Val(Me.txt23移動先店舗To.Text) Then
             ' The range check runs outside the HOME and cancel branches, so it also runs after
-            ' HOME has filled in a code. It compares text, so store codes order correctly only
-            ' when both have the same width.
+            ' HOME has filled in a code. It compares numbers, so store codes of any width order
+            ' correctly.
             If gobjCommDB.FncGET_MSG(16, 16) Then
                 CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
             End If

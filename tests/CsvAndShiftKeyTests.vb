@@ -56,21 +56,25 @@ Public Class CsvAndShiftKeyTests
     End Sub
 
     <Fact>
-    Public Sub ShiftF5OpensTheSettingsWhichAWrongPasswordCloses()
+    Public Sub ShiftF5OpensTheSettingsWhichAWrongPasswordClosesAndTheRightOneEnables()
         Reset()
-        Dim passwordAsked As Boolean
+        Dim passwordAsked As Boolean, typed As String = "1111"
         UI.Run(Sub()
                    Using dlg As New Dialogs(Sub(f)
                                                 passwordAsked = TypeOf f Is cls画面.frmPassWord
-                                                f.Controls.OfType(Of NnsTextBox.NnsTextBox).Single().Text = "1111"
+                                                f.Controls.OfType(Of NnsTextBox.NnsTextBox).Single().Text = typed
                                                 f.Controls.OfType(Of Button).Single().PerformClick()
                                             End Sub)
                        Dim frm As mFrmKMF_Out = Screen.Start(dlg)
+                       SetGlobal("gintIniSuperPassWord", 1234)
                        Press(frm, 17, dlg)
                        Assert.True(passwordAsked)
                        Assert.Equal("パスワードが違います。処理を終了します。", dlg.Messages.Last())
                        Assert.False(Application.OpenForms.OfType(Of FrmKMF_Out_設定).Any())
                        Assert.True(frm.Enabled)
+                       typed = "1234"
+                       Press(frm, 17, dlg)
+                       Assert.True(Application.OpenForms.OfType(Of FrmKMF_Out_設定).Single().Enabled)
                    End Using
                End Sub)
     End Sub

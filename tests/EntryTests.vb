@@ -14,7 +14,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub LeavingAFieldFillsChecksAndNamesIt()
-        Reset(StoreScreen())
+        Reset(ShowItem(StoreScreen(), "伝票日付", 154, 11))
         AddCustomer(1001, "青木 一郎")
         UI.Run(Sub()
                    Using dlg As New Dialogs()
@@ -38,6 +38,12 @@ Public Class EntryTests
                        store.Text = "9"
                        FocusTo(name)
                        Assert.Equal("", Find(Of Label)(frm, "lbl03店舗NmFrom").Text)
+                       'a date in the date format of the box
+                       Dim slip As TextBox = Find(Of TextBox)(frm, "txt25伝票日付From")
+                       FocusTo(slip)
+                       slip.Text = "20240401"
+                       FocusTo(name)
+                       Assert.Equal("2024/04/01", slip.Text)
                        'From greater than To: the message on the panel, and the cursor stays in To
                        cusFrom.Text = "2000"
                        cusTo.Text = "1000"
@@ -48,6 +54,12 @@ Public Class EntryTests
                        cusFrom.Text = "1000"
                        FocusTo(name)
                        Assert.Equal("", Msg(frm))
+                       'codes are compared as numbers, not as text
+                       cusFrom.Text = "999"
+                       FocusTo(cusTo)
+                       FocusTo(name)
+                       Assert.Equal("", Msg(frm))
+                       Assert.Same(name, frm.ActiveControl)
                        'the category To box has its own check and initial value
                        Dim kbnTo As TextBox = Find(Of TextBox)(frm, "txt18区分To")
                        FocusTo(kbnTo)
@@ -133,20 +145,28 @@ Public Class EntryTests
 
     <Fact>
     Public Sub ACombosChoiceWritesItsCodeAndName()
-        Reset(ShowItem(StoreScreen(), "クラス", 154, 11))
+        Reset(ShowItem(ShowItem(StoreScreen(), "クラス", 154, 11), "部門", 184, 13))
         Exec("INSERT INTO CLASS VALUES (1, 10, '酒類'), (1, 20, '食品')")
+        Exec("INSERT INTO BUMON VALUES (1, 5, '衣料'), (1, 7, '雑貨')")
         UI.Run(Sub()
                    Using dlg As New Dialogs()
                        Dim frm As mFrmKMF_Out = Screen.Start(dlg)
-                       For Each combo In {("cbo03店舗_F", "txt03店舗From", "lbl03店舗NmFrom", "2", "駅前店"),
-                                         ("cbo09クラス_T", "txt09クラスTo", "lbl09クラスNmTo", "20", "食品")}
+                       'each end its own choice, from the opened list or by the keys with the list closed
+                       For Each combo In {("cbo03店舗_F", 1, "2", "駅前店", True), ("cbo03店舗_T", 0, "1", "本店", False),
+                                         ("cbo09クラス_F", 0, "10", "酒類", False), ("cbo09クラス_T", 1, "20", "食品", True),
+                                         ("cbo06部門_F", 1, "7", "雑貨", True), ("cbo06部門_T", 0, "5", "衣料", False)}
                            Dim cbo As ComboBox = Find(Of ComboBox)(frm, combo.Item1)
-                           Call_(cbo, "OnDropDown", EventArgs.Empty)
-                           cbo.SelectedIndex = 1
+                           Dim stem As String = combo.Item1.Substring(3, combo.Item1.Length - 5), side As String = If(combo.Item1.EndsWith("_F"), "From", "To")
+                           Dim bounds As Drawing.Rectangle = cbo.Bounds
+                           If combo.Item5 Then Call_(cbo, "OnDropDown", EventArgs.Empty)
+                           cbo.SelectedIndex = combo.Item2
                            Call_(cbo, "OnSelectionChangeCommitted", EventArgs.Empty)
-                           Assert.Equal(combo.Item4, Find(Of TextBox)(frm, combo.Item2).Text)
-                           Assert.Equal(combo.Item5, Find(Of Label)(frm, combo.Item3).Text)
+                           If combo.Item5 Then Call_(cbo, "OnDropDownClosed", EventArgs.Empty)
+                           Assert.Equal(bounds, cbo.Bounds)
+                           Assert.Equal(combo.Item3, Find(Of TextBox)(frm, "txt" & stem & side).Text)
+                           Assert.Equal(combo.Item4, Find(Of Label)(frm, "lbl" & stem & "Nm" & side).Text)
                        Next
+                       Assert.Equal({1, 0, 1}, {"cbo03店舗_F", "cbo09クラス_F", "cbo06部門_F"}.Select(Function(n) Find(Of ComboBox)(frm, n).SelectedIndex))
                    End Using
                End Sub)
     End Sub
@@ -161,7 +181,9 @@ Public Class EntryTests
                        Find(Of TextBox)(frm, "txt18区分To").Text = "5"
                        Find(Of TextBox)(frm, "txt28ダミー1From").Text = "青木"
                        Find(Of TextBox)(frm, "txt12顧客To").Text = "1500"
+                       SetGlobal("gintSTART_Time", 93045)
                        Press(frm, 3, dlg)
+                       Assert.Equal("09:30", Find(Of TextBox)(frm, "txt02時間From").Text)
                        Assert.False(Find(Of DataGridView)(frm, "dgvBody").Visible)
                        Assert.Equal("", Find(Of TextBox)(frm, "txt28ダミー1From").Text)
                        Assert.Equal("1999", Find(Of TextBox)(frm, "txt12顧客To").Text)

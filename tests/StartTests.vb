@@ -29,4 +29,25 @@ Public Class StartTests
         Assert.Equal("顧客コード|顧客名|カナ", items)
     End Sub
 
+    <Fact>
+    Public Sub ADatabaseThatDoesNotOpenEndsTheStart()
+        Reset()
+        Dim ini As String = IO.Path.Combine(OutDir, "INI", "CommDB.xml")
+        IO.File.WriteAllText(ini, IO.File.ReadAllText(ini).Replace("<XmlDBName>kmf_test<", "<XmlDBName>kmf_none<"))
+        Dim leftOpen As Boolean
+        UI.Run(Sub()
+                   Using dlg As New Dialogs(), check As New Timer With {.Interval = 3000}
+                       AddHandler check.Tick, Sub()
+                                                  check.Stop()
+                                                  leftOpen = True
+                                                  Application.OpenForms.OfType(Of mFrmKMF_Out).Single().Close()
+                                              End Sub
+                       check.Start()
+                       GetType(mFrmKMF_Out).Assembly.GetType("FrmKMF_Out.ModKMF_Out_Main").GetMethod("Main").Invoke(Nothing, Nothing)
+                       Assert.Equal({"データベースに接続できませんでした。強制終了いたします。"}, dlg.Messages)
+                   End Using
+               End Sub)
+        Assert.False(leftOpen)
+    End Sub
+
 End Class
