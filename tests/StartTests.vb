@@ -15,12 +15,12 @@ Public Class StartTests
                                If frm Is Nothing OrElse dlg.Messages.Count = 0 OrElse ModalOpen() OrElse dlg.Quiet < 500 Then Exit Sub
                                check.Stop()
                                title = Find(Of Label)(frm, "lblTITLE").Text
-                               keys = String.Join("|", From i In Enumerable.Range(1, 12) Let k = Find(Of Label)(frm, "lblKey" & i) Where k.Enabled Select k.Text.Replace(vbCrLf, " "))
+                               keys = EnabledKeys(frm)
                                items = String.Join("|", From n In {"lbl12顧客", "lbl28ダミー1", "lbl29ダミー2", "lbl03店舗"} Let l = Find(Of Label)(frm, n) Where l.Visible Select l.Text)
                                Find(Of cntFkeyPanel86.cntFkeyPanel86)(frm, "CntFP").cntFkey_Down_Chk(1)
                            End Sub
                        check.Start()
-                       GetType(mFrmKMF_Out).Assembly.GetType("FrmKMF_Out.ModKMF_Out_Main").GetMethod("Main").Invoke(Nothing, Nothing)
+                       RunMain()
                        Assert.Equal({"全顧客検索です。範囲指定を行ってください。"}, dlg.Messages)
                    End Using
                End Sub)
@@ -43,7 +43,7 @@ Public Class StartTests
                                                   Application.OpenForms.OfType(Of mFrmKMF_Out).Single().Close()
                                               End Sub
                        check.Start()
-                       GetType(mFrmKMF_Out).Assembly.GetType("FrmKMF_Out.ModKMF_Out_Main").GetMethod("Main").Invoke(Nothing, Nothing)
+                       RunMain()
                        Assert.Equal({"データベースに接続できませんでした。強制終了いたします。"}, dlg.Messages)
                    End Using
                End Sub)

@@ -73,6 +73,11 @@ Public Module TestDB
         ModuleType.GetField(name).SetValue(Nothing, value)
     End Sub
 
+    ''' <summary>The program's Sub Main, which returns when its screen closes.</summary>
+    Public Sub RunMain()
+        ModuleType.GetMethod("Main").Invoke(Nothing, Nothing)
+    End Sub
+
 End Module
 
 ''' <summary>All forms run on one long-lived UI thread, as the program's own forms do.</summary>
