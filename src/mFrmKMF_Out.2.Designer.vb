@@ -10,7 +10,7 @@ Partial Class mFrmKMF_Out
         'txt19振替区分To
         '
         Me.txt19振替区分To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt19振替区分To.Location = New System.Drawing.Point(606, C_Left_ToNm)
+        Me.txt19振替区分To.Location = New System.Drawing.Point(606, 570)
         Me.txt19振替区分To.MaxLength = 2
         Me.txt19振替区分To.Name = "txt19振替区分To"
         Me.txt19振替区分To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角のみ
@@ -28,7 +28,7 @@ Partial Class mFrmKMF_Out
         Me.txt19振替区分To.NnsOnlyChar = ""
         Me.txt19振替区分To.NnsSelAll = True
         Me.txt19振替区分To.Nnsﾏｲﾅｽ = False
-        Me.txt19振替区分To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt19振替区分To.Size = New System.Drawing.Size(121, 20)
         Me.txt19振替区分To.TabIndex = 394
         Me.txt19振替区分To.Tag = "38"
         Me.txt19振替区分To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -42,7 +42,7 @@ Partial Class mFrmKMF_Out
         Me.lbl12顧客NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl12顧客NmTo.Location = New System.Drawing.Point(299, 626)
         Me.lbl12顧客NmTo.Name = "lbl12顧客NmTo"
-        Me.lbl12顧客NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl12顧客NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl12顧客NmTo.TabIndex = 431
         Me.lbl12顧客NmTo.Text = "test1"
         Me.lbl12顧客NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -56,7 +56,7 @@ Partial Class mFrmKMF_Out
         Me.lbl13客層NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl13客層NmTo.Location = New System.Drawing.Point(299, 484)
         Me.lbl13客層NmTo.Name = "lbl13客層NmTo"
-        Me.lbl13客層NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl13客層NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl13客層NmTo.TabIndex = 430
         Me.lbl13客層NmTo.Text = "test1"
         Me.lbl13客層NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -70,7 +70,7 @@ Partial Class mFrmKMF_Out
         Me.lbl14酒級NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl14酒級NmTo.Location = New System.Drawing.Point(669, 514)
         Me.lbl14酒級NmTo.Name = "lbl14酒級NmTo"
-        Me.lbl14酒級NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl14酒級NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl14酒級NmTo.TabIndex = 429
         Me.lbl14酒級NmTo.Text = "test1"
         Me.lbl14酒級NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -84,7 +84,7 @@ Partial Class mFrmKMF_Out
         Me.lbl15レジ番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl15レジ番号NmTo.Location = New System.Drawing.Point(669, 599)
         Me.lbl15レジ番号NmTo.Name = "lbl15レジ番号NmTo"
-        Me.lbl15レジ番号NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl15レジ番号NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl15レジ番号NmTo.TabIndex = 428
         Me.lbl15レジ番号NmTo.Text = "test1"
         Me.lbl15レジ番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -98,7 +98,7 @@ Partial Class mFrmKMF_Out
         Me.lbl16棚番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl16棚番号NmTo.Location = New System.Drawing.Point(577, 149)
         Me.lbl16棚番号NmTo.Name = "lbl16棚番号NmTo"
-        Me.lbl16棚番号NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl16棚番号NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl16棚番号NmTo.TabIndex = 427
         Me.lbl16棚番号NmTo.Text = "test1"
         Me.lbl16棚番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -112,7 +112,7 @@ Partial Class mFrmKMF_Out
         Me.lbl15レジ番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号.Location = New System.Drawing.Point(377, 600)
         Me.lbl15レジ番号.Name = "lbl15レジ番号"
-        Me.lbl15レジ番号.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl15レジ番号.Size = New System.Drawing.Size(120, 20)
         Me.lbl15レジ番号.TabIndex = 292
         Me.lbl15レジ番号.Text = "レジ番号:"
         Me.lbl15レジ番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -126,8 +126,8 @@ Partial Class mFrmKMF_Out
         Me.lbl17端末番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl17端末番号NmTo.Location = New System.Drawing.Point(669, 484)
         Me.lbl17端末番号NmTo.Name = "lbl17端末番号NmTo"
-        Me.lbl17端末番号NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
-        Me.lbl17端末番号NmTo.TabIndex = C_Left_Kara
+        Me.lbl17端末番号NmTo.Size = New System.Drawing.Size(180, 20)
+        Me.lbl17端末番号NmTo.TabIndex = 426
         Me.lbl17端末番号NmTo.Text = "test1"
         Me.lbl17端末番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl17端末番号NmTo.Visible = False
@@ -141,7 +141,7 @@ Partial Class mFrmKMF_Out
         Me.lbl19振替区分NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl19振替区分NmFrom.Location = New System.Drawing.Point(537, 571)
         Me.lbl19振替区分NmFrom.Name = "lbl19振替区分NmFrom"
-        Me.lbl19振替区分NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl19振替区分NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl19振替区分NmFrom.TabIndex = 335
         Me.lbl19振替区分NmFrom.Text = "test1"
         Me.lbl19振替区分NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -153,9 +153,9 @@ Partial Class mFrmKMF_Out
         Me.lbl18区分NmTo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl18区分NmTo.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分NmTo.ForeColor = System.Drawing.Color.Blue
-        Me.lbl18区分NmTo.Location = New System.Drawing.Point(299, C_Left_ToNm)
+        Me.lbl18区分NmTo.Location = New System.Drawing.Point(299, 570)
         Me.lbl18区分NmTo.Name = "lbl18区分NmTo"
-        Me.lbl18区分NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl18区分NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl18区分NmTo.TabIndex = 425
         Me.lbl18区分NmTo.Text = "test1"
         Me.lbl18区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -168,7 +168,7 @@ Partial Class mFrmKMF_Out
         Me.lbl19振替区分NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl19振替区分NmTo.Location = New System.Drawing.Point(547, 571)
         Me.lbl19振替区分NmTo.Name = "lbl19振替区分NmTo"
-        Me.lbl19振替区分NmTo.Size = New System.Drawing.Size(150, C_伝票番号)
+        Me.lbl19振替区分NmTo.Size = New System.Drawing.Size(150, 20)
         Me.lbl19振替区分NmTo.TabIndex = 424
         Me.lbl19振替区分NmTo.Text = "test1"
         Me.lbl19振替区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -197,7 +197,7 @@ Partial Class mFrmKMF_Out
         Me.txt11担当To.NnsOnlyChar = ""
         Me.txt11担当To.NnsSelAll = True
         Me.txt11担当To.Nnsﾏｲﾅｽ = False
-        Me.txt11担当To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt11担当To.Size = New System.Drawing.Size(121, 20)
         Me.txt11担当To.TabIndex = 402
         Me.txt11担当To.Tag = "22"
         Me.txt11担当To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -226,7 +226,7 @@ Partial Class mFrmKMF_Out
         Me.txt12顧客To.NnsOnlyChar = ""
         Me.txt12顧客To.NnsSelAll = True
         Me.txt12顧客To.Nnsﾏｲﾅｽ = False
-        Me.txt12顧客To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt12顧客To.Size = New System.Drawing.Size(121, 20)
         Me.txt12顧客To.TabIndex = 401
         Me.txt12顧客To.Tag = "24"
         Me.txt12顧客To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -255,7 +255,7 @@ Partial Class mFrmKMF_Out
         Me.txt13客層To.NnsOnlyChar = ""
         Me.txt13客層To.NnsSelAll = True
         Me.txt13客層To.Nnsﾏｲﾅｽ = False
-        Me.txt13客層To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt13客層To.Size = New System.Drawing.Size(121, 20)
         Me.txt13客層To.TabIndex = 400
         Me.txt13客層To.Tag = "26"
         Me.txt13客層To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -284,7 +284,7 @@ Partial Class mFrmKMF_Out
         Me.txt14酒級To.NnsOnlyChar = ""
         Me.txt14酒級To.NnsSelAll = True
         Me.txt14酒級To.Nnsﾏｲﾅｽ = False
-        Me.txt14酒級To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt14酒級To.Size = New System.Drawing.Size(121, 20)
         Me.txt14酒級To.TabIndex = 399
         Me.txt14酒級To.Tag = "28"
         Me.txt14酒級To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -313,7 +313,7 @@ Partial Class mFrmKMF_Out
         Me.txt16棚番号To.NnsOnlyChar = ""
         Me.txt16棚番号To.NnsSelAll = True
         Me.txt16棚番号To.Nnsﾏｲﾅｽ = False
-        Me.txt16棚番号To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt16棚番号To.Size = New System.Drawing.Size(121, 20)
         Me.txt16棚番号To.TabIndex = 398
         Me.txt16棚番号To.Tag = "32"
         Me.txt16棚番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -356,7 +356,7 @@ Partial Class mFrmKMF_Out
         Me.txt17端末番号To.NnsOnlyChar = ""
         Me.txt17端末番号To.NnsSelAll = True
         Me.txt17端末番号To.Nnsﾏｲﾅｽ = False
-        Me.txt17端末番号To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt17端末番号To.Size = New System.Drawing.Size(121, 20)
         Me.txt17端末番号To.TabIndex = 397
         Me.txt17端末番号To.Tag = "34"
         Me.txt17端末番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -385,7 +385,7 @@ Partial Class mFrmKMF_Out
         Me.txt15レジ番号To.NnsOnlyChar = ""
         Me.txt15レジ番号To.NnsSelAll = True
         Me.txt15レジ番号To.Nnsﾏｲﾅｽ = False
-        Me.txt15レジ番号To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt15レジ番号To.Size = New System.Drawing.Size(121, 20)
         Me.txt15レジ番号To.TabIndex = 396
         Me.txt15レジ番号To.Tag = "30"
         Me.txt15レジ番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -414,7 +414,7 @@ Partial Class mFrmKMF_Out
         Me.txt18区分To.NnsOnlyChar = ""
         Me.txt18区分To.NnsSelAll = True
         Me.txt18区分To.Nnsﾏｲﾅｽ = False
-        Me.txt18区分To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt18区分To.Size = New System.Drawing.Size(121, 20)
         Me.txt18区分To.TabIndex = 395
         Me.txt18区分To.Tag = "36"
         Me.txt18区分To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -426,9 +426,9 @@ Partial Class mFrmKMF_Out
         Me.lbl18区分.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl18区分.Enabled = False
         Me.lbl18区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl18区分.Location = New System.Drawing.Point(3, C_Left_ToNm)
+        Me.lbl18区分.Location = New System.Drawing.Point(3, 570)
         Me.lbl18区分.Name = "lbl18区分"
-        Me.lbl18区分.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl18区分.Size = New System.Drawing.Size(120, 20)
         Me.lbl18区分.TabIndex = 291
         Me.lbl18区分.Text = "区分:"
         Me.lbl18区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -443,7 +443,7 @@ Partial Class mFrmKMF_Out
         Me.lbl22委託NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl22委託NmTo.Location = New System.Drawing.Point(669, 655)
         Me.lbl22委託NmTo.Name = "lbl22委託NmTo"
-        Me.lbl22委託NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl22委託NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl22委託NmTo.TabIndex = 386
         Me.lbl22委託NmTo.Text = "test1"
         Me.lbl22委託NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -472,7 +472,7 @@ Partial Class mFrmKMF_Out
         Me.txt22委託To.NnsOnlyChar = "0,1"
         Me.txt22委託To.NnsSelAll = True
         Me.txt22委託To.Nnsﾏｲﾅｽ = False
-        Me.txt22委託To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt22委託To.Size = New System.Drawing.Size(121, 20)
         Me.txt22委託To.TabIndex = 391
         Me.txt22委託To.Tag = "44"
         Me.txt22委託To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -487,7 +487,7 @@ Partial Class mFrmKMF_Out
         Me.lbl24年月NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl24年月NmTo.Location = New System.Drawing.Point(299, 599)
         Me.lbl24年月NmTo.Name = "lbl24年月NmTo"
-        Me.lbl24年月NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl24年月NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl24年月NmTo.TabIndex = 384
         Me.lbl24年月NmTo.Text = "test1"
         Me.lbl24年月NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -516,7 +516,7 @@ Partial Class mFrmKMF_Out
         Me.txt24年月To.NnsOnlyChar = ""
         Me.txt24年月To.NnsSelAll = True
         Me.txt24年月To.Nnsﾏｲﾅｽ = False
-        Me.txt24年月To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt24年月To.Size = New System.Drawing.Size(121, 20)
         Me.txt24年月To.TabIndex = 389
         Me.txt24年月To.Tag = "48"
         Me.txt24年月To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -545,7 +545,7 @@ Partial Class mFrmKMF_Out
         Me.lbl25伝票日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl25伝票日付NmTo.Location = New System.Drawing.Point(299, 513)
         Me.lbl25伝票日付NmTo.Name = "lbl25伝票日付NmTo"
-        Me.lbl25伝票日付NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl25伝票日付NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl25伝票日付NmTo.TabIndex = 383
         Me.lbl25伝票日付NmTo.Text = "test1"
         Me.lbl25伝票日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -574,7 +574,7 @@ Partial Class mFrmKMF_Out
         Me.txt25伝票日付To.NnsOnlyChar = ""
         Me.txt25伝票日付To.NnsSelAll = True
         Me.txt25伝票日付To.Nnsﾏｲﾅｽ = False
-        Me.txt25伝票日付To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt25伝票日付To.Size = New System.Drawing.Size(121, 20)
         Me.txt25伝票日付To.TabIndex = 388
         Me.txt25伝票日付To.Tag = "50"
         Me.txt25伝票日付To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -588,7 +588,7 @@ Partial Class mFrmKMF_Out
         Me.lbl11担当から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当から.Location = New System.Drawing.Point(215, 655)
         Me.lbl11担当から.Name = "lbl11担当から"
-        Me.lbl11担当から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl11担当から.Size = New System.Drawing.Size(20, 20)
         Me.lbl11担当から.TabIndex = 381
         Me.lbl11担当から.Text = "～"
         Me.lbl11担当から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -602,7 +602,7 @@ Partial Class mFrmKMF_Out
         Me.lbl12顧客から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客から.Location = New System.Drawing.Point(215, 626)
         Me.lbl12顧客から.Name = "lbl12顧客から"
-        Me.lbl12顧客から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl12顧客から.Size = New System.Drawing.Size(20, 20)
         Me.lbl12顧客から.TabIndex = 380
         Me.lbl12顧客から.Text = "～"
         Me.lbl12顧客から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -616,7 +616,7 @@ Partial Class mFrmKMF_Out
         Me.lbl13客層から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層から.Location = New System.Drawing.Point(215, 484)
         Me.lbl13客層から.Name = "lbl13客層から"
-        Me.lbl13客層から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl13客層から.Size = New System.Drawing.Size(20, 20)
         Me.lbl13客層から.TabIndex = 379
         Me.lbl13客層から.Text = "～"
         Me.lbl13客層から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -630,7 +630,7 @@ Partial Class mFrmKMF_Out
         Me.lbl14酒級から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl14酒級から.Location = New System.Drawing.Point(583, 514)
         Me.lbl14酒級から.Name = "lbl14酒級から"
-        Me.lbl14酒級から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl14酒級から.Size = New System.Drawing.Size(20, 20)
         Me.lbl14酒級から.TabIndex = 378
         Me.lbl14酒級から.Text = "～"
         Me.lbl14酒級から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -644,7 +644,7 @@ Partial Class mFrmKMF_Out
         Me.lbl16棚番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号から.Location = New System.Drawing.Point(433, 149)
         Me.lbl16棚番号から.Name = "lbl16棚番号から"
-        Me.lbl16棚番号から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl16棚番号から.Size = New System.Drawing.Size(20, 20)
         Me.lbl16棚番号から.TabIndex = 377
         Me.lbl16棚番号から.Text = "～"
         Me.lbl16棚番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -658,7 +658,7 @@ Partial Class mFrmKMF_Out
         Me.lbl17端末番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号から.Location = New System.Drawing.Point(583, 484)
         Me.lbl17端末番号から.Name = "lbl17端末番号から"
-        Me.lbl17端末番号から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl17端末番号から.Size = New System.Drawing.Size(20, 20)
         Me.lbl17端末番号から.TabIndex = 376
         Me.lbl17端末番号から.Text = "～"
         Me.lbl17端末番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -672,7 +672,7 @@ Partial Class mFrmKMF_Out
         Me.lbl15レジ番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号から.Location = New System.Drawing.Point(583, 599)
         Me.lbl15レジ番号から.Name = "lbl15レジ番号から"
-        Me.lbl15レジ番号から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl15レジ番号から.Size = New System.Drawing.Size(20, 20)
         Me.lbl15レジ番号から.TabIndex = 375
         Me.lbl15レジ番号から.Text = "～"
         Me.lbl15レジ番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -684,9 +684,9 @@ Partial Class mFrmKMF_Out
         Me.lbl18区分から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl18区分から.Enabled = False
         Me.lbl18区分から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl18区分から.Location = New System.Drawing.Point(215, C_Left_ToNm)
+        Me.lbl18区分から.Location = New System.Drawing.Point(215, 570)
         Me.lbl18区分から.Name = "lbl18区分から"
-        Me.lbl18区分から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl18区分から.Size = New System.Drawing.Size(20, 20)
         Me.lbl18区分から.TabIndex = 374
         Me.lbl18区分から.Text = "～"
         Me.lbl18区分から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -700,7 +700,7 @@ Partial Class mFrmKMF_Out
         Me.lbl24年月から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl24年月から.Location = New System.Drawing.Point(215, 599)
         Me.lbl24年月から.Name = "lbl24年月から"
-        Me.lbl24年月から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl24年月から.Size = New System.Drawing.Size(20, 20)
         Me.lbl24年月から.TabIndex = 360
         Me.lbl24年月から.Text = "～"
         Me.lbl24年月から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -714,7 +714,7 @@ Partial Class mFrmKMF_Out
         Me.lbl22委託から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl22委託から.Location = New System.Drawing.Point(583, 655)
         Me.lbl22委託から.Name = "lbl22委託から"
-        Me.lbl22委託から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl22委託から.Size = New System.Drawing.Size(20, 20)
         Me.lbl22委託から.TabIndex = 359
         Me.lbl22委託から.Text = "～"
         Me.lbl22委託から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -728,7 +728,7 @@ Partial Class mFrmKMF_Out
         Me.lbl25伝票日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl25伝票日付から.Location = New System.Drawing.Point(215, 513)
         Me.lbl25伝票日付から.Name = "lbl25伝票日付から"
-        Me.lbl25伝票日付から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl25伝票日付から.Size = New System.Drawing.Size(20, 20)
         Me.lbl25伝票日付から.TabIndex = 357
         Me.lbl25伝票日付から.Text = "～"
         Me.lbl25伝票日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -742,7 +742,7 @@ Partial Class mFrmKMF_Out
         Me.lbl26入荷日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl26入荷日付から.Location = New System.Drawing.Point(583, 626)
         Me.lbl26入荷日付から.Name = "lbl26入荷日付から"
-        Me.lbl26入荷日付から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl26入荷日付から.Size = New System.Drawing.Size(20, 20)
         Me.lbl26入荷日付から.TabIndex = 356
         Me.lbl26入荷日付から.Text = "～"
         Me.lbl26入荷日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -757,7 +757,7 @@ Partial Class mFrmKMF_Out
         Me.lbl27発注日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl27発注日付NmTo.Location = New System.Drawing.Point(299, 542)
         Me.lbl27発注日付NmTo.Name = "lbl27発注日付NmTo"
-        Me.lbl27発注日付NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl27発注日付NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl27発注日付NmTo.TabIndex = 314
         Me.lbl27発注日付NmTo.Text = "test1"
         Me.lbl27発注日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -771,7 +771,7 @@ Partial Class mFrmKMF_Out
         Me.lbl28ダミー1から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl28ダミー1から.Location = New System.Drawing.Point(396, 376)
         Me.lbl28ダミー1から.Name = "lbl28ダミー1から"
-        Me.lbl28ダミー1から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl28ダミー1から.Size = New System.Drawing.Size(20, 20)
         Me.lbl28ダミー1から.TabIndex = 355
         Me.lbl28ダミー1から.Text = "～"
         Me.lbl28ダミー1から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -785,7 +785,7 @@ Partial Class mFrmKMF_Out
         Me.lbl29ダミー2から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl29ダミー2から.Location = New System.Drawing.Point(396, 401)
         Me.lbl29ダミー2から.Name = "lbl29ダミー2から"
-        Me.lbl29ダミー2から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl29ダミー2から.Size = New System.Drawing.Size(20, 20)
         Me.lbl29ダミー2から.TabIndex = 354
         Me.lbl29ダミー2から.Text = "～"
         Me.lbl29ダミー2から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -799,7 +799,7 @@ Partial Class mFrmKMF_Out
         Me.lbl30ダミー3から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl30ダミー3から.Location = New System.Drawing.Point(396, 429)
         Me.lbl30ダミー3から.Name = "lbl30ダミー3から"
-        Me.lbl30ダミー3から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl30ダミー3から.Size = New System.Drawing.Size(20, 20)
         Me.lbl30ダミー3から.TabIndex = 353
         Me.lbl30ダミー3から.Text = "～"
         Me.lbl30ダミー3から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -828,7 +828,7 @@ Partial Class mFrmKMF_Out
         Me.txt16棚番号From.NnsOnlyChar = ""
         Me.txt16棚番号From.NnsSelAll = True
         Me.txt16棚番号From.Nnsﾏｲﾅｽ = False
-        Me.txt16棚番号From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt16棚番号From.Size = New System.Drawing.Size(121, 20)
         Me.txt16棚番号From.TabIndex = 348
     End Sub
 End Class

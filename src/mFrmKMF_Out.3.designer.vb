@@ -19,7 +19,7 @@ Partial Class mFrmKMF_Out
         Me.txt19振替区分From.Enabled = False
         Me.txt19振替区分From.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt19振替区分From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt19振替区分From.Location = New System.Drawing.Point(474, C_Left_ToNm)
+        Me.txt19振替区分From.Location = New System.Drawing.Point(474, 570)
         Me.txt19振替区分From.MaxLength = 2
         Me.txt19振替区分From.Name = "txt19振替区分From"
         Me.txt19振替区分From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NORMAL
@@ -37,7 +37,7 @@ Partial Class mFrmKMF_Out
         Me.txt19振替区分From.NnsOnlyChar = ""
         Me.txt19振替区分From.NnsSelAll = True
         Me.txt19振替区分From.Nnsﾏｲﾅｽ = False
-        Me.txt19振替区分From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt19振替区分From.Size = New System.Drawing.Size(121, 20)
         Me.txt19振替区分From.TabIndex = 344
         Me.txt19振替区分From.Tag = "37"
         Me.txt19振替区分From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -52,7 +52,7 @@ Partial Class mFrmKMF_Out
         Me.lbl11担当NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl11担当NmFrom.Location = New System.Drawing.Point(168, 655)
         Me.lbl11担当NmFrom.Name = "lbl11担当NmFrom"
-        Me.lbl11担当NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl11担当NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl11担当NmFrom.TabIndex = 343
         Me.lbl11担当NmFrom.Text = "test1"
         Me.lbl11担当NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -67,7 +67,7 @@ Partial Class mFrmKMF_Out
         Me.lbl12顧客NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl12顧客NmFrom.Location = New System.Drawing.Point(168, 626)
         Me.lbl12顧客NmFrom.Name = "lbl12顧客NmFrom"
-        Me.lbl12顧客NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl12顧客NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl12顧客NmFrom.TabIndex = 342
         Me.lbl12顧客NmFrom.Text = "test1"
         Me.lbl12顧客NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -82,7 +82,7 @@ Partial Class mFrmKMF_Out
         Me.lbl13客層NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl13客層NmFrom.Location = New System.Drawing.Point(168, 484)
         Me.lbl13客層NmFrom.Name = "lbl13客層NmFrom"
-        Me.lbl13客層NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl13客層NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl13客層NmFrom.TabIndex = 341
         Me.lbl13客層NmFrom.Text = "test1"
         Me.lbl13客層NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -97,7 +97,7 @@ Partial Class mFrmKMF_Out
         Me.lbl14酒級NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl14酒級NmFrom.Location = New System.Drawing.Point(537, 514)
         Me.lbl14酒級NmFrom.Name = "lbl14酒級NmFrom"
-        Me.lbl14酒級NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl14酒級NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl14酒級NmFrom.TabIndex = 340
         Me.lbl14酒級NmFrom.Text = "test1"
         Me.lbl14酒級NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -112,7 +112,7 @@ Partial Class mFrmKMF_Out
         Me.lbl15レジ番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl15レジ番号NmFrom.Location = New System.Drawing.Point(537, 599)
         Me.lbl15レジ番号NmFrom.Name = "lbl15レジ番号NmFrom"
-        Me.lbl15レジ番号NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl15レジ番号NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl15レジ番号NmFrom.TabIndex = 339
         Me.lbl15レジ番号NmFrom.Text = "test1"
         Me.lbl15レジ番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -127,7 +127,7 @@ Partial Class mFrmKMF_Out
         Me.lbl16棚番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl16棚番号NmFrom.Location = New System.Drawing.Point(251, 149)
         Me.lbl16棚番号NmFrom.Name = "lbl16棚番号NmFrom"
-        Me.lbl16棚番号NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl16棚番号NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl16棚番号NmFrom.TabIndex = 338
         Me.lbl16棚番号NmFrom.Text = "test1"
         Me.lbl16棚番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -140,9 +140,9 @@ Partial Class mFrmKMF_Out
         Me.lbl18区分NmFrom.Enabled = False
         Me.lbl18区分NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分NmFrom.ForeColor = System.Drawing.Color.Blue
-        Me.lbl18区分NmFrom.Location = New System.Drawing.Point(168, C_Left_ToNm)
+        Me.lbl18区分NmFrom.Location = New System.Drawing.Point(168, 570)
         Me.lbl18区分NmFrom.Name = "lbl18区分NmFrom"
-        Me.lbl18区分NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl18区分NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl18区分NmFrom.TabIndex = 336
         Me.lbl18区分NmFrom.Text = "test1"
         Me.lbl18区分NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -157,7 +157,7 @@ Partial Class mFrmKMF_Out
         Me.lbl22委託NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl22委託NmFrom.Location = New System.Drawing.Point(537, 655)
         Me.lbl22委託NmFrom.Name = "lbl22委託NmFrom"
-        Me.lbl22委託NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl22委託NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl22委託NmFrom.TabIndex = 330
         Me.lbl22委託NmFrom.Text = "test1"
         Me.lbl22委託NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -186,7 +186,7 @@ Partial Class mFrmKMF_Out
         Me.txt22委託From.NnsOnlyChar = "0,1"
         Me.txt22委託From.NnsSelAll = True
         Me.txt22委託From.Nnsﾏｲﾅｽ = False
-        Me.txt22委託From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt22委託From.Size = New System.Drawing.Size(121, 20)
         Me.txt22委託From.TabIndex = 329
         Me.txt22委託From.Tag = "43"
         Me.txt22委託From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -200,7 +200,7 @@ Partial Class mFrmKMF_Out
         Me.lbl11担当.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当.Location = New System.Drawing.Point(3, 655)
         Me.lbl11担当.Name = "lbl11担当"
-        Me.lbl11担当.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl11担当.Size = New System.Drawing.Size(120, 20)
         Me.lbl11担当.TabIndex = 317
         Me.lbl11担当.Text = "担当:"
         Me.lbl11担当.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -214,7 +214,7 @@ Partial Class mFrmKMF_Out
         Me.lbl12顧客.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客.Location = New System.Drawing.Point(3, 626)
         Me.lbl12顧客.Name = "lbl12顧客"
-        Me.lbl12顧客.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl12顧客.Size = New System.Drawing.Size(120, 20)
         Me.lbl12顧客.TabIndex = 316
         Me.lbl12顧客.Text = "顧客:"
         Me.lbl12顧客.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -229,7 +229,7 @@ Partial Class mFrmKMF_Out
         Me.lbl28ダミー1NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl28ダミー1NmTo.Location = New System.Drawing.Point(526, 377)
         Me.lbl28ダミー1NmTo.Name = "lbl28ダミー1NmTo"
-        Me.lbl28ダミー1NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl28ダミー1NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl28ダミー1NmTo.TabIndex = 313
         Me.lbl28ダミー1NmTo.Text = "test1"
         Me.lbl28ダミー1NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -243,7 +243,7 @@ Partial Class mFrmKMF_Out
         Me.lbl27発注日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl27発注日付から.Location = New System.Drawing.Point(215, 542)
         Me.lbl27発注日付から.Name = "lbl27発注日付から"
-        Me.lbl27発注日付から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl27発注日付から.Size = New System.Drawing.Size(20, 20)
         Me.lbl27発注日付から.TabIndex = 222
         Me.lbl27発注日付から.Text = "～"
         Me.lbl27発注日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -258,7 +258,7 @@ Partial Class mFrmKMF_Out
         Me.lbl29ダミー2NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl29ダミー2NmTo.Location = New System.Drawing.Point(526, 401)
         Me.lbl29ダミー2NmTo.Name = "lbl29ダミー2NmTo"
-        Me.lbl29ダミー2NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl29ダミー2NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl29ダミー2NmTo.TabIndex = 312
         Me.lbl29ダミー2NmTo.Text = "test1"
         Me.lbl29ダミー2NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -273,7 +273,7 @@ Partial Class mFrmKMF_Out
         Me.lbl30ダミー3NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl30ダミー3NmTo.Location = New System.Drawing.Point(526, 427)
         Me.lbl30ダミー3NmTo.Name = "lbl30ダミー3NmTo"
-        Me.lbl30ダミー3NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl30ダミー3NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl30ダミー3NmTo.TabIndex = 311
         Me.lbl30ダミー3NmTo.Text = "test1"
         Me.lbl30ダミー3NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -287,7 +287,7 @@ Partial Class mFrmKMF_Out
         Me.lbl13客層.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層.Location = New System.Drawing.Point(3, 484)
         Me.lbl13客層.Name = "lbl13客層"
-        Me.lbl13客層.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl13客層.Size = New System.Drawing.Size(120, 20)
         Me.lbl13客層.TabIndex = 310
         Me.lbl13客層.Text = "客層:"
         Me.lbl13客層.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -316,7 +316,7 @@ Partial Class mFrmKMF_Out
         Me.txt28ダミー1To.NnsOnlyChar = ""
         Me.txt28ダミー1To.NnsSelAll = True
         Me.txt28ダミー1To.Nnsﾏｲﾅｽ = False
-        Me.txt28ダミー1To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt28ダミー1To.Size = New System.Drawing.Size(121, 20)
         Me.txt28ダミー1To.TabIndex = 307
         Me.txt28ダミー1To.Tag = "56"
         Me.txt28ダミー1To.Visible = False
@@ -344,7 +344,7 @@ Partial Class mFrmKMF_Out
         Me.txt29ダミー2To.NnsOnlyChar = ""
         Me.txt29ダミー2To.NnsSelAll = True
         Me.txt29ダミー2To.Nnsﾏｲﾅｽ = False
-        Me.txt29ダミー2To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt29ダミー2To.Size = New System.Drawing.Size(121, 20)
         Me.txt29ダミー2To.TabIndex = 306
         Me.txt29ダミー2To.Tag = "58"
         Me.txt29ダミー2To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -373,7 +373,7 @@ Partial Class mFrmKMF_Out
         Me.txt30ダミー3To.NnsOnlyChar = ""
         Me.txt30ダミー3To.NnsSelAll = True
         Me.txt30ダミー3To.Nnsﾏｲﾅｽ = False
-        Me.txt30ダミー3To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt30ダミー3To.Size = New System.Drawing.Size(121, 20)
         Me.txt30ダミー3To.TabIndex = 305
         Me.txt30ダミー3To.Tag = "60"
         Me.txt30ダミー3To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -388,7 +388,7 @@ Partial Class mFrmKMF_Out
         Me.lbl30ダミー3NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl30ダミー3NmFrom.Location = New System.Drawing.Point(236, 427)
         Me.lbl30ダミー3NmFrom.Name = "lbl30ダミー3NmFrom"
-        Me.lbl30ダミー3NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl30ダミー3NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl30ダミー3NmFrom.TabIndex = 304
         Me.lbl30ダミー3NmFrom.Text = "test1"
         Me.lbl30ダミー3NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -403,7 +403,7 @@ Partial Class mFrmKMF_Out
         Me.lbl26入荷日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl26入荷日付NmFrom.Location = New System.Drawing.Point(537, 626)
         Me.lbl26入荷日付NmFrom.Name = "lbl26入荷日付NmFrom"
-        Me.lbl26入荷日付NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl26入荷日付NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl26入荷日付NmFrom.TabIndex = 295
         Me.lbl26入荷日付NmFrom.Text = "test1"
         Me.lbl26入荷日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -417,7 +417,7 @@ Partial Class mFrmKMF_Out
         Me.lbl16棚番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号.Location = New System.Drawing.Point(8, 148)
         Me.lbl16棚番号.Name = "lbl16棚番号"
-        Me.lbl16棚番号.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl16棚番号.Size = New System.Drawing.Size(120, 20)
         Me.lbl16棚番号.TabIndex = 294
         Me.lbl16棚番号.Text = "棚番号:"
         Me.lbl16棚番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -431,7 +431,7 @@ Partial Class mFrmKMF_Out
         Me.lbl21特売.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl21特売.Location = New System.Drawing.Point(3, 455)
         Me.lbl21特売.Name = "lbl21特売"
-        Me.lbl21特売.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl21特売.Size = New System.Drawing.Size(120, 20)
         Me.lbl21特売.TabIndex = 288
         Me.lbl21特売.Text = "特売:"
         Me.lbl21特売.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -460,7 +460,7 @@ Partial Class mFrmKMF_Out
         Me.txt28ダミー1From.NnsOnlyChar = ""
         Me.txt28ダミー1From.NnsSelAll = True
         Me.txt28ダミー1From.Nnsﾏｲﾅｽ = False
-        Me.txt28ダミー1From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt28ダミー1From.Size = New System.Drawing.Size(121, 20)
         Me.txt28ダミー1From.TabIndex = 286
         Me.txt28ダミー1From.Tag = "55"
         Me.txt28ダミー1From.Visible = False
@@ -474,7 +474,7 @@ Partial Class mFrmKMF_Out
         Me.lbl28ダミー1NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl28ダミー1NmFrom.Location = New System.Drawing.Point(236, 377)
         Me.lbl28ダミー1NmFrom.Name = "lbl28ダミー1NmFrom"
-        Me.lbl28ダミー1NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl28ダミー1NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl28ダミー1NmFrom.TabIndex = 285
         Me.lbl28ダミー1NmFrom.Text = "test1"
         Me.lbl28ダミー1NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -501,7 +501,7 @@ Partial Class mFrmKMF_Out
         Me.lbl24年月.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl24年月.Location = New System.Drawing.Point(3, 599)
         Me.lbl24年月.Name = "lbl24年月"
-        Me.lbl24年月.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl24年月.Size = New System.Drawing.Size(120, 20)
         Me.lbl24年月.TabIndex = 280
         Me.lbl24年月.Text = "年月:"
         Me.lbl24年月.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -515,7 +515,7 @@ Partial Class mFrmKMF_Out
         Me.lbl25伝票日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl25伝票日付.Location = New System.Drawing.Point(3, 513)
         Me.lbl25伝票日付.Name = "lbl25伝票日付"
-        Me.lbl25伝票日付.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl25伝票日付.Size = New System.Drawing.Size(120, 20)
         Me.lbl25伝票日付.TabIndex = 279
         Me.lbl25伝票日付.Text = "伝票日付:"
         Me.lbl25伝票日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -529,7 +529,7 @@ Partial Class mFrmKMF_Out
         Me.lbl27発注日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl27発注日付.Location = New System.Drawing.Point(3, 542)
         Me.lbl27発注日付.Name = "lbl27発注日付"
-        Me.lbl27発注日付.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl27発注日付.Size = New System.Drawing.Size(120, 20)
         Me.lbl27発注日付.TabIndex = 278
         Me.lbl27発注日付.Text = "発注日付:"
         Me.lbl27発注日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -544,7 +544,7 @@ Partial Class mFrmKMF_Out
         Me.lbl29ダミー2NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl29ダミー2NmFrom.Location = New System.Drawing.Point(236, 401)
         Me.lbl29ダミー2NmFrom.Name = "lbl29ダミー2NmFrom"
-        Me.lbl29ダミー2NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl29ダミー2NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl29ダミー2NmFrom.TabIndex = 277
         Me.lbl29ダミー2NmFrom.Text = "test1"
         Me.lbl29ダミー2NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -573,7 +573,7 @@ Partial Class mFrmKMF_Out
         Me.txt29ダミー2From.NnsOnlyChar = ""
         Me.txt29ダミー2From.NnsSelAll = True
         Me.txt29ダミー2From.Nnsﾏｲﾅｽ = False
-        Me.txt29ダミー2From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt29ダミー2From.Size = New System.Drawing.Size(121, 20)
         Me.txt29ダミー2From.TabIndex = 276
         Me.txt29ダミー2From.Tag = "57"
         Me.txt29ダミー2From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -602,7 +602,7 @@ Partial Class mFrmKMF_Out
         Me.txt30ダミー3From.NnsOnlyChar = ""
         Me.txt30ダミー3From.NnsSelAll = True
         Me.txt30ダミー3From.Nnsﾏｲﾅｽ = False
-        Me.txt30ダミー3From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt30ダミー3From.Size = New System.Drawing.Size(121, 20)
         Me.txt30ダミー3From.TabIndex = 275
         Me.txt30ダミー3From.Tag = "59"
         Me.txt30ダミー3From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -616,7 +616,7 @@ Partial Class mFrmKMF_Out
         Me.lbl30ダミー3.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl30ダミー3.Location = New System.Drawing.Point(8, 428)
         Me.lbl30ダミー3.Name = "lbl30ダミー3"
-        Me.lbl30ダミー3.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl30ダミー3.Size = New System.Drawing.Size(120, 20)
         Me.lbl30ダミー3.TabIndex = 274
         Me.lbl30ダミー3.Text = "ダミー2:"
         Me.lbl30ダミー3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -631,7 +631,7 @@ Partial Class mFrmKMF_Out
         Me.lbl07仕入NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl07仕入NmTo.Location = New System.Drawing.Point(577, 288)
         Me.lbl07仕入NmTo.Name = "lbl07仕入NmTo"
-        Me.lbl07仕入NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl07仕入NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl07仕入NmTo.TabIndex = 273
         Me.lbl07仕入NmTo.Text = "test1"
         Me.lbl07仕入NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -646,7 +646,7 @@ Partial Class mFrmKMF_Out
         Me.lbl07仕入NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl07仕入NmFrom.Location = New System.Drawing.Point(251, 288)
         Me.lbl07仕入NmFrom.Name = "lbl07仕入NmFrom"
-        Me.lbl07仕入NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl07仕入NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl07仕入NmFrom.TabIndex = 272
         Me.lbl07仕入NmFrom.Text = "test1"
         Me.lbl07仕入NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -660,7 +660,7 @@ Partial Class mFrmKMF_Out
         Me.lbl07仕入から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl07仕入から.Location = New System.Drawing.Point(433, 287)
         Me.lbl07仕入から.Name = "lbl07仕入から"
-        Me.lbl07仕入から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl07仕入から.Size = New System.Drawing.Size(20, 20)
         Me.lbl07仕入から.TabIndex = 270
         Me.lbl07仕入から.Text = "～"
         Me.lbl07仕入から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -689,7 +689,7 @@ Partial Class mFrmKMF_Out
         Me.txt07仕入To.NnsOnlyChar = ""
         Me.txt07仕入To.NnsSelAll = True
         Me.txt07仕入To.Nnsﾏｲﾅｽ = False
-        Me.txt07仕入To.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt07仕入To.Size = New System.Drawing.Size(100, 20)
         Me.txt07仕入To.TabIndex = 269
         Me.txt07仕入To.Tag = "14"
         Me.txt07仕入To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -718,7 +718,7 @@ Partial Class mFrmKMF_Out
         Me.txt07仕入From.NnsOnlyChar = ""
         Me.txt07仕入From.NnsSelAll = True
         Me.txt07仕入From.Nnsﾏｲﾅｽ = False
-        Me.txt07仕入From.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt07仕入From.Size = New System.Drawing.Size(100, 20)
         Me.txt07仕入From.TabIndex = 268
         Me.txt07仕入From.Tag = "13"
         Me.txt07仕入From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -732,7 +732,7 @@ Partial Class mFrmKMF_Out
         Me.lbl07仕入.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl07仕入.Location = New System.Drawing.Point(8, 290)
         Me.lbl07仕入.Name = "lbl07仕入"
-        Me.lbl07仕入.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl07仕入.Size = New System.Drawing.Size(120, 20)
         Me.lbl07仕入.TabIndex = 267
         Me.lbl07仕入.Text = "仕入:"
         Me.lbl07仕入.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -747,7 +747,7 @@ Partial Class mFrmKMF_Out
         Me.lbl10商品NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl10商品NmTo.Location = New System.Drawing.Point(577, 262)
         Me.lbl10商品NmTo.Name = "lbl10商品NmTo"
-        Me.lbl10商品NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl10商品NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl10商品NmTo.TabIndex = 255
         Me.lbl10商品NmTo.Text = "test1"
         Me.lbl10商品NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -762,7 +762,7 @@ Partial Class mFrmKMF_Out
         Me.lbl10商品NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl10商品NmFrom.Location = New System.Drawing.Point(251, 262)
         Me.lbl10商品NmFrom.Name = "lbl10商品NmFrom"
-        Me.lbl10商品NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl10商品NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl10商品NmFrom.TabIndex = 254
         Me.lbl10商品NmFrom.Text = "test1"
         Me.lbl10商品NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -776,7 +776,7 @@ Partial Class mFrmKMF_Out
         Me.lbl10商品から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品から.Location = New System.Drawing.Point(433, 262)
         Me.lbl10商品から.Name = "lbl10商品から"
-        Me.lbl10商品から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl10商品から.Size = New System.Drawing.Size(20, 20)
         Me.lbl10商品から.TabIndex = 253
         Me.lbl10商品から.Text = "～"
         Me.lbl10商品から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -805,7 +805,7 @@ Partial Class mFrmKMF_Out
         Me.txt10商品To.NnsOnlyChar = ""
         Me.txt10商品To.NnsSelAll = True
         Me.txt10商品To.Nnsﾏｲﾅｽ = False
-        Me.txt10商品To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt10商品To.Size = New System.Drawing.Size(121, 20)
         Me.txt10商品To.TabIndex = 252
         Me.txt10商品To.Tag = "20"
         Me.txt10商品To.Visible = False

@@ -8,7 +8,7 @@ Partial Public Class mFrmKMF_Out
     Private Sub InitializeComponentPart5()
         Me.txt10商品From.Nnsﾏｲﾅｽ = False
 
-        Me.txt10商品From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt10商品From.Size = New System.Drawing.Size(121, 20)
         Me.txt10商品From.TabIndex = 251
         Me.txt10商品From.Tag = "19"
 
@@ -20,7 +20,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl10商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品.Location = New System.Drawing.Point(8, 262)
         Me.lbl10商品.Name = "lbl10商品"
-        Me.lbl10商品.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl10商品.Size = New System.Drawing.Size(120, 20)
         Me.lbl10商品.TabIndex = 250
         Me.lbl10商品.Text = "商品:"
         Me.lbl10商品.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -33,7 +33,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl02時間NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl02時間NmTo.Location = New System.Drawing.Point(577, 233)
         Me.lbl02時間NmTo.Name = "lbl02時間NmTo"
-        Me.lbl02時間NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl02時間NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl02時間NmTo.TabIndex = 225
         Me.lbl02時間NmTo.Text = "test1"
         Me.lbl02時間NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -46,7 +46,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl02時間NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl02時間NmFrom.Location = New System.Drawing.Point(251, 233)
         Me.lbl02時間NmFrom.Name = "lbl02時間NmFrom"
-        Me.lbl02時間NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl02時間NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl02時間NmFrom.TabIndex = 224
         Me.lbl02時間NmFrom.Text = "test1"
         Me.lbl02時間NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -58,7 +58,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl02時間から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl02時間から.Location = New System.Drawing.Point(433, 234)
         Me.lbl02時間から.Name = "lbl02時間から"
-        Me.lbl02時間から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl02時間から.Size = New System.Drawing.Size(20, 20)
         Me.lbl02時間から.TabIndex = 222
         Me.lbl02時間から.Text = "～"
         Me.lbl02時間から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -70,7 +70,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl02時間.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl02時間.Location = New System.Drawing.Point(8, 233)
         Me.lbl02時間.Name = "lbl02時間"
-        Me.lbl02時間.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl02時間.Size = New System.Drawing.Size(120, 20)
         Me.lbl02時間.TabIndex = 219
         Me.lbl02時間.Text = "時間:"
         Me.lbl02時間.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -82,7 +82,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl04大分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl04大分類から.Location = New System.Drawing.Point(433, 175)
         Me.lbl04大分類から.Name = "lbl04大分類から"
-        Me.lbl04大分類から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl04大分類から.Size = New System.Drawing.Size(20, 20)
         Me.lbl04大分類から.TabIndex = 215
         Me.lbl04大分類から.Text = "～"
         Me.lbl04大分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -94,7 +94,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl04大分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl04大分類.Location = New System.Drawing.Point(8, 175)
         Me.lbl04大分類.Name = "lbl04大分類"
-        Me.lbl04大分類.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl04大分類.Size = New System.Drawing.Size(120, 20)
         Me.lbl04大分類.TabIndex = 212
         Me.lbl04大分類.Text = "大分類:"
         Me.lbl04大分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -107,7 +107,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl05分類NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl05分類NmTo.Location = New System.Drawing.Point(577, 204)
         Me.lbl05分類NmTo.Name = "lbl05分類NmTo"
-        Me.lbl05分類NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl05分類NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl05分類NmTo.TabIndex = 208
         Me.lbl05分類NmTo.Text = "test1"
         Me.lbl05分類NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -120,7 +120,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl05分類NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl05分類NmFrom.Location = New System.Drawing.Point(251, 202)
         Me.lbl05分類NmFrom.Name = "lbl05分類NmFrom"
-        Me.lbl05分類NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl05分類NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl05分類NmFrom.TabIndex = 207
         Me.lbl05分類NmFrom.Text = "test1"
         Me.lbl05分類NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -132,7 +132,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl05分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl05分類から.Location = New System.Drawing.Point(433, 202)
         Me.lbl05分類から.Name = "lbl05分類から"
-        Me.lbl05分類から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl05分類から.Size = New System.Drawing.Size(20, 20)
         Me.lbl05分類から.TabIndex = 205
         Me.lbl05分類から.Text = "～"
         Me.lbl05分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -144,7 +144,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl05分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl05分類.Location = New System.Drawing.Point(8, 204)
         Me.lbl05分類.Name = "lbl05分類"
-        Me.lbl05分類.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl05分類.Size = New System.Drawing.Size(120, 20)
         Me.lbl05分類.TabIndex = 202
         Me.lbl05分類.Text = "分類:"
         Me.lbl05分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -157,7 +157,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl01日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl01日付NmFrom.Location = New System.Drawing.Point(251, 118)
         Me.lbl01日付NmFrom.Name = "lbl01日付NmFrom"
-        Me.lbl01日付NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl01日付NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl01日付NmFrom.TabIndex = 200
         Me.lbl01日付NmFrom.Text = "test1"
         Me.lbl01日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -170,7 +170,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl01日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl01日付NmTo.Location = New System.Drawing.Point(577, 118)
         Me.lbl01日付NmTo.Name = "lbl01日付NmTo"
-        Me.lbl01日付NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl01日付NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl01日付NmTo.TabIndex = 199
         Me.lbl01日付NmTo.Text = "test1"
         Me.lbl01日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -182,7 +182,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl01日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl01日付から.Location = New System.Drawing.Point(433, 118)
         Me.lbl01日付から.Name = "lbl01日付から"
-        Me.lbl01日付から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl01日付から.Size = New System.Drawing.Size(20, 20)
         Me.lbl01日付から.TabIndex = 195
         Me.lbl01日付から.Text = "～"
         Me.lbl01日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -194,7 +194,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl01日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl01日付.Location = New System.Drawing.Point(8, 119)
         Me.lbl01日付.Name = "lbl01日付"
-        Me.lbl01日付.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl01日付.Size = New System.Drawing.Size(120, 20)
         Me.lbl01日付.TabIndex = 192
         Me.lbl01日付.Text = "日付:"
         Me.lbl01日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -207,7 +207,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl09クラスNmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl09クラスNmTo.Location = New System.Drawing.Point(577, 88)
         Me.lbl09クラスNmTo.Name = "lbl09クラスNmTo"
-        Me.lbl09クラスNmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl09クラスNmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl09クラスNmTo.TabIndex = 188
         Me.lbl09クラスNmTo.Text = "test1"
         Me.lbl09クラスNmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -219,7 +219,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl09クラスから.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl09クラスから.Location = New System.Drawing.Point(433, 88)
         Me.lbl09クラスから.Name = "lbl09クラスから"
-        Me.lbl09クラスから.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl09クラスから.Size = New System.Drawing.Size(20, 20)
         Me.lbl09クラスから.TabIndex = 186
         Me.lbl09クラスから.Text = "～"
         Me.lbl09クラスから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -232,7 +232,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl09クラスNmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl09クラスNmFrom.Location = New System.Drawing.Point(251, 88)
         Me.lbl09クラスNmFrom.Name = "lbl09クラスNmFrom"
-        Me.lbl09クラスNmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl09クラスNmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl09クラスNmFrom.TabIndex = 185
         Me.lbl09クラスNmFrom.Text = "test1"
         Me.lbl09クラスNmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -244,7 +244,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl09クラス.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl09クラス.Location = New System.Drawing.Point(8, 90)
         Me.lbl09クラス.Name = "lbl09クラス"
-        Me.lbl09クラス.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl09クラス.Size = New System.Drawing.Size(120, 20)
         Me.lbl09クラス.TabIndex = 183
         Me.lbl09クラス.Text = "クラス:"
         Me.lbl09クラス.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -257,7 +257,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl08メーカーNmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl08メーカーNmTo.Location = New System.Drawing.Point(577, 61)
         Me.lbl08メーカーNmTo.Name = "lbl08メーカーNmTo"
-        Me.lbl08メーカーNmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl08メーカーNmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl08メーカーNmTo.TabIndex = 180
         Me.lbl08メーカーNmTo.Text = "test1"
         Me.lbl08メーカーNmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -269,7 +269,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl08メーカーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl08メーカーから.Location = New System.Drawing.Point(433, 60)
         Me.lbl08メーカーから.Name = "lbl08メーカーから"
-        Me.lbl08メーカーから.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl08メーカーから.Size = New System.Drawing.Size(20, 20)
         Me.lbl08メーカーから.TabIndex = 178
         Me.lbl08メーカーから.Text = "～"
         Me.lbl08メーカーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -282,7 +282,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl08メーカーNmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl08メーカーNmFrom.Location = New System.Drawing.Point(251, 61)
         Me.lbl08メーカーNmFrom.Name = "lbl08メーカーNmFrom"
-        Me.lbl08メーカーNmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl08メーカーNmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl08メーカーNmFrom.TabIndex = 177
         Me.lbl08メーカーNmFrom.Text = "test1"
         Me.lbl08メーカーNmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -294,7 +294,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl08メーカー.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl08メーカー.Location = New System.Drawing.Point(8, 61)
         Me.lbl08メーカー.Name = "lbl08メーカー"
-        Me.lbl08メーカー.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl08メーカー.Size = New System.Drawing.Size(120, 20)
         Me.lbl08メーカー.TabIndex = 175
         Me.lbl08メーカー.Text = "メーカー:"
         Me.lbl08メーカー.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -307,7 +307,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl06部門NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl06部門NmTo.Location = New System.Drawing.Point(577, 32)
         Me.lbl06部門NmTo.Name = "lbl06部門NmTo"
-        Me.lbl06部門NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl06部門NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl06部門NmTo.TabIndex = 174
         Me.lbl06部門NmTo.Text = "test1"
         Me.lbl06部門NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -320,7 +320,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl06部門NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl06部門NmFrom.Location = New System.Drawing.Point(251, 32)
         Me.lbl06部門NmFrom.Name = "lbl06部門NmFrom"
-        Me.lbl06部門NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl06部門NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl06部門NmFrom.TabIndex = 172
         Me.lbl06部門NmFrom.Text = "test1"
         Me.lbl06部門NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -332,7 +332,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl06部門から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl06部門から.Location = New System.Drawing.Point(433, 32)
         Me.lbl06部門から.Name = "lbl06部門から"
-        Me.lbl06部門から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl06部門から.Size = New System.Drawing.Size(20, 20)
         Me.lbl06部門から.TabIndex = 171
         Me.lbl06部門から.Text = "～"
         Me.lbl06部門から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -344,7 +344,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl03店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl03店舗.Location = New System.Drawing.Point(8, 4)
         Me.lbl03店舗.Name = "lbl03店舗"
-        Me.lbl03店舗.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl03店舗.Size = New System.Drawing.Size(120, 20)
         Me.lbl03店舗.TabIndex = 0
         Me.lbl03店舗.Text = "店舗:"
         Me.lbl03店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -356,7 +356,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl03店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl03店舗から.Location = New System.Drawing.Point(433, 4)
         Me.lbl03店舗から.Name = "lbl03店舗から"
-        Me.lbl03店舗から.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.lbl03店舗から.Size = New System.Drawing.Size(20, 20)
         Me.lbl03店舗から.TabIndex = 87
         Me.lbl03店舗から.Text = "～"
         Me.lbl03店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -368,7 +368,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl06部門.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl06部門.Location = New System.Drawing.Point(8, 32)
         Me.lbl06部門.Name = "lbl06部門"
-        Me.lbl06部門.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl06部門.Size = New System.Drawing.Size(120, 20)
         Me.lbl06部門.TabIndex = 8
         Me.lbl06部門.Text = "部門:"
         Me.lbl06部門.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -380,7 +380,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl28ダミー1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl28ダミー1.Location = New System.Drawing.Point(8, 375)
         Me.lbl28ダミー1.Name = "lbl28ダミー1"
-        Me.lbl28ダミー1.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl28ダミー1.Size = New System.Drawing.Size(120, 20)
         Me.lbl28ダミー1.TabIndex = 212
         Me.lbl28ダミー1.Text = "ダミー:"
         Me.lbl28ダミー1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -393,7 +393,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl03店舗NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl03店舗NmFrom.Location = New System.Drawing.Point(251, 4)
         Me.lbl03店舗NmFrom.Name = "lbl03店舗NmFrom"
-        Me.lbl03店舗NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl03店舗NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl03店舗NmFrom.TabIndex = 150
         Me.lbl03店舗NmFrom.Text = "test1"
         Me.lbl03店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -406,7 +406,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl03店舗NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl03店舗NmTo.Location = New System.Drawing.Point(577, 4)
         Me.lbl03店舗NmTo.Name = "lbl03店舗NmTo"
-        Me.lbl03店舗NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl03店舗NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl03店舗NmTo.TabIndex = 160
         Me.lbl03店舗NmTo.Text = "test1"
         Me.lbl03店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -417,7 +417,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl03店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl03店舗Note.Location = New System.Drawing.Point(31, 17)
         Me.lbl03店舗Note.Name = "lbl03店舗Note"
-        Me.lbl03店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl03店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl03店舗Note.TabIndex = 170
         Me.lbl03店舗Note.Text = "note"
         Me.lbl03店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -429,7 +429,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl29ダミー2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl29ダミー2.Location = New System.Drawing.Point(8, 400)
         Me.lbl29ダミー2.Name = "lbl29ダミー2"
-        Me.lbl29ダミー2.Size = New System.Drawing.Size(120, C_伝票番号)
+        Me.lbl29ダミー2.Size = New System.Drawing.Size(120, 20)
         Me.lbl29ダミー2.TabIndex = 212
         Me.lbl29ダミー2.Text = "ダミー1:"
         Me.lbl29ダミー2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -440,7 +440,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl06部門Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl06部門Note.Location = New System.Drawing.Point(31, 46)
         Me.lbl06部門Note.Name = "lbl06部門Note"
-        Me.lbl06部門Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl06部門Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl06部門Note.TabIndex = 190
         Me.lbl06部門Note.Text = "note"
         Me.lbl06部門Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -451,7 +451,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl08メーカーNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl08メーカーNote.Location = New System.Drawing.Point(31, 75)
         Me.lbl08メーカーNote.Name = "lbl08メーカーNote"
-        Me.lbl08メーカーNote.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl08メーカーNote.Size = New System.Drawing.Size(730, 15)
         Me.lbl08メーカーNote.TabIndex = 191
         Me.lbl08メーカーNote.Text = "note"
         Me.lbl08メーカーNote.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -462,7 +462,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl01日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl01日付Note.Location = New System.Drawing.Point(31, 133)
         Me.lbl01日付Note.Name = "lbl01日付Note"
-        Me.lbl01日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl01日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl01日付Note.TabIndex = 201
         Me.lbl01日付Note.Text = "note"
         Me.lbl01日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -473,7 +473,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl05分類Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl05分類Note.Location = New System.Drawing.Point(31, 192)
         Me.lbl05分類Note.Name = "lbl05分類Note"
-        Me.lbl05分類Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl05分類Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl05分類Note.TabIndex = 209
         Me.lbl05分類Note.Text = "note"
         Me.lbl05分類Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -486,7 +486,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl04大分類NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl04大分類NmFrom.Location = New System.Drawing.Point(251, 174)
         Me.lbl04大分類NmFrom.Name = "lbl04大分類NmFrom"
-        Me.lbl04大分類NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl04大分類NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl04大分類NmFrom.TabIndex = 151
         Me.lbl04大分類NmFrom.Text = "test1"
         Me.lbl04大分類NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -499,7 +499,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl04大分類NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl04大分類NmTo.Location = New System.Drawing.Point(577, 175)
         Me.lbl04大分類NmTo.Name = "lbl04大分類NmTo"
-        Me.lbl04大分類NmTo.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl04大分類NmTo.Size = New System.Drawing.Size(180, 20)
         Me.lbl04大分類NmTo.TabIndex = 161
         Me.lbl04大分類NmTo.Text = "test1"
         Me.lbl04大分類NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -510,7 +510,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl04大分類Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl04大分類Note.Location = New System.Drawing.Point(31, 219)
         Me.lbl04大分類Note.Name = "lbl04大分類Note"
-        Me.lbl04大分類Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl04大分類Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl04大分類Note.TabIndex = 171
         Me.lbl04大分類Note.Text = "note"
         Me.lbl04大分類Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -521,7 +521,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl02時間Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl02時間Note.Location = New System.Drawing.Point(31, 247)
         Me.lbl02時間Note.Name = "lbl02時間Note"
-        Me.lbl02時間Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl02時間Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl02時間Note.TabIndex = 226
         Me.lbl02時間Note.Text = "note"
         Me.lbl02時間Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -532,7 +532,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl09クラスNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl09クラスNote.Location = New System.Drawing.Point(31, 104)
         Me.lbl09クラスNote.Name = "lbl09クラスNote"
-        Me.lbl09クラスNote.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl09クラスNote.Size = New System.Drawing.Size(730, 15)
         Me.lbl09クラスNote.TabIndex = 260
         Me.lbl09クラスNote.Text = "note"
         Me.lbl09クラスNote.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -543,7 +543,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl10商品Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品Note.Location = New System.Drawing.Point(31, 277)
         Me.lbl10商品Note.Name = "lbl10商品Note"
-        Me.lbl10商品Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl10商品Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl10商品Note.TabIndex = 261
         Me.lbl10商品Note.Text = "note"
         Me.lbl10商品Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -552,9 +552,9 @@ Partial Public Class mFrmKMF_Out
         Me.lbl30ダミー3Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl30ダミー3Note.Enabled = False
         Me.lbl30ダミー3Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl30ダミー3Note.Location = New System.Drawing.Point(C_ダミー1, 442)
+        Me.lbl30ダミー3Note.Location = New System.Drawing.Point(28, 442)
         Me.lbl30ダミー3Note.Name = "lbl30ダミー3Note"
-        Me.lbl30ダミー3Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl30ダミー3Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl30ダミー3Note.TabIndex = 283
         Me.lbl30ダミー3Note.Text = "note"
         Me.lbl30ダミー3Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -563,9 +563,9 @@ Partial Public Class mFrmKMF_Out
         Me.lbl28ダミー1Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl28ダミー1Note.Enabled = False
         Me.lbl28ダミー1Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl28ダミー1Note.Location = New System.Drawing.Point(C_ダミー1, 388)
+        Me.lbl28ダミー1Note.Location = New System.Drawing.Point(28, 388)
         Me.lbl28ダミー1Note.Name = "lbl28ダミー1Note"
-        Me.lbl28ダミー1Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl28ダミー1Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl28ダミー1Note.TabIndex = 284
         Me.lbl28ダミー1Note.Text = "note"
         Me.lbl28ダミー1Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -574,9 +574,9 @@ Partial Public Class mFrmKMF_Out
         Me.lbl29ダミー2Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl29ダミー2Note.Enabled = False
         Me.lbl29ダミー2Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl29ダミー2Note.Location = New System.Drawing.Point(C_ダミー1, 415)
+        Me.lbl29ダミー2Note.Location = New System.Drawing.Point(28, 415)
         Me.lbl29ダミー2Note.Name = "lbl29ダミー2Note"
-        Me.lbl29ダミー2Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl29ダミー2Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl29ダミー2Note.TabIndex = 247
         Me.lbl29ダミー2Note.Text = "note"
         Me.lbl29ダミー2Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -589,7 +589,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl24年月NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl24年月NmFrom.Location = New System.Drawing.Point(168, 599)
         Me.lbl24年月NmFrom.Name = "lbl24年月NmFrom"
-        Me.lbl24年月NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl24年月NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl24年月NmFrom.TabIndex = 321
         Me.lbl24年月NmFrom.Text = "test1"
         Me.lbl24年月NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -616,7 +616,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt26入荷日付From.NnsOnlyChar = ""
         Me.txt26入荷日付From.NnsSelAll = True
         Me.txt26入荷日付From.Nnsﾏｲﾅｽ = False
-        Me.txt26入荷日付From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt26入荷日付From.Size = New System.Drawing.Size(121, 20)
         Me.txt26入荷日付From.TabIndex = 325
         Me.txt26入荷日付From.Tag = "51"
         Me.txt26入荷日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -644,7 +644,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt24年月From.NnsOnlyChar = ""
         Me.txt24年月From.NnsSelAll = True
         Me.txt24年月From.Nnsﾏｲﾅｽ = False
-        Me.txt24年月From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt24年月From.Size = New System.Drawing.Size(121, 20)
         Me.txt24年月From.TabIndex = 327
         Me.txt24年月From.Tag = "47"
         Me.txt24年月From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -658,7 +658,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl20伝票番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl20伝票番号NmFrom.Location = New System.Drawing.Point(537, 542)
         Me.lbl20伝票番号NmFrom.Name = "lbl20伝票番号NmFrom"
-        Me.lbl20伝票番号NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl20伝票番号NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl20伝票番号NmFrom.TabIndex = 334
         Me.lbl20伝票番号NmFrom.Text = "test1"
         Me.lbl20伝票番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -669,7 +669,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl22委託Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl22委託Note.Location = New System.Drawing.Point(410, 670)
         Me.lbl22委託Note.Name = "lbl22委託Note"
-        Me.lbl22委託Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl22委託Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl22委託Note.TabIndex = 303
         Me.lbl22委託Note.Text = "note"
         Me.lbl22委託Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -682,7 +682,7 @@ Partial Public Class mFrmKMF_Out
         Me.lbl17端末番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl17端末番号NmFrom.Location = New System.Drawing.Point(537, 484)
         Me.lbl17端末番号NmFrom.Name = "lbl17端末番号NmFrom"
-        Me.lbl17端末番号NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl17端末番号NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl17端末番号NmFrom.TabIndex = 337
         Me.lbl17端末番号NmFrom.Text = "test1"
         Me.lbl17端末番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -691,7 +691,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt18区分From.Enabled = False
         Me.txt18区分From.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt18区分From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt18区分From.Location = New System.Drawing.Point(107, C_Left_ToNm)
+        Me.txt18区分From.Location = New System.Drawing.Point(107, 570)
         Me.txt18区分From.MaxLength = 2
         Me.txt18区分From.Name = "txt18区分From"
         Me.txt18区分From.NnsCharMode = Global.NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -709,7 +709,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt18区分From.NnsOnlyChar = ""
         Me.txt18区分From.NnsSelAll = True
         Me.txt18区分From.Nnsﾏｲﾅｽ = False
-        Me.txt18区分From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt18区分From.Size = New System.Drawing.Size(121, 20)
         Me.txt18区分From.TabIndex = 345
         Me.txt18区分From.Tag = "35"
         Me.txt18区分From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -737,7 +737,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt15レジ番号From.NnsOnlyChar = ""
         Me.txt15レジ番号From.NnsSelAll = True
         Me.txt15レジ番号From.Nnsﾏｲﾅｽ = False
-        Me.txt15レジ番号From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt15レジ番号From.Size = New System.Drawing.Size(121, 20)
         Me.txt15レジ番号From.TabIndex = 346
         Me.txt15レジ番号From.Tag = "29"
         Me.txt15レジ番号From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -765,7 +765,7 @@ Partial Public Class mFrmKMF_Out
         Me.txt17端末番号From.NnsOnlyChar = ""
         Me.txt17端末番号From.NnsSelAll = True
         Me.txt17端末番号From.Nnsﾏｲﾅｽ = False
-        Me.txt17端末番号From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt17端末番号From.Size = New System.Drawing.Size(121, 20)
         Me.txt17端末番号From.TabIndex = 347
         Me.txt17端末番号From.Tag = "33"
         Me.txt17端末番号From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

@@ -8,7 +8,7 @@ Partial Class mFrmKMF_Out
     Private Sub InitializeComponentPart6()
         Me.lbl25伝票日付NmFrom.Location = New System.Drawing.Point(168, 513)
         Me.lbl25伝票日付NmFrom.Name = "lbl25伝票日付NmFrom"
-        Me.lbl25伝票日付NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl25伝票日付NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl25伝票日付NmFrom.TabIndex = 297
         Me.lbl25伝票日付NmFrom.Text = "test1"
         Me.lbl25伝票日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -37,7 +37,7 @@ Partial Class mFrmKMF_Out
         Me.txt25伝票日付From.NnsOnlyChar = ""
         Me.txt25伝票日付From.NnsSelAll = True
         Me.txt25伝票日付From.Nnsﾏｲﾅｽ = False
-        Me.txt25伝票日付From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt25伝票日付From.Size = New System.Drawing.Size(121, 20)
         Me.txt25伝票日付From.TabIndex = 326
         Me.txt25伝票日付From.Tag = "49"
         Me.txt25伝票日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -66,7 +66,7 @@ Partial Class mFrmKMF_Out
         Me.txt14酒級From.NnsOnlyChar = ""
         Me.txt14酒級From.NnsSelAll = True
         Me.txt14酒級From.Nnsﾏｲﾅｽ = False
-        Me.txt14酒級From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt14酒級From.Size = New System.Drawing.Size(121, 20)
         Me.txt14酒級From.TabIndex = 349
         Me.txt14酒級From.Tag = "27"
         Me.txt14酒級From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -79,7 +79,7 @@ Partial Class mFrmKMF_Out
         Me.lbl23移動先店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl23移動先店舗Note.Location = New System.Drawing.Point(410, 469)
         Me.lbl23移動先店舗Note.Name = "lbl23移動先店舗Note"
-        Me.lbl23移動先店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl23移動先店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl23移動先店舗Note.TabIndex = 296
         Me.lbl23移動先店舗Note.Text = "note"
         Me.lbl23移動先店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -108,7 +108,7 @@ Partial Class mFrmKMF_Out
         Me.txt13客層From.NnsOnlyChar = ""
         Me.txt13客層From.NnsSelAll = True
         Me.txt13客層From.Nnsﾏｲﾅｽ = False
-        Me.txt13客層From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt13客層From.Size = New System.Drawing.Size(121, 20)
         Me.txt13客層From.TabIndex = 350
         Me.txt13客層From.Tag = "25"
         Me.txt13客層From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -137,7 +137,7 @@ Partial Class mFrmKMF_Out
         Me.txt12顧客From.NnsOnlyChar = ""
         Me.txt12顧客From.NnsSelAll = True
         Me.txt12顧客From.Nnsﾏｲﾅｽ = False
-        Me.txt12顧客From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt12顧客From.Size = New System.Drawing.Size(121, 20)
         Me.txt12顧客From.TabIndex = 351
         Me.txt12顧客From.Tag = "23"
         Me.txt12顧客From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -166,7 +166,7 @@ Partial Class mFrmKMF_Out
         Me.txt11担当From.NnsOnlyChar = ""
         Me.txt11担当From.NnsSelAll = True
         Me.txt11担当From.Nnsﾏｲﾅｽ = False
-        Me.txt11担当From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt11担当From.Size = New System.Drawing.Size(121, 20)
         Me.txt11担当From.TabIndex = 352
         Me.txt11担当From.Tag = "21"
         Me.txt11担当From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -195,7 +195,7 @@ Partial Class mFrmKMF_Out
         Me.txt27発注日付To.NnsOnlyChar = ""
         Me.txt27発注日付To.NnsSelAll = True
         Me.txt27発注日付To.Nnsﾏｲﾅｽ = False
-        Me.txt27発注日付To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt27発注日付To.Size = New System.Drawing.Size(121, 20)
         Me.txt27発注日付To.TabIndex = 308
         Me.txt27発注日付To.Tag = "54"
         Me.txt27発注日付To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -210,7 +210,7 @@ Partial Class mFrmKMF_Out
         Me.lbl27発注日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl27発注日付NmFrom.Location = New System.Drawing.Point(168, 542)
         Me.lbl27発注日付NmFrom.Name = "lbl27発注日付NmFrom"
-        Me.lbl27発注日付NmFrom.Size = New System.Drawing.Size(180, C_伝票番号)
+        Me.lbl27発注日付NmFrom.Size = New System.Drawing.Size(180, 20)
         Me.lbl27発注日付NmFrom.TabIndex = 322
         Me.lbl27発注日付NmFrom.Text = "test1"
         Me.lbl27発注日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -239,7 +239,7 @@ Partial Class mFrmKMF_Out
         Me.txt27発注日付From.NnsOnlyChar = ""
         Me.txt27発注日付From.NnsSelAll = True
         Me.txt27発注日付From.Nnsﾏｲﾅｽ = False
-        Me.txt27発注日付From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt27発注日付From.Size = New System.Drawing.Size(121, 20)
         Me.txt27発注日付From.TabIndex = 324
         Me.txt27発注日付From.Tag = "53"
         Me.txt27発注日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -250,9 +250,9 @@ Partial Class mFrmKMF_Out
         Me.lbl11担当Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl11担当Note.Enabled = False
         Me.lbl11担当Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl11担当Note.Location = New System.Drawing.Point(C_ダミー1, 669)
+        Me.lbl11担当Note.Location = New System.Drawing.Point(28, 669)
         Me.lbl11担当Note.Name = "lbl11担当Note"
-        Me.lbl11担当Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl11担当Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl11担当Note.TabIndex = 362
         Me.lbl11担当Note.Text = "note"
         Me.lbl11担当Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -278,7 +278,7 @@ Partial Class mFrmKMF_Out
         Me.lbl15レジ番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号Note.Location = New System.Drawing.Point(409, 613)
         Me.lbl15レジ番号Note.Name = "lbl15レジ番号Note"
-        Me.lbl15レジ番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl15レジ番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl15レジ番号Note.TabIndex = 366
         Me.lbl15レジ番号Note.Text = "note"
         Me.lbl15レジ番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -291,7 +291,7 @@ Partial Class mFrmKMF_Out
         Me.lbl16棚番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号Note.Location = New System.Drawing.Point(31, 162)
         Me.lbl16棚番号Note.Name = "lbl16棚番号Note"
-        Me.lbl16棚番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl16棚番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl16棚番号Note.TabIndex = 367
         Me.lbl16棚番号Note.Text = "note"
         Me.lbl16棚番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -345,7 +345,7 @@ Partial Class mFrmKMF_Out
         Me.txt20伝票番号From.NnsOnlyChar = ""
         Me.txt20伝票番号From.NnsSelAll = True
         Me.txt20伝票番号From.Nnsﾏｲﾅｽ = False
-        Me.txt20伝票番号From.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt20伝票番号From.Size = New System.Drawing.Size(121, 20)
         Me.txt20伝票番号From.TabIndex = 144
         Me.txt20伝票番号From.Tag = "39"
         Me.txt20伝票番号From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -356,9 +356,9 @@ Partial Class mFrmKMF_Out
         Me.lbl25伝票日付Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl25伝票日付Note.Enabled = False
         Me.lbl25伝票日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl25伝票日付Note.Location = New System.Drawing.Point(C_ダミー1, 527)
+        Me.lbl25伝票日付Note.Location = New System.Drawing.Point(28, 527)
         Me.lbl25伝票日付Note.Name = "lbl25伝票日付Note"
-        Me.lbl25伝票日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl25伝票日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl25伝票日付Note.TabIndex = 301
         Me.lbl25伝票日付Note.Text = "note"
         Me.lbl25伝票日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -371,7 +371,7 @@ Partial Class mFrmKMF_Out
         Me.lbl20伝票番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl20伝票番号Note.Location = New System.Drawing.Point(409, 556)
         Me.lbl20伝票番号Note.Name = "lbl20伝票番号Note"
-        Me.lbl20伝票番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl20伝票番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl20伝票番号Note.TabIndex = 371
         Me.lbl20伝票番号Note.Text = "note"
         Me.lbl20伝票番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -384,7 +384,7 @@ Partial Class mFrmKMF_Out
         Me.lbl26入荷日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl26入荷日付Note.Location = New System.Drawing.Point(409, 640)
         Me.lbl26入荷日付Note.Name = "lbl26入荷日付Note"
-        Me.lbl26入荷日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl26入荷日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl26入荷日付Note.TabIndex = 300
         Me.lbl26入荷日付Note.Text = "note"
         Me.lbl26入荷日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -395,9 +395,9 @@ Partial Class mFrmKMF_Out
         Me.lbl21特売Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl21特売Note.Enabled = False
         Me.lbl21特売Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl21特売Note.Location = New System.Drawing.Point(C_ダミー1, 469)
+        Me.lbl21特売Note.Location = New System.Drawing.Point(28, 469)
         Me.lbl21特売Note.Name = "lbl21特売Note"
-        Me.lbl21特売Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl21特売Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl21特売Note.TabIndex = 298
         Me.lbl21特売Note.Text = "note"
         Me.lbl21特売Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -408,9 +408,9 @@ Partial Class mFrmKMF_Out
         Me.lbl27発注日付Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl27発注日付Note.Enabled = False
         Me.lbl27発注日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl27発注日付Note.Location = New System.Drawing.Point(C_ダミー1, 556)
+        Me.lbl27発注日付Note.Location = New System.Drawing.Point(28, 556)
         Me.lbl27発注日付Note.Name = "lbl27発注日付Note"
-        Me.lbl27発注日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl27発注日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl27発注日付Note.TabIndex = 323
         Me.lbl27発注日付Note.Text = "note"
         Me.lbl27発注日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -421,9 +421,9 @@ Partial Class mFrmKMF_Out
         Me.lbl18区分Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl18区分Note.Enabled = False
         Me.lbl18区分Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl18区分Note.Location = New System.Drawing.Point(C_ダミー1, 584)
+        Me.lbl18区分Note.Location = New System.Drawing.Point(28, 584)
         Me.lbl18区分Note.Name = "lbl18区分Note"
-        Me.lbl18区分Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl18区分Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl18区分Note.TabIndex = 369
         Me.lbl18区分Note.Text = "note"
         Me.lbl18区分Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -436,7 +436,7 @@ Partial Class mFrmKMF_Out
         Me.lbl17端末番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号Note.Location = New System.Drawing.Point(409, 498)
         Me.lbl17端末番号Note.Name = "lbl17端末番号Note"
-        Me.lbl17端末番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl17端末番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl17端末番号Note.TabIndex = 368
         Me.lbl17端末番号Note.Text = "note"
         Me.lbl17端末番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -447,9 +447,9 @@ Partial Class mFrmKMF_Out
         Me.lbl13客層Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl13客層Note.Enabled = False
         Me.lbl13客層Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl13客層Note.Location = New System.Drawing.Point(C_ダミー1, 498)
+        Me.lbl13客層Note.Location = New System.Drawing.Point(28, 498)
         Me.lbl13客層Note.Name = "lbl13客層Note"
-        Me.lbl13客層Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl13客層Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl13客層Note.TabIndex = 364
         Me.lbl13客層Note.Text = "note"
         Me.lbl13客層Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -460,9 +460,9 @@ Partial Class mFrmKMF_Out
         Me.lbl24年月Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl24年月Note.Enabled = False
         Me.lbl24年月Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl24年月Note.Location = New System.Drawing.Point(C_ダミー1, 613)
+        Me.lbl24年月Note.Location = New System.Drawing.Point(28, 613)
         Me.lbl24年月Note.Name = "lbl24年月Note"
-        Me.lbl24年月Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl24年月Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl24年月Note.TabIndex = 302
         Me.lbl24年月Note.Text = "note"
         Me.lbl24年月Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -473,9 +473,9 @@ Partial Class mFrmKMF_Out
         Me.lbl12顧客Note.BackColor = System.Drawing.Color.Transparent
         Me.lbl12顧客Note.Enabled = False
         Me.lbl12顧客Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl12顧客Note.Location = New System.Drawing.Point(C_ダミー1, 640)
+        Me.lbl12顧客Note.Location = New System.Drawing.Point(28, 640)
         Me.lbl12顧客Note.Name = "lbl12顧客Note"
-        Me.lbl12顧客Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl12顧客Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl12顧客Note.TabIndex = 363
         Me.lbl12顧客Note.Text = "note"
         Me.lbl12顧客Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -504,7 +504,7 @@ Partial Class mFrmKMF_Out
         Me.txt20伝票番号To.NnsOnlyChar = ""
         Me.txt20伝票番号To.NnsSelAll = True
         Me.txt20伝票番号To.Nnsﾏｲﾅｽ = False
-        Me.txt20伝票番号To.Size = New System.Drawing.Size(C_Left_FrTx, C_伝票番号)
+        Me.txt20伝票番号To.Size = New System.Drawing.Size(121, 20)
         Me.txt20伝票番号To.TabIndex = 393
         Me.txt20伝票番号To.Tag = "40"
         Me.txt20伝票番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

@@ -261,7 +261,7 @@ Partial Class mFrmKMF_Out
         Me.lblMemo1.ForeColor = System.Drawing.Color.Blue
         Me.lblMemo1.Location = New System.Drawing.Point(3, 595)
         Me.lblMemo1.Name = "lblMemo1"
-        Me.lblMemo1.Size = New System.Drawing.Size(791, C_年月)
+        Me.lblMemo1.Size = New System.Drawing.Size(791, 24)
         Me.lblMemo1.TabIndex = 0
         Me.lblMemo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblMemo1.Visible = False
@@ -273,7 +273,7 @@ Partial Class mFrmKMF_Out
         Me.lblTITLE.ForeColor = System.Drawing.Color.Yellow
         Me.lblTITLE.Location = New System.Drawing.Point(2, 2)
         Me.lblTITLE.Name = "lblTITLE"
-        Me.lblTITLE.Size = New System.Drawing.Size(792, C_ダミー1)
+        Me.lblTITLE.Size = New System.Drawing.Size(792, 28)
         Me.lblTITLE.TabIndex = 250
         Me.lblTITLE.Text = "検索"
         Me.lblTITLE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -300,7 +300,7 @@ Partial Class mFrmKMF_Out
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgvBody.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
-        Me.dgvBody.ColumnHeadersHeight = C_ダミー3
+        Me.dgvBody.ColumnHeadersHeight = 30
         Me.dgvBody.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.dgvBody.Location = New System.Drawing.Point(2, 278)
         Me.dgvBody.MultiSelect = False
@@ -315,7 +315,7 @@ Partial Class mFrmKMF_Out
         Me.dgvBody.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
         Me.dgvBody.RowHeadersVisible = False
         Me.dgvBody.RowHeadersWidth = 40
-        Me.dgvBody.RowTemplate.Height = C_特売
+        Me.dgvBody.RowTemplate.Height = 21
         Me.dgvBody.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvBody.Size = New System.Drawing.Size(792, 350)
         Me.dgvBody.TabIndex = 253
@@ -548,7 +548,7 @@ Partial Class mFrmKMF_Out
         Me.pnlHead.Controls.Add(Me.lbl24年月Note)
         Me.pnlHead.Controls.Add(Me.lbl12顧客Note)
         Me.pnlHead.Controls.Add(Me.txt20伝票番号To)
-        Me.pnlHead.Location = New System.Drawing.Point(2, C_発注_T)
+        Me.pnlHead.Location = New System.Drawing.Point(2, 33)
         Me.pnlHead.Name = "pnlHead"
         Me.pnlHead.Size = New System.Drawing.Size(792, 727)
         Me.pnlHead.TabIndex = 254
@@ -580,7 +580,7 @@ Partial Class mFrmKMF_Out
         Me.gbxMain2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.gbxMain2.Location = New System.Drawing.Point(44, 262)
         Me.gbxMain2.Name = "gbxMain2"
-        Me.gbxMain2.Size = New System.Drawing.Size(720, C_移動_T)
+        Me.gbxMain2.Size = New System.Drawing.Size(720, 38)
         Me.gbxMain2.TabIndex = 259
         Me.gbxMain2.TabStop = False
         Me.gbxMain2.Text = "GroupBox2"
@@ -591,7 +591,7 @@ Partial Class mFrmKMF_Out
         Me.rbn4_2.AutoSize = True
         Me.rbn4_2.Enabled = False
         Me.rbn4_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.rbn4_2.Location = New System.Drawing.Point(420, C_商品)
+        Me.rbn4_2.Location = New System.Drawing.Point(420, 10)
         Me.rbn4_2.Name = "rbn4_2"
         Me.rbn4_2.Size = New System.Drawing.Size(109, 17)
         Me.rbn4_2.TabIndex = 204
@@ -605,7 +605,7 @@ Partial Class mFrmKMF_Out
         Me.rbn3_2.AutoSize = True
         Me.rbn3_2.Enabled = False
         Me.rbn3_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.rbn3_2.Location = New System.Drawing.Point(308, C_商品)
+        Me.rbn3_2.Location = New System.Drawing.Point(308, 10)
         Me.rbn3_2.Name = "rbn3_2"
         Me.rbn3_2.Size = New System.Drawing.Size(109, 17)
         Me.rbn3_2.TabIndex = 203
@@ -619,7 +619,7 @@ Partial Class mFrmKMF_Out
         Me.rbn2_2.AutoSize = True
         Me.rbn2_2.Enabled = False
         Me.rbn2_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.rbn2_2.Location = New System.Drawing.Point(194, C_商品)
+        Me.rbn2_2.Location = New System.Drawing.Point(194, 10)
         Me.rbn2_2.Name = "rbn2_2"
         Me.rbn2_2.Size = New System.Drawing.Size(109, 17)
         Me.rbn2_2.TabIndex = 202
@@ -633,7 +633,7 @@ Partial Class mFrmKMF_Out
         Me.rbn1_2.AutoSize = True
         Me.rbn1_2.Enabled = False
         Me.rbn1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.rbn1_2.Location = New System.Drawing.Point(80, C_商品)
+        Me.rbn1_2.Location = New System.Drawing.Point(80, 10)
         Me.rbn1_2.Name = "rbn1_2"
         Me.rbn1_2.Size = New System.Drawing.Size(109, 17)
         Me.rbn1_2.TabIndex = 201
@@ -649,7 +649,7 @@ Partial Class mFrmKMF_Out
         Me.lbl07仕入Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl07仕入Note.Location = New System.Drawing.Point(0, -6)
         Me.lbl07仕入Note.Name = "lbl07仕入Note"
-        Me.lbl07仕入Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl07仕入Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl07仕入Note.TabIndex = 174
         Me.lbl07仕入Note.Text = "note"
         Me.lbl07仕入Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -717,7 +717,7 @@ Partial Class mFrmKMF_Out
         Me.cbo07仕入_T.FormattingEnabled = True
         Me.cbo07仕入_T.Location = New System.Drawing.Point(556, 288)
         Me.cbo07仕入_T.Name = "cbo07仕入_T"
-        Me.cbo07仕入_T.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.cbo07仕入_T.Size = New System.Drawing.Size(20, 20)
         Me.cbo07仕入_T.TabIndex = 464
         Me.cbo07仕入_T.TabStop = False
         Me.cbo07仕入_T.Visible = False
@@ -728,7 +728,7 @@ Partial Class mFrmKMF_Out
         Me.cbo07仕入_F.FormattingEnabled = True
         Me.cbo07仕入_F.Location = New System.Drawing.Point(230, 289)
         Me.cbo07仕入_F.Name = "cbo07仕入_F"
-        Me.cbo07仕入_F.Size = New System.Drawing.Size(C_伝票番号, C_伝票番号)
+        Me.cbo07仕入_F.Size = New System.Drawing.Size(20, 20)
         Me.cbo07仕入_F.TabIndex = 463
         Me.cbo07仕入_F.TabStop = False
         Me.cbo07仕入_F.Visible = False
@@ -756,7 +756,7 @@ Partial Class mFrmKMF_Out
         Me.txt05分類To.NnsOnlyChar = ""
         Me.txt05分類To.NnsSelAll = True
         Me.txt05分類To.Nnsﾏｲﾅｽ = False
-        Me.txt05分類To.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt05分類To.Size = New System.Drawing.Size(100, 20)
         Me.txt05分類To.TabIndex = 462
         Me.txt05分類To.Tag = "31"
         Me.txt05分類To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -785,7 +785,7 @@ Partial Class mFrmKMF_Out
         Me.txt05分類From.NnsOnlyChar = ""
         Me.txt05分類From.NnsSelAll = True
         Me.txt05分類From.Nnsﾏｲﾅｽ = False
-        Me.txt05分類From.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt05分類From.Size = New System.Drawing.Size(100, 20)
         Me.txt05分類From.TabIndex = 461
         Me.txt05分類From.Tag = "31"
         Me.txt05分類From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -814,7 +814,7 @@ Partial Class mFrmKMF_Out
         Me.txt04大分類To.NnsOnlyChar = ""
         Me.txt04大分類To.NnsSelAll = True
         Me.txt04大分類To.Nnsﾏｲﾅｽ = False
-        Me.txt04大分類To.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt04大分類To.Size = New System.Drawing.Size(100, 20)
         Me.txt04大分類To.TabIndex = 460
         Me.txt04大分類To.Tag = "31"
         Me.txt04大分類To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -843,7 +843,7 @@ Partial Class mFrmKMF_Out
         Me.txt04大分類From.NnsOnlyChar = ""
         Me.txt04大分類From.NnsSelAll = True
         Me.txt04大分類From.Nnsﾏｲﾅｽ = False
-        Me.txt04大分類From.Size = New System.Drawing.Size(100, C_伝票番号)
+        Me.txt04大分類From.Size = New System.Drawing.Size(100, 20)
         Me.txt04大分類From.TabIndex = 459
         Me.txt04大分類From.Tag = "31"
         Me.txt04大分類From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
