@@ -269,28 +269,28 @@ Partial Public Class mFrmKMF_Out
         Select Case intPDFstatus
             Case 0 '確定
                 Dim obj As clsCommDB.mclsCommDB = gobjCommDB '共通クラス（メッセージファンクション）
-                If obj.FncGET_MSG(C_ダミー2, C_ダミー2) Then
+                If obj.FncGET_MSG(29, 29) Then
                     CntFP.mcntFPstrMsg = obj.mstrMsg_1
                 End If
                 obj = Nothing
                 CntFP.cntsubFP_Disp(5)
             Case 1 'キャンセル
                 Dim obj As clsCommDB.mclsCommDB = gobjCommDB '共通クラス（メッセージファンクション）
-                If obj.FncGET_MSG(C_特売, C_特売) Then
+                If obj.FncGET_MSG(21, 21) Then
                     CntFP.mcntFPstrMsg = obj.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 obj = Nothing
             Case 2 '再試行
                 Dim obj As clsCommDB.mclsCommDB = gobjCommDB '共通クラス（メッセージファンクション）
-                If obj.FncGET_MSG(C_移動先店舗, C_移動先店舗) Then
+                If obj.FncGET_MSG(23, 23) Then
                     CntFP.mcntFPstrMsg = obj.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 obj = Nothing
             Case Else
                 Dim obj As clsCommDB.mclsCommDB = gobjCommDB '共通クラス（メッセージファンクション）
-                If obj.FncGET_MSG(C_伝票番号, C_伝票番号) Then
+                If obj.FncGET_MSG(20, 20) Then
                     CntFP.mcntFPstrMsg = obj.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
@@ -309,13 +309,13 @@ Partial Public Class mFrmKMF_Out
         gcntFP.cntsubFP_Disp(6)
 
         Select Case e
-            Case 1
+            Case F終了
                 ' The connection is closed only if it was opened, and before the form closes.
                 If gblnDBOpen = True Then gobjCommDB.mcnnMate.Close()
                 Me.Close()
-            Case 3
+            Case F中止
                 sub画面初期化()
-            Case 5
+            Case F印刷
                 ' gintPrintType must be set before ShowDialog. The values are 1 for F5, 2 for F6
                 ' and 3 for PDF.
                 gintPrintType = 1
@@ -323,13 +323,13 @@ Partial Public Class mFrmKMF_Out
                 obj.ShowDialog()
                 obj.Dispose()
                 obj = Nothing
-            Case 6
+            Case F即印刷
                 gintPrintType = 2
                 sub検索条件設定()
                 obj.ShowDialog()
                 obj.Dispose()
                 obj = Nothing
-            Case 7 'PDF出力
+            Case FＰＤＦ 'PDF出力
                 Dim intPDFstatus As Integer
                 intPDFstatus = subPDFFile_Out()
                 ' The report dialog opens only after a confirmed file choice. Any other status has
@@ -343,17 +343,17 @@ Partial Public Class mFrmKMF_Out
                     obj.Dispose()
                     obj = Nothing
                 End If
-            Case 8
+            Case FＣＳＶ
                 subＣＳＶ書出処理()
-            Case 11
+            Case F検索
                 sub検索処理()
-            Case 12
+            Case F選択
                 ' mblnOutFlag is set only after subOutData_Set returns.
                 subOutData_Set()
                 mblnOutFlag = True
-            Case 13
+            Case F担当
                 subTANTO_Get(True)
-            Case 17
+            Case F設定
                 Dim frm設定 As New FrmKMF_Out_設定
                 frm設定.Show()
         End Select
@@ -399,7 +399,7 @@ Partial Public Class mFrmKMF_Out
                 If gbln有効(9) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.MAIL,    ' ') AS MAIL   "
                 End If
-                If gbln有効(C_商品) = True Then
+                If gbln有効(10) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.MAIL1,   ' ') AS MAIL1  "
                 End If
                 If gbln有効(11) = True Then
@@ -411,10 +411,10 @@ Partial Public Class mFrmKMF_Out
                 If gbln有効(13) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.ADDR2,   ' ') AS ADDR2  "
                 End If
-                If gbln有効(C_酒級) = True Then
+                If gbln有効(14) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.ADDR3,   ' ') AS ADDR3  "
                 End If
-                If gbln有効(C_レジ番号) = True Then
+                If gbln有効(15) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.OYACD,     0) AS OYACD  "
                 End If
                 If gbln有効(16) = True Then
@@ -423,49 +423,49 @@ Partial Public Class mFrmKMF_Out
                 If gbln有効(17) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.TANTO,     0) AS TANTO  "
                 End If
-                If gbln有効(C_区分) = True Then
+                If gbln有効(18) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SYOKAISYA, 0) AS SYOKAISYA"
                 End If
-                If gbln有効(C_振替区分) = True Then
+                If gbln有効(19) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.NYUKAI,    0) AS NYUKAI "
                 End If
                 If gbln有効(55) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.YUKODATE,  0) AS YUKODATE "
                 End If
-                If gbln有効(C_伝票番号) = True Then
+                If gbln有効(20) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SEX,       0) AS SEX    "
                 End If
-                If gbln有効(C_特売) = True Then
+                If gbln有効(21) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.MARR,      0) AS MARR   "
                 End If
                 If gbln有効(22) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.TYMD,      0) AS TYMD   "
                 End If
-                If gbln有効(C_移動先店舗) = True Then
+                If gbln有効(23) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SYKGYO,    0) AS SYKGYO "
                 End If
-                If gbln有効(C_年月) = True Then
+                If gbln有効(24) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.CHIKU,     0) AS CHIKU  "
                 End If
-                If gbln有効(C_伝票日付) = True Then
+                If gbln有効(25) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.RANK,      0) AS RANK   "
                 End If
                 If gbln有効(54) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.PRANK,     0) AS PRANK "
                 End If
-                If gbln有効(C_入荷日付) = True Then
+                If gbln有効(26) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SKUBN1,    0) AS SKUBN1 "
                 End If
-                If gbln有効(C_発注日付) = True Then
+                If gbln有効(27) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SKUBN2,    0) AS SKUBN2 "
                 End If
-                If gbln有効(C_ダミー1) = True Then
+                If gbln有効(28) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SKUBN3,    0) AS SKUBN3 "
                 End If
-                If gbln有効(C_ダミー2) = True Then
+                If gbln有効(29) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SKUBN4,    0) AS SKUBN4 "
                 End If
-                If gbln有効(C_ダミー3) = True Then
+                If gbln有効(30) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SKUBN5,    0) AS SKUBN5 "
                 End If
                 If gbln有効(31) = True Then
@@ -474,25 +474,25 @@ Partial Public Class mFrmKMF_Out
                 If gbln有効(32) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.MEIFLG,    0) AS MEIFLG "
                 End If
-                If gbln有効(C_発注_T) = True Then
+                If gbln有効(33) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.DMFLG,     0) AS DMFLG  "
                 End If
-                If gbln有効(C_売上_T) = True Then
+                If gbln有効(34) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.MAILFLG,   0) AS MAILFLG"
                 End If
                 If gbln有効(35) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.BKKUBN,    0) AS BKKUBN "
                 End If
-                If gbln有効(C_仕入_T) = True Then
+                If gbln有効(36) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.KAKFLG,    0) AS KAKFLG "
                 End If
                 If gbln有効(37) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.UOYACD,    0) AS UOYACD "
                 End If
-                If gbln有効(C_移動_T) = True Then
+                If gbln有効(38) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.GENDO,     0) AS GENDO  "
                 End If
-                If gbln有効(C_棚卸_T) = True Then
+                If gbln有効(39) = True Then
                     mstrSQL_Main = mstrSQL_Main & " ,NVL(K.SIME1,     0) AS SIME1  "
                 End If
                 If gbln有効(40) = True Then
@@ -569,7 +569,7 @@ Partial Public Class mFrmKMF_Out
                 ' differ, BETWEEN is used, and it is left out entirely for the full span 0 to
                 ' 999999999999. In every other case, including equal values, it matches CCD
                 ' exactly to the From value. For example, From 100 and To 100 gives K.CCD = 100.
-                If gudt項目Data(12).mintToTxtFlag = 1 And Val(txt12顧客From.Text) <> Val(txt12顧客To.Text) Then
+                If gudt項目Data(C_顧客).mintToTxtFlag = 1 And Val(txt12顧客From.Text) <> Val(txt12顧客To.Text) Then
                     If Val(txt12顧客From.Text) <> 0 Or Val(txt12顧客To.Text) <> 999999999999.0# Then
                         mstrSQL_Where = mstrSQL_Where & "    AND K.CCD BETWEEN " & Val(txt12顧客From.Text) & " AND " & Val(txt12顧客To.Text) & vbNewLine
                     End If
@@ -580,7 +580,7 @@ Partial Public Class mFrmKMF_Out
                 ' This runs whenever the field flag is 1, even with a blank box. Blank text gives
                 ' LIKE '%', which in Oracle still drops rows whose NM is NULL.
                 If gudt項目Data(C_ダミー1).mintFlag = 1 Then
-                    If gudtラジオボタン項目Data(1).mintFlag = 1 Then
+                    If gudtラジオボタン項目Data(C_ラジオボタン1).mintFlag = 1 Then
                         If rbn1_1.Checked = True Then
                             ' Quotes are doubled so the typed text cannot end the SQL literal.
                             ' With rbn1_1 checked the name must start with the text; otherwise it
@@ -631,7 +631,7 @@ Partial Public Class mFrmKMF_Out
             ' For example, left 200, width 100 and text box left 120 give left 120 and width 180,
             ' and the right edge stays at 300.
             .SetBounds(txt09クラスFrom.Left, .Top, intSaveClassLeft - txt09クラスFrom.Left + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 

@@ -27,7 +27,7 @@ Partial Public Class mFrmKMF_Out
             .SetBounds(Me.txt09クラスTo.Left, .Top, intSaveClassLeft - Me.txt09クラスTo.Left + .Size.Width, .Height)
 
             '商品-クラスコンボボックス
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
 
         End With
 
@@ -88,7 +88,7 @@ Partial Public Class mFrmKMF_Out
 
         ' Each pair is bound only when mintFlag is 1. Otherwise the combos keep whatever
         ' DataSource they already had.
-        With gudt項目Data(3)
+        With gudt項目Data(C_店舗)
 
             '店舗
             If .mintFlag = 1 Then
@@ -106,7 +106,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(4)
+        With gudt項目Data(C_大分類)
 
             '大分類
             If .mintFlag = 1 Then
@@ -122,7 +122,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(5)
+        With gudt項目Data(C_分類)
 
             '分類
             If .mintFlag = 1 Then
@@ -138,7 +138,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(6)
+        With gudt項目Data(C_部門)
 
             '部門
             If .mintFlag = 1 Then
@@ -154,7 +154,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(7)
+        With gudt項目Data(C_仕入)
 
             '仕入
             If .mintFlag = 1 Then
@@ -170,7 +170,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(8)
+        With gudt項目Data(C_メーカー)
 
             'メーカー
             If .mintFlag = 1 Then
@@ -186,7 +186,7 @@ Partial Public Class mFrmKMF_Out
 
         End With
 
-        With gudt項目Data(9)
+        With gudt項目Data(C_クラス)
 
             '商品-クラス
             If .mintFlag = 1 Then

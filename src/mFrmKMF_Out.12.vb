@@ -27,10 +27,10 @@ Partial Public Class mFrmKMF_Out
 
 		' dblPer100 is one percent of the width left for data columns, and each case sizes its
 		' column as a number of these percents. With Width 1020 and RowHeadersWidth 20 it is 10,
-		' so a 13-percent column gets 130 pixels. When blnOver is True, a further C_伝票番号 pixels
+		' so a 13-percent column gets 130 pixels. When blnOver is True, a further 20 pixels
 		' are held back before dividing.
 		If blnOver Then
-			dblPer100 = (dgvBody.Width - dgvBody.RowHeadersWidth - C_伝票番号) / 100
+			dblPer100 = (dgvBody.Width - dgvBody.RowHeadersWidth - 20) / 100
 		Else
 			dblPer100 = (dgvBody.Width - dgvBody.RowHeadersWidth) / 100
 		End If
@@ -75,8 +75,7 @@ Partial Public Class mFrmKMF_Out
 					' 1234567 as 1234567.
 					dgv.DefaultCellStyle.Format = "#0"
 					' The heading text is looked up in gstr帳票ヘッダ項目Data by position. Every index
-					' used below, whether a literal or a constant, must exist in that array or the
-					' lookup throws.
+					' used below must exist in that array or the lookup throws.
 					dgv.HeaderText = gstr帳票ヘッダ項目Data(2)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -150,7 +149,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.DataPropertyName = "MAIL1"
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 20
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_商品)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(10)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
 				Case = "ZIPCD"
@@ -186,7 +185,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.DataPropertyName = "ADDR3"
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 20
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_酒級)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(14)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
 				Case = "OYACD"
@@ -198,7 +197,7 @@ Partial Public Class mFrmKMF_Out
 					' Pads to 14 digits, so 12345 displays as 00000000012345. A string value is
 					' shown as it is, because numeric format strings apply only to numbers.
 					dgv.DefaultCellStyle.Format = "00000000000000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_レジ番号)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(15)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "TENPO"
@@ -229,7 +228,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 13
 					dgv.DefaultCellStyle.Format = "#0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_区分)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(18)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "NYUKAI"
@@ -242,7 +241,7 @@ Partial Public Class mFrmKMF_Out
 					' 20190625 displays as 2019/06/25. A value that is not eight digits lands in
 					' the wrong places, e.g. 190625 gives 0019/06/25.
 					dgv.DefaultCellStyle.Format = "0000/00/00"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_振替区分)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(19)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "YUKODATE"
@@ -262,7 +261,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 5
 					dgv.DefaultCellStyle.Format = "0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_伝票番号)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(20)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "MARR"
@@ -272,7 +271,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 5
 					dgv.DefaultCellStyle.Format = "0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_特売)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(21)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "TYMD"
@@ -293,7 +292,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.Width = dblPer100 * 5
 					' Pads to four digits, so 5 displays as 0005.
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_移動先店舗)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(23)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "CHIKU"
@@ -303,7 +302,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 5
 					dgv.DefaultCellStyle.Format = "00000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_年月)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(24)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "RANK"
@@ -314,7 +313,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.Width = dblPer100 * 5
 					dgv.DefaultCellStyle.Format = "00"
 					' Pads to two digits, so 3 displays as 03.
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_伝票日付)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(25)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN1"
@@ -324,7 +323,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 8
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_入荷日付)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(26)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN2"
@@ -334,7 +333,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 8
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_発注日付)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(27)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN3"
@@ -344,7 +343,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 8
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_ダミー1)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(28)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN4"
@@ -354,7 +353,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 8
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_ダミー2)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(29)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN5"
@@ -364,7 +363,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 8
 					dgv.DefaultCellStyle.Format = "0000"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_ダミー3)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(30)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SKUBN6"
@@ -394,7 +393,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 10
 					dgv.DefaultCellStyle.Format = "0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_発注_T)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(33)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "MAILFLG"
@@ -404,7 +403,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 10
 					dgv.DefaultCellStyle.Format = "0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_売上_T)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(34)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "BKKUBN"
@@ -424,7 +423,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 5
 					dgv.DefaultCellStyle.Format = "0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_仕入_T)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(36)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "UOYACD"
@@ -448,7 +447,7 @@ Partial Public Class mFrmKMF_Out
 					' escape. The formatter then reads the first as an escape for the second, so
 					' 12000 displays as \12,000.
 					dgv.DefaultCellStyle.Format = "\\#,##0"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_移動_T)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(38)
 					' This header is right-aligned, unlike most columns, so it sits over the
 					' right-aligned amounts.
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -460,7 +459,7 @@ Partial Public Class mFrmKMF_Out
 					dgv.SortMode = DataGridViewColumnSortMode.NotSortable
 					dgv.Width = dblPer100 * 6
 					dgv.DefaultCellStyle.Format = "00"
-					dgv.HeaderText = gstr帳票ヘッダ項目Data(C_棚卸_T)
+					dgv.HeaderText = gstr帳票ヘッダ項目Data(39)
 					dgv.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 					dgv.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 				Case = "SITE1"

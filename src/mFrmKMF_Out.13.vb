@@ -29,8 +29,8 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             ' put. With the list at Left 200, Width 20 and the text box at Left 100, the new
             ' bounds are Left 100, Width 200 - 100 + 20 = 120, so the right edge is still 220.
             .SetBounds(Me.txt08メーカーFrom.Left, .Top, intSaveMakerLeft - Me.txt08メーカーFrom.Left + .Size.Width, .Height)
-            ' At most C_商品 (10) rows show before the list scrolls.
-            .MaxDropDownItems = C_商品
+            ' At most 10 rows show before the list scrolls.
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveMakerLeft = .Left
             intSaveMakerSize = .Width
             .SetBounds(Me.txt08メーカーTo.Left, .Top, intSaveMakerLeft - Me.txt08メーカーTo.Left + .Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -119,7 +119,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveSiireSize = .Width
             ' Same leftward widening to the supplier code text box, keeping the right edge fixed.
             .SetBounds(Me.txt07仕入From.Left, .Top, intSaveSiireLeft - Me.txt07仕入From.Left + .Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -153,7 +153,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveSiireLeft = .Left
             intSaveSiireSize = .Width
             .SetBounds(Me.txt07仕入To.Left, .Top, intSaveSiireLeft - Me.txt07仕入To.Left + .Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -200,7 +200,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveBunriSize = .Width
             ' Same leftward widening to the category code text box.
             .SetBounds(Me.txt05分類From.Left, .Top, intSaveBunriLeft - Me.txt05分類From.Left + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveBunriLeft = .Left
             intSaveBunriSize = .Width
             .SetBounds(Me.txt05分類To.Left, .Top, intSaveBunriLeft - Me.txt05分類To.Left + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intsaveDbnriSize = .Width
             ' Same leftward widening to the major category code text box.
             .SetBounds(Me.txt04大分類From.Left, .Top, intSaveDbnriLeft - Me.txt04大分類From.Left + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveDbnriLeft = .Left
             intsaveDbnriSize = .Width
             .SetBounds(Me.txt04大分類To.Left, .Top, intSaveDbnriLeft - Me.txt04大分類To.Left + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -351,7 +351,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveTenpoSize = .Width
             ' Same leftward widening to the store code text box.
             .SetBounds(Me.txt03店舗From.Left, .Top, intSaveTenpoLeft - Me.txt03店舗From.Left + .Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 
@@ -385,7 +385,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
             intSaveTenpoLeft = .Left
             intSaveTenpoSize = .Width
             .SetBounds(Me.txt03店舗To.Left, .Top, intSaveTenpoLeft - Me.txt03店舗To.Left + .Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
 

@@ -21,14 +21,14 @@ Partial Public Class mFrmKMF_Out
     Private Sub sub画面初期化()
 
         '期間From
-        txt01日付From.Text = CStr(Format(gudt項目Data(1).mlngInitFrom, "0000/00/00"))
+        txt01日付From.Text = CStr(Format(gudt項目Data(C_日付).mlngInitFrom, "0000/00/00"))
         ' The first four of six digits are read as an hour and minute. For example, 93045 gives
         ' "0930", which shows as 09:30.
         txt02時間From.Text = CStr(Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00"))
         'MOD  2017/05/16
         '店舗の初期処理に修正
         If gintIni店舗 = 99999 Or gintIni店舗 = 0 Then
-            txt03店舗From.Text = CStr(gudt項目Data(3).mlngInitFrom)
+            txt03店舗From.Text = CStr(gudt項目Data(C_店舗).mlngInitFrom)
             gintTenpo = 0
             lbl03店舗NmFrom.Text = Nothing
             gstrTenpoNm = Nothing
@@ -48,23 +48,23 @@ Partial Public Class mFrmKMF_Out
             End If
         End If
         'MOD END 2017/05/16
-        txt04大分類From.Text = CStr(gudt項目Data(4).mlngInitFrom)
-        txt05分類From.Text = CStr(gudt項目Data(5).mlngInitFrom)
-        txt06部門From.Text = CStr(gudt項目Data(6).mlngInitFrom)
-        txt07仕入From.Text = CStr(gudt項目Data(7).mlngInitFrom)
-        txt08メーカーFrom.Text = CStr(gudt項目Data(8).mlngInitFrom)
-        txt09クラスFrom.Text = CStr(gudt項目Data(9).mlngInitFrom)
+        txt04大分類From.Text = CStr(gudt項目Data(C_大分類).mlngInitFrom)
+        txt05分類From.Text = CStr(gudt項目Data(C_分類).mlngInitFrom)
+        txt06部門From.Text = CStr(gudt項目Data(C_部門).mlngInitFrom)
+        txt07仕入From.Text = CStr(gudt項目Data(C_仕入).mlngInitFrom)
+        txt08メーカーFrom.Text = CStr(gudt項目Data(C_メーカー).mlngInitFrom)
+        txt09クラスFrom.Text = CStr(gudt項目Data(C_クラス).mlngInitFrom)
         '10:商品 
         txt10商品From.Text = CStr(gudt項目Data(C_商品).mlngInitFrom)
-        txt11担当From.Text = CStr(gudt項目Data(11).mlngInitFrom)
-        txt12顧客From.Text = CStr(gudt項目Data(12).mlngInitFrom)
-        txt13客層From.Text = CStr(gudt項目Data(13).mlngInitFrom)
+        txt11担当From.Text = CStr(gudt項目Data(C_担当).mlngInitFrom)
+        txt12顧客From.Text = CStr(gudt項目Data(C_顧客).mlngInitFrom)
+        txt13客層From.Text = CStr(gudt項目Data(C_客層).mlngInitFrom)
         ' 14:酒級
         txt14酒級From.Text = CStr(gudt項目Data(C_酒級).mlngInitFrom)
         ' 15:レジ番号
         txt15レジ番号From.Text = CStr(gudt項目Data(C_レジ番号).mlngInitFrom)
-        txt16棚番号From.Text = CStr(gudt項目Data(16).mlngInitFrom)
-        txt17端末番号From.Text = CStr(gudt項目Data(17).mlngInitFrom)
+        txt16棚番号From.Text = CStr(gudt項目Data(C_棚番号).mlngInitFrom)
+        txt17端末番号From.Text = CStr(gudt項目Data(C_端末番号).mlngInitFrom)
         ' 18:区分
         txt18区分From.Text = CStr(gudt項目Data(C_区分).mlngInitFrom)
         ' 19:振替区分
@@ -73,7 +73,7 @@ Partial Public Class mFrmKMF_Out
         txt20伝票番号From.Text = CStr(gudt項目Data(C_伝票番号).mlngInitFrom)
         ' 21:特売
         txt21特売From.Text = CStr(gudt項目Data(C_特売).mlngInitFrom)
-        txt22委託From.Text = CStr(gudt項目Data(22).mlngInitFrom)
+        txt22委託From.Text = CStr(gudt項目Data(C_委託).mlngInitFrom)
         ' 23:移動先店舗
         txt23移動先店舗From.Text = CStr(gudt項目Data(C_移動先店舗).mlngInitFrom)
         ' 24:年月
@@ -88,35 +88,35 @@ Partial Public Class mFrmKMF_Out
         txt30ダミー3From.Text = CStr(gudt項目Data(C_ダミー3).mlngInitFrom)
 
         '期間To
-        txt01日付To.Text = CStr(Format(gudt項目Data(1).mlngInitTo, "0000/00/00"))
+        txt01日付To.Text = CStr(Format(gudt項目Data(C_日付).mlngInitTo, "0000/00/00"))
         txt02時間To.Text = CStr(Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00"))
         'MOD START 2017/05/16
 
         '店舗コードが99999の場合は全店
         '0の場合は未選択にする
         If gintIni店舗 = 99999 Then
-            txt03店舗To.Text = CStr(gudt項目Data(3).mlngInitTo)
+            txt03店舗To.Text = CStr(gudt項目Data(C_店舗).mlngInitTo)
         Else
             txt03店舗To.Text = CStr(gintIni店舗)
         End If
         'MOD END 2017/05/16
-        txt04大分類To.Text = CStr(gudt項目Data(4).mlngInitTo)
-        txt05分類To.Text = CStr(gudt項目Data(5).mlngInitTo)
-        txt06部門To.Text = CStr(gudt項目Data(6).mlngInitTo)
-        txt07仕入To.Text = CStr(gudt項目Data(7).mlngInitTo)
-        txt08メーカーTo.Text = CStr(gudt項目Data(8).mlngInitTo)
-        txt09クラスTo.Text = CStr(gudt項目Data(9).mlngInitTo)
+        txt04大分類To.Text = CStr(gudt項目Data(C_大分類).mlngInitTo)
+        txt05分類To.Text = CStr(gudt項目Data(C_分類).mlngInitTo)
+        txt06部門To.Text = CStr(gudt項目Data(C_部門).mlngInitTo)
+        txt07仕入To.Text = CStr(gudt項目Data(C_仕入).mlngInitTo)
+        txt08メーカーTo.Text = CStr(gudt項目Data(C_メーカー).mlngInitTo)
+        txt09クラスTo.Text = CStr(gudt項目Data(C_クラス).mlngInitTo)
         '10:商品 
         txt10商品To.Text = CStr(gudt項目Data(C_商品).mlngInitTo)
-        txt11担当To.Text = CStr(gudt項目Data(11).mlngInitTo)
-        txt12顧客To.Text = CStr(gudt項目Data(12).mlngInitTo)
-        txt13客層To.Text = CStr(gudt項目Data(13).mlngInitTo)
+        txt11担当To.Text = CStr(gudt項目Data(C_担当).mlngInitTo)
+        txt12顧客To.Text = CStr(gudt項目Data(C_顧客).mlngInitTo)
+        txt13客層To.Text = CStr(gudt項目Data(C_客層).mlngInitTo)
         ' 14:酒級
         txt14酒級To.Text = CStr(gudt項目Data(C_酒級).mlngInitTo)
         ' 15:レジ番号
         txt15レジ番号To.Text = CStr(gudt項目Data(C_レジ番号).mlngInitTo)
-        txt16棚番号To.Text = CStr(gudt項目Data(16).mlngInitTo)
-        txt17端末番号To.Text = CStr(gudt項目Data(17).mlngInitTo)
+        txt16棚番号To.Text = CStr(gudt項目Data(C_棚番号).mlngInitTo)
+        txt17端末番号To.Text = CStr(gudt項目Data(C_端末番号).mlngInitTo)
         ' 18:区分
         txt18区分To.Text = CStr(gudt項目Data(C_区分).mlngInitTo)
         ' 19:振替区分
@@ -125,7 +125,7 @@ Partial Public Class mFrmKMF_Out
         txt20伝票番号To.Text = CStr(gudt項目Data(C_伝票番号).mlngInitTo)
         ' 21:特売
         txt21特売To.Text = CStr(gudt項目Data(C_特売).mlngInitTo)
-        txt22委託To.Text = CStr(gudt項目Data(22).mlngInitTo)
+        txt22委託To.Text = CStr(gudt項目Data(C_委託).mlngInitTo)
         ' 23:移動先店舗
         txt23移動先店舗To.Text = CStr(gudt項目Data(C_移動先店舗).mlngInitTo)
         ' 24:年月
@@ -201,14 +201,14 @@ Partial Public Class mFrmKMF_Out
 
         ' These flags must be set before subFkey_Function, which applies them to the function
         ' keys.
-        Fkey(1) = True
-        Fkey(3) = True
-        Fkey(5) = False
-        Fkey(6) = False     '20031212
-        Fkey(7) = False
-        Fkey(8) = False
-        Fkey(13) = True
-        Fkey(17) = True
+        Fkey(F終了) = True
+        Fkey(F中止) = True
+        Fkey(F印刷) = False
+        Fkey(F即印刷) = False     '20031212
+        Fkey(FＰＤＦ) = False
+        Fkey(FＣＳＶ) = False
+        Fkey(F担当) = True
+        Fkey(F設定) = True
         subFkey_Function()
         '===作成ボタンが押されたフラグをFALSEにする
         mblnChk_Cancel = False
@@ -322,51 +322,50 @@ Partial Public Class mFrmKMF_Out
         Dim strData() As String
 
         ' This is set on slot 0 before the title definition is converted into that slot.
-        gudt項目Data(0).mintHome = C_酒級
+        gudt項目Data(C_タイトル).mintHome = 14
         'タイトル
         strData = Split(mXml画面定義.Xmlタイトル, Delimiter)
-        Call sub各項目定義変換処理(strData, 0)
+        Call sub各項目定義変換処理(strData, C_タイトル)
         '日付
         strData = Split(mXml画面定義.Xml日付, Delimiter)
-        Call sub各項目定義変換処理(strData, 1)
+        Call sub各項目定義変換処理(strData, C_日付)
         '時間
         strData = Split(mXml画面定義.Xml時間, Delimiter)
-        Call sub各項目定義変換処理(strData, 2)
+        Call sub各項目定義変換処理(strData, C_時間)
         '店舗
         strData = Split(mXml画面定義.Xml店舗, Delimiter)
-        Call sub各項目定義変換処理(strData, 3)
+        Call sub各項目定義変換処理(strData, C_店舗)
         '大分類
         strData = Split(mXml画面定義.Xml大分類, Delimiter)
-        Call sub各項目定義変換処理(strData, 4)
+        Call sub各項目定義変換処理(strData, C_大分類)
         '分類
         strData = Split(mXml画面定義.Xml分類, Delimiter)
-        Call sub各項目定義変換処理(strData, 5)
+        Call sub各項目定義変換処理(strData, C_分類)
         '部門
         strData = Split(mXml画面定義.Xml部門, Delimiter)
-        Call sub各項目定義変換処理(strData, 6)
+        Call sub各項目定義変換処理(strData, C_部門)
         '仕入
         strData = Split(mXml画面定義.Xml仕入, Delimiter)
-        Call sub各項目定義変換処理(strData, 7)
+        Call sub各項目定義変換処理(strData, C_仕入)
         'メーカー
         strData = Split(mXml画面定義.Xmlメーカー, Delimiter)
-        Call sub各項目定義変換処理(strData, 8)
+        Call sub各項目定義変換処理(strData, C_メーカー)
         'クラス
         strData = Split(mXml画面定義.Xmlクラス, Delimiter)
-        Call sub各項目定義変換処理(strData, 9)
+        Call sub各項目定義変換処理(strData, C_クラス)
         '商品
         strData = Split(mXml画面定義.Xml商品, Delimiter)
-        ' The index passed here must be the slot that sub画面初期化 reads for the same item. Literal
-        ' numbers and C_ constants share one gudt項目Data array.
+        ' The index passed here must be the slot that sub画面初期化 reads for the same item.
         Call sub各項目定義変換処理(strData, C_商品)
         '担当
         strData = Split(mXml画面定義.Xml担当, Delimiter)
-        Call sub各項目定義変換処理(strData, 11)
+        Call sub各項目定義変換処理(strData, C_担当)
         '顧客
         strData = Split(mXml画面定義.Xml顧客, Delimiter)
-        Call sub各項目定義変換処理(strData, 12)
+        Call sub各項目定義変換処理(strData, C_顧客)
         '客層
         strData = Split(mXml画面定義.Xml客層, Delimiter)
-        Call sub各項目定義変換処理(strData, 13)
+        Call sub各項目定義変換処理(strData, C_客層)
         '酒級
         strData = Split(mXml画面定義.Xml酒級, Delimiter)
         Call sub各項目定義変換処理(strData, C_酒級)
@@ -375,10 +374,10 @@ Partial Public Class mFrmKMF_Out
         Call sub各項目定義変換処理(strData, C_レジ番号)
         '棚番号
         strData = Split(mXml画面定義.Xml棚番号, Delimiter)
-        Call sub各項目定義変換処理(strData, 16)
+        Call sub各項目定義変換処理(strData, C_棚番号)
         '端末番号
         strData = Split(mXml画面定義.Xml端末番号, Delimiter)
-        Call sub各項目定義変換処理(strData, 17)
+        Call sub各項目定義変換処理(strData, C_端末番号)
         '区分
         strData = Split(mXml画面定義.Xml区分, Delimiter)
         Call sub各項目定義変換処理(strData, C_区分)
@@ -393,7 +392,7 @@ Partial Public Class mFrmKMF_Out
         Call sub各項目定義変換処理(strData, C_特売)
         '委託
         strData = Split(mXml画面定義.Xml委託, Delimiter)
-        Call sub各項目定義変換処理(strData, 22)
+        Call sub各項目定義変換処理(strData, C_委託)
         '移動先店舗
         strData = Split(mXml画面定義.Xml移動先店舗, Delimiter)
         Call sub各項目定義変換処理(strData, C_移動先店舗)
@@ -428,10 +427,10 @@ Partial Public Class mFrmKMF_Out
         'ラジオボタン１
         Dim str() As String
         str = Split(mXml画面定義.Xmlラジオボタン1, Delimiter)
-        subラジオボタン定義変換処理(str, 1)
+        subラジオボタン定義変換処理(str, C_ラジオボタン1)
         'ラジオボタン2
         str = Split(mXml画面定義.Xmlラジオボタン2, Delimiter)
-        subラジオボタン定義変換処理(str, 2)
+        subラジオボタン定義変換処理(str, C_ラジオボタン2)
     End Sub
 #End Region
 

@@ -33,18 +33,17 @@ Partial Public Class mFrmKMF_Out
                 .mintTabStop = CInt(strData(7))
                 .mintHome = CInt(strData(8))
                 .mintOrder = CInt(strData(9))
-                ' The constants act only as column numbers here: 10, 14, 15 and 18.
-                .mintNoteFlag = CInt(strData(C_商品))
+                .mintNoteFlag = CInt(strData(10))
                 .mstrNoteContents = strData(11)
                 .mintToTxtFlag = CInt(strData(12))
                 ' The range limits use CLng rather than CInt, so values above Integer range are
                 ' accepted.
                 .mlngInitFrom = CLng(strData(13))
-                .mlngInitTo = CLng(strData(C_酒級))
-                .mintNnsMaxByte = CInt(strData(C_レジ番号))
+                .mlngInitTo = CLng(strData(14))
+                .mintNnsMaxByte = CInt(strData(15))
                 .mintCopyFlag = CInt(strData(16))
                 .mstrMemo1 = (strData(17))
-                .mstrMemo2 = strData(C_区分)
+                .mstrMemo2 = strData(18)
             Else
                 ' Only the flag is reset; the slot's other members keep their earlier values.
                 .mintFlag = 0

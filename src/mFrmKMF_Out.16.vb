@@ -18,7 +18,7 @@ Partial Public Class mFrmKMF_Out
 
         ' Entry 0 of gudt項目Data holds only the window title; the filter items start at index 1.
         ' RTrim strips only trailing spaces.
-        gHeaderTitle = RTrim(gudt項目Data(0).mstrMemo1) 'View画面のタイトルバー
+        gHeaderTitle = RTrim(gudt項目Data(C_タイトル).mstrMemo1) 'View画面のタイトルバー
 
         ' The start value is set high and the end value low, so the first shown control replaces
         ' both. Both must be reset here because the same fields also collect the option group
@@ -38,7 +38,7 @@ Partial Public Class mFrmKMF_Out
                     ' Items 1, 2 and 10 to 30 have text boxes only. Items 3 to 9 also carry a
                     ' combo box on each side, placed at C_Left_FrCm and C_Left_ToCm on the same
                     ' row.
-                    Case 1
+                    Case C_日付
                         '日付--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         ' Every control on the row is placed as an offset from the record's
@@ -130,8 +130,8 @@ Partial Public Class mFrmKMF_Out
 
                         ' From and To carry the same Tag, so either box identifies the same item.
                         ' In this item the Tag equals the Case number.
-                        txt01日付From.Tag = 1 'テキストボックスの種別を保存
-                        txt01日付To.Tag = 1 'テキストボックスの種別を保存
+                        txt01日付From.Tag = C_日付 'テキストボックスの種別を保存
+                        txt01日付To.Tag = C_日付 'テキストボックスの種別を保存
 
                         ' Only the From box is measured, since every other control on the row
                         ' shares its Top; the note label below the row is not counted. For
@@ -145,7 +145,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt01日付From.Top + txt01日付From.Height
                         End If
                         '--------------------------------------------------
-                    Case 2
+                    Case C_時間
                         '時間--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl02時間.Left = .mintPosX
@@ -204,8 +204,8 @@ Partial Public Class mFrmKMF_Out
                         txt02時間To.NnsMaxByte = .mintNnsMaxByte
                         txt02時間From.MaxLength = .mintNnsMaxByte
                         txt02時間To.MaxLength = .mintNnsMaxByte
-                        txt02時間From.Tag = 2 'テキストボックスの種別を保存
-                        txt02時間To.Tag = 2 'テキストボックスの種別を保存
+                        txt02時間From.Tag = C_時間 'テキストボックスの種別を保存
+                        txt02時間To.Tag = C_時間 'テキストボックスの種別を保存
 
                         If intStartLine > txt02時間From.Top Then
                             intStartLine = txt02時間From.Top
@@ -214,7 +214,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt02時間From.Top + txt02時間From.Height
                         End If
                         '--------------------------------------------------
-                    Case 3
+                    Case C_店舗
                         '店舗--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl03店舗.Left = .mintPosX
@@ -324,8 +324,8 @@ Partial Public Class mFrmKMF_Out
                         cbo03店舗_T.MaxLength = .mintNnsMaxByte
 
                         ' The Tag is set on the text boxes only; the combos carry none.
-                        txt03店舗From.Tag = 3 'テキストボックスの種別を保存
-                        txt03店舗To.Tag = 3 'テキストボックスの種別を保存
+                        txt03店舗From.Tag = C_店舗 'テキストボックスの種別を保存
+                        txt03店舗To.Tag = C_店舗 'テキストボックスの種別を保存
                         If intStartLine > txt03店舗From.Top Then
                             intStartLine = txt03店舗From.Top
                         End If
@@ -333,7 +333,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt03店舗From.Top + txt03店舗From.Height
                         End If
                         '--------------------------------------------------
-                    Case 4
+                    Case C_大分類
                         '大分類--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl04大分類.Left = .mintPosX
@@ -421,8 +421,8 @@ Partial Public Class mFrmKMF_Out
                         cbo04大分類_F.MaxLength = .mintNnsMaxByte
                         txt04大分類To.MaxLength = .mintNnsMaxByte
                         cbo04大分類_T.MaxLength = .mintNnsMaxByte
-                        txt04大分類From.Tag = 4 'テキストボックスの種別を保存
-                        txt04大分類To.Tag = 4 'テキストボックスの種別を保存
+                        txt04大分類From.Tag = C_大分類 'テキストボックスの種別を保存
+                        txt04大分類To.Tag = C_大分類 'テキストボックスの種別を保存
                         If intStartLine > txt04大分類From.Top Then
                             intStartLine = txt04大分類From.Top
                         End If
@@ -430,7 +430,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt04大分類From.Top + txt04大分類From.Height
                         End If
                         '--------------------------------------------------
-                    Case 5
+                    Case C_分類
                         '分類--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl05分類.Left = .mintPosX
@@ -514,8 +514,8 @@ Partial Public Class mFrmKMF_Out
                         cbo05分類_F.MaxLength = .mintNnsMaxByte
                         txt05分類To.MaxLength = .mintNnsMaxByte
                         cbo05分類_T.MaxLength = .mintNnsMaxByte
-                        txt05分類From.Tag = 5 'テキストボックスの種別を保存
-                        txt05分類To.Tag = 5 'テキストボックスの種別を保存
+                        txt05分類From.Tag = C_分類 'テキストボックスの種別を保存
+                        txt05分類To.Tag = C_分類 'テキストボックスの種別を保存
                         If intStartLine > txt05分類From.Top Then
                             intStartLine = txt05分類From.Top
                         End If
@@ -523,7 +523,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt05分類From.Top + txt05分類From.Height
                         End If
                         '--------------------------------------------------
-                    Case 6
+                    Case C_部門
                         '部門--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl06部門.Left = .mintPosX
@@ -608,8 +608,8 @@ Partial Public Class mFrmKMF_Out
                         cbo06部門_F.MaxLength = .mintNnsMaxByte
                         txt06部門To.MaxLength = .mintNnsMaxByte
                         cbo06部門_T.MaxLength = .mintNnsMaxByte
-                        txt06部門From.Tag = 6 'テキストボックスの種別を保存
-                        txt06部門To.Tag = 6 'テキストボックスの種別を保存
+                        txt06部門From.Tag = C_部門 'テキストボックスの種別を保存
+                        txt06部門To.Tag = C_部門 'テキストボックスの種別を保存
                         If intStartLine > txt06部門From.Top Then
                             intStartLine = txt06部門From.Top
                         End If
@@ -617,7 +617,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt06部門From.Top + txt06部門From.Height
                         End If
                         '--------------------------------------------------
-                    Case 7
+                    Case C_仕入
                         '仕入先--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl07仕入.Left = .mintPosX
@@ -696,8 +696,8 @@ Partial Public Class mFrmKMF_Out
                         cbo07仕入_F.MaxLength = .mintNnsMaxByte
                         txt07仕入To.MaxLength = .mintNnsMaxByte
                         cbo07仕入_T.MaxLength = .mintNnsMaxByte
-                        txt07仕入From.Tag = 7 'テキストボックスの種別を保存
-                        txt07仕入To.Tag = 7 'テキストボックスの種別を保存
+                        txt07仕入From.Tag = C_仕入 'テキストボックスの種別を保存
+                        txt07仕入To.Tag = C_仕入 'テキストボックスの種別を保存
                         If intStartLine > txt07仕入From.Top Then
                             intStartLine = txt07仕入From.Top
                         End If
@@ -705,7 +705,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt07仕入From.Top + txt07仕入From.Height
                         End If
                         '--------------------------------------------------
-                    Case 8
+                    Case C_メーカー
                         'メーカー--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl08メーカー.Left = .mintPosX
@@ -789,8 +789,8 @@ Partial Public Class mFrmKMF_Out
                         cbo08メーカー_F.MaxLength = .mintNnsMaxByte
                         txt08メーカーTo.MaxLength = .mintNnsMaxByte
                         cbo08メーカー_T.MaxLength = .mintNnsMaxByte
-                        txt08メーカーFrom.Tag = 8 'テキストボックスの種別を保存
-                        txt08メーカーTo.Tag = 8 'テキストボックスの種別を保存
+                        txt08メーカーFrom.Tag = C_メーカー 'テキストボックスの種別を保存
+                        txt08メーカーTo.Tag = C_メーカー 'テキストボックスの種別を保存
                         If intStartLine > txt08メーカーFrom.Top Then
                             intStartLine = txt08メーカーFrom.Top
                         End If
@@ -798,7 +798,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt08メーカーFrom.Top + txt08メーカーFrom.Height
                         End If
                         '--------------------------------------------------
-                    Case 9
+                    Case C_クラス
                         'クラス--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl09クラス.Left = .mintPosX
@@ -884,8 +884,8 @@ Partial Public Class mFrmKMF_Out
                         cbo09クラス_F.MaxLength = .mintNnsMaxByte
                         txt09クラスTo.MaxLength = .mintNnsMaxByte
                         cbo09クラス_T.MaxLength = .mintNnsMaxByte
-                        txt09クラスFrom.Tag = 9 'テキストボックスの種別を保存
-                        txt09クラスTo.Tag = 9 'テキストボックスの種別を保存
+                        txt09クラスFrom.Tag = C_クラス 'テキストボックスの種別を保存
+                        txt09クラスTo.Tag = C_クラス 'テキストボックスの種別を保存
                         If intStartLine > txt09クラスFrom.Top Then
                             intStartLine = txt09クラスFrom.Top
                         End If
@@ -893,7 +893,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt09クラスFrom.Top + txt09クラスFrom.Height
                         End If
                         '--------------------------------------------------
-                    Case 10
+                    Case C_商品
                         '商品--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl10商品.Left = .mintPosX
@@ -958,9 +958,6 @@ Partial Public Class mFrmKMF_Out
                         txt10商品To.NnsMaxByte = .mintNnsMaxByte
                         txt10商品From.MaxLength = .mintNnsMaxByte
                         txt10商品To.MaxLength = .mintNnsMaxByte
-                        ' The Tag here comes from the constant C_商品 rather than the Case number.
-                        ' Items 14, 15, 18 to 21 and 23 to 30 do the same with their own
-                        ' constants.
                         txt10商品From.Tag = C_商品 'テキストボックスの種別を保存
                         txt10商品To.Tag = C_商品 'テキストボックスの種別を保存
                         If intStartLine > txt10商品From.Top Then
@@ -970,7 +967,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt10商品From.Top + txt10商品From.Height
                         End If
                         '--------------------------------------------------
-                    Case 11
+                    Case C_担当
                         '担当者--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl11担当.Left = .mintPosX
@@ -1036,8 +1033,8 @@ Partial Public Class mFrmKMF_Out
                         txt11担当To.NnsMaxByte = .mintNnsMaxByte
                         txt11担当From.MaxLength = .mintNnsMaxByte
                         txt11担当To.MaxLength = .mintNnsMaxByte
-                        txt11担当From.Tag = 11 'テキストボックスの種別を保存
-                        txt11担当To.Tag = 11 'テキストボックスの種別を保存
+                        txt11担当From.Tag = C_担当 'テキストボックスの種別を保存
+                        txt11担当To.Tag = C_担当 'テキストボックスの種別を保存
                         If intStartLine > txt11担当From.Top Then
                             intStartLine = txt11担当From.Top
                         End If
@@ -1045,7 +1042,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt11担当From.Top + txt11担当From.Height
                         End If
                         '--------------------------------------------------
-                    Case 12
+                    Case C_顧客
                         '顧客--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl12顧客.Left = .mintPosX
@@ -1108,8 +1105,8 @@ Partial Public Class mFrmKMF_Out
                         txt12顧客To.NnsMaxByte = .mintNnsMaxByte
                         txt12顧客From.MaxLength = .mintNnsMaxByte
                         txt12顧客To.MaxLength = .mintNnsMaxByte
-                        txt12顧客From.Tag = 12 'テキストボックスの種別を保存
-                        txt12顧客To.Tag = 12 'テキストボックスの種別を保存
+                        txt12顧客From.Tag = C_顧客 'テキストボックスの種別を保存
+                        txt12顧客To.Tag = C_顧客 'テキストボックスの種別を保存
                         If intStartLine > txt12顧客From.Top Then
                             intStartLine = txt12顧客From.Top
                         End If
@@ -1117,7 +1114,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt12顧客From.Top + txt12顧客From.Height
                         End If
                         '--------------------------------------------------
-                    Case 13
+                    Case C_客層
                         '客層--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl13客層.Left = .mintPosX
@@ -1180,8 +1177,8 @@ Partial Public Class mFrmKMF_Out
                         txt13客層To.NnsMaxByte = .mintNnsMaxByte
                         txt13客層From.MaxLength = .mintNnsMaxByte
                         txt13客層To.MaxLength = .mintNnsMaxByte
-                        txt13客層From.Tag = 13 'テキストボックスの種別を保存
-                        txt13客層To.Tag = 13 'テキストボックスの種別を保存
+                        txt13客層From.Tag = C_客層 'テキストボックスの種別を保存
+                        txt13客層To.Tag = C_客層 'テキストボックスの種別を保存
                         If intStartLine > txt13客層From.Top Then
                             intStartLine = txt13客層From.Top
                         End If
@@ -1189,7 +1186,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt13客層From.Top + txt13客層From.Height
                         End If
                         '--------------------------------------------------
-                    Case 14
+                    Case C_酒級
                         '酒級--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl14酒級.Left = .mintPosX
@@ -1261,7 +1258,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt14酒級From.Top + txt14酒級From.Height
                         End If
                         '--------------------------------------------------
-                    Case 15
+                    Case C_レジ番号
                         'レジ番号--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl15レジ番号.Left = .mintPosX
@@ -1334,7 +1331,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt15レジ番号From.Top + txt15レジ番号From.Height
                         End If
                         '--------------------------------------------------
-                    Case 16
+                    Case C_棚番号
                         '棚番号--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl16棚番号.Left = .mintPosX
@@ -1397,8 +1394,8 @@ Partial Public Class mFrmKMF_Out
                         txt16棚番号To.NnsMaxByte = .mintNnsMaxByte
                         txt16棚番号From.MaxLength = .mintNnsMaxByte
                         txt16棚番号To.MaxLength = .mintNnsMaxByte
-                        txt16棚番号From.Tag = 16 'テキストボックスの種別を保存
-                        txt16棚番号To.Tag = 16 'テキストボックスの種別を保存
+                        txt16棚番号From.Tag = C_棚番号 'テキストボックスの種別を保存
+                        txt16棚番号To.Tag = C_棚番号 'テキストボックスの種別を保存
                         If intStartLine > txt16棚番号From.Top Then
                             intStartLine = txt16棚番号From.Top
                         End If
@@ -1406,7 +1403,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt16棚番号From.Top + txt16棚番号From.Height
                         End If
                         '--------------------------------------------------
-                    Case 17
+                    Case C_端末番号
                         '端末番号--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl17端末番号.Left = .mintPosX
@@ -1469,8 +1466,8 @@ Partial Public Class mFrmKMF_Out
                         txt17端末番号To.NnsMaxByte = .mintNnsMaxByte
                         txt17端末番号From.MaxLength = .mintNnsMaxByte
                         txt17端末番号To.MaxLength = .mintNnsMaxByte
-                        txt17端末番号From.Tag = 17 'テキストボックスの種別を保存
-                        txt17端末番号To.Tag = 17 'テキストボックスの種別を保存
+                        txt17端末番号From.Tag = C_端末番号 'テキストボックスの種別を保存
+                        txt17端末番号To.Tag = C_端末番号 'テキストボックスの種別を保存
                         If intStartLine > txt17端末番号From.Top Then
                             intStartLine = txt17端末番号From.Top
                         End If
@@ -1478,7 +1475,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt17端末番号From.Top + txt17端末番号From.Height
                         End If
                         '--------------------------------------------------
-                    Case 18
+                    Case C_区分
                         '区分--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl18区分.Left = .mintPosX
@@ -1550,7 +1547,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt18区分From.Top + txt18区分From.Height
                         End If
                         '--------------------------------------------------
-                    Case 19
+                    Case C_振替区分
                         '振替区分--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl19振替区分.Left = .mintPosX
@@ -1622,7 +1619,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt19振替区分From.Top + txt19振替区分From.Height
                         End If
                         '--------------------------------------------------
-                    Case 20
+                    Case C_伝票番号
                         '伝票番号--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl20伝票番号.Left = .mintPosX
@@ -1694,7 +1691,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt20伝票番号From.Top + txt20伝票番号From.Height
                         End If
                         '--------------------------------------------------
-                    Case 21
+                    Case C_特売
                         '特売表示--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl21特売.Left = .mintPosX
@@ -1766,7 +1763,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt21特売From.Top + txt21特売From.Height
                         End If
                         '--------------------------------------------------
-                    Case 22
+                    Case C_委託
                         '委託--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl22委託.Left = .mintPosX
@@ -1829,8 +1826,8 @@ Partial Public Class mFrmKMF_Out
                         txt22委託To.NnsMaxByte = .mintNnsMaxByte
                         txt22委託From.MaxLength = .mintNnsMaxByte
                         txt22委託To.MaxLength = .mintNnsMaxByte
-                        txt22委託From.Tag = 22 'テキストボックスの種別を保存
-                        txt22委託To.Tag = 22 'テキストボックスの種別を保存
+                        txt22委託From.Tag = C_委託 'テキストボックスの種別を保存
+                        txt22委託To.Tag = C_委託 'テキストボックスの種別を保存
                         If intStartLine > txt22委託From.Top Then
                             intStartLine = txt22委託From.Top
                         End If
@@ -1838,7 +1835,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt22委託From.Top + txt22委託From.Height
                         End If
                         '--------------------------------------------------
-                    Case 23
+                    Case C_移動先店舗
                         '移動先店舗--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl23移動先店舗.Left = .mintPosX
@@ -1910,7 +1907,7 @@ Partial Public Class mFrmKMF_Out
                             intEndLine = txt23移動先店舗From.Top + txt23移動先店舗From.Height
                         End If
                         '--------------------------------------------------
-                    Case 24
+                    Case C_年月
                         '年月--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl24年月.Left = .mintPosX
@@ -1983,7 +1980,7 @@ Partial Public Class mFrmKMF_Out
 
                         End If
                         '--------------------------------------------------
-                    Case 25
+                    Case C_伝票日付
                         '伝票日付--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl25伝票日付.Left = .mintPosX
@@ -2058,7 +2055,7 @@ Partial Public Class mFrmKMF_Out
 
                         End If
                         '--------------------------------------------------
-                    Case 26
+                    Case C_入荷日付
                         '入荷日付--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl26入荷日付.Left = .mintPosX
@@ -2131,7 +2128,7 @@ Partial Public Class mFrmKMF_Out
 
                         End If
                         '--------------------------------------------------
-                    Case 27
+                    Case C_発注日付
                         '発注日付--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl27発注日付.Left = .mintPosX
@@ -2204,7 +2201,7 @@ Partial Public Class mFrmKMF_Out
 
                         End If
                         '--------------------------------------------------
-                    Case 28 'ダミー1--------------------------------------------------
+                    Case C_ダミー1 'ダミー1--------------------------------------------------
                         ' Any mintFlag other than 1 skips the whole item, 0 and negative values
                         ' included, and leaves its controls as they were.
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
@@ -2283,7 +2280,7 @@ Partial Public Class mFrmKMF_Out
 
                         End If
                         '--------------------------------------------------
-                    Case 29 'ダミー2
+                    Case C_ダミー2 'ダミー2
                         '--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl29ダミー2.Left = .mintPosX
@@ -2365,7 +2362,7 @@ Partial Public Class mFrmKMF_Out
                         ' so the From name label of this item never shows.
                         lbl29ダミー2NmFrom.Visible = False
                         '--------------------------------------------------
-                    Case 30
+                    Case C_ダミー3
                         'ダミー3--------------------------------------------------
                         If .mintFlag <> 1 Then Continue For '項目を表示しない
                         lbl30ダミー3.Left = .mintPosX
@@ -2449,7 +2446,7 @@ Partial Public Class mFrmKMF_Out
             ' read here.
             With gudtラジオボタン項目Data(s)
                 Select Case s
-                    Case 1
+                    Case C_ラジオボタン1
                         ' A group whose flag is not 1 keeps its earlier state, and its area is not
                         ' counted in the panel size.
                         If .mintFlag = 1 Then
@@ -2500,7 +2497,7 @@ Partial Public Class mFrmKMF_Out
                                 intEndLine = gbxMain1.Top + gbxMain1.Height
                             End If
                         End If
-                    Case 2
+                    Case C_ラジオボタン2
                         If .mintFlag = 1 Then
                             gbxMain2.Text = .mstrGbxNm
                             gbxMain2.Visible = True

@@ -27,7 +27,7 @@ Partial Public Class mFrmKMF_Out
             ' Example: combo Left 120, Width 200, textbox Left 40 gives width (120 - 40) + 200 =
             ' 280, so the right edge stays at 320.
             .SetBounds(txt06部門From.Left, .Top, (intSaveBumonLeft - txt06部門From.Left) + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
     Private Sub cbo06部門_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo06部門_F.DropDownClosed
@@ -59,7 +59,7 @@ Partial Public Class mFrmKMF_Out
             intSaveBumonLeft = .Left
             intSaveBumonSize = .Width
             .SetBounds(txt06部門To.Left, .Top, (intSaveBumonLeft - txt06部門To.Left) + .Size.Width, .Height)
-            .MaxDropDownItems = C_商品
+            .MaxDropDownItems = 10
         End With
     End Sub
     Private Sub cbo06部門_T_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo06部門_T.DropDownClosed

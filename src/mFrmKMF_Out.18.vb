@@ -10,10 +10,10 @@ Partial Public Class mFrmKMF_Out
     Private Sub subChangeState(ByVal intState As Integer)
         Select Case intState
             Case 1
-                Fkey(5) = True
-                Fkey(6) = True
-                Fkey(7) = True
-                Fkey(8) = True
+                Fkey(F印刷) = True
+                Fkey(F即印刷) = True
+                Fkey(FＰＤＦ) = True
+                Fkey(FＣＳＶ) = True
                 subFkey_Function()
         End Select
     End Sub
@@ -36,16 +36,16 @@ Partial Public Class mFrmKMF_Out
         Dim conActive As Control = Me.ActiveControl
 
         Select Case Index
-            Case 3, C_移動先店舗 : strTable = "TENPO"
-            Case 4 : strTable = "DBNRI"
-            Case 5 : strTable = "BUNRI"
-            Case 6 : strTable = "BUMON"
-            Case 7 : strTable = "SIIRE"
-            Case 8 : strTable = "MAKER"
-            Case 9 : strTable = "CLASS"
+            Case C_店舗, C_移動先店舗 : strTable = "TENPO"
+            Case C_大分類 : strTable = "DBNRI"
+            Case C_分類 : strTable = "BUNRI"
+            Case C_部門 : strTable = "BUMON"
+            Case C_仕入 : strTable = "SIIRE"
+            Case C_メーカー : strTable = "MAKER"
+            Case C_クラス : strTable = "CLASS"
             Case C_商品 : strTable = "SYOHN"
-            Case 11 : strTable = "TANTO"
-            Case 12 : strTable = "KMF" : strCdColumn = "CCD"
+            Case C_担当 : strTable = "TANTO"
+            Case C_顧客 : strTable = "KMF" : strCdColumn = "CCD"
             Case C_レジ番号 : strTable = "REGMF"
             Case Else : Exit Sub
         End Select
@@ -128,13 +128,13 @@ Partial Public Class mFrmKMF_Out
                         swCSV.WriteLine(String.Join(",", strLine))
                     Next
                 End Using
-                intMsg = C_ダミー2
+                intMsg = 29
             Case 1 'キャンセル
-                intMsg = C_特売
+                intMsg = 21
             Case 2 '再試行
-                intMsg = C_移動先店舗
+                intMsg = 23
             Case Else
-                intMsg = C_伝票番号
+                intMsg = 20
         End Select
         If gobjCommDB.FncGET_MSG(intMsg, intMsg) Then
             CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1

@@ -26,7 +26,7 @@ Partial Public Class mFrmKMF_Out
     ''' <summary>
     ''' Upper bound is 24, giving 25 flags at indices 0 to 24.
     ''' </summary>
-    Private Fkey(C_伝票日付 - 1) As Boolean
+    Private Fkey(24) As Boolean
 
     Private mconCONTROL As Control = New Control
 

@@ -201,30 +201,30 @@ Partial Public Class mFrmKMF_Out
         ' Mono raises Shown even for a form that Load has closed.
         If Me.IsDisposed Then Exit Sub
         ' Slots 1 to 30 hold the From boxes and slots 31 to 60 the To boxes. The To box for item n
-        ' sits at n + 30, so any named constant used as an index must match that position.
-        cntTextBox(1) = txt01日付From
-        cntTextBox(2) = txt02時間From
-        cntTextBox(3) = txt03店舗From
+        ' sits at n + 30.
+        cntTextBox(C_日付) = txt01日付From
+        cntTextBox(C_時間) = txt02時間From
+        cntTextBox(C_店舗) = txt03店舗From
 
-        cntTextBox(4) = txt04大分類From
-        cntTextBox(5) = txt05分類From
-        cntTextBox(6) = txt06部門From
-        cntTextBox(7) = txt07仕入From
-        cntTextBox(8) = txt08メーカーFrom
-        cntTextBox(9) = txt09クラスFrom
+        cntTextBox(C_大分類) = txt04大分類From
+        cntTextBox(C_分類) = txt05分類From
+        cntTextBox(C_部門) = txt06部門From
+        cntTextBox(C_仕入) = txt07仕入From
+        cntTextBox(C_メーカー) = txt08メーカーFrom
+        cntTextBox(C_クラス) = txt09クラスFrom
         cntTextBox(C_商品) = txt10商品From
-        cntTextBox(11) = txt11担当From
-        cntTextBox(12) = txt12顧客From
-        cntTextBox(13) = txt13客層From
+        cntTextBox(C_担当) = txt11担当From
+        cntTextBox(C_顧客) = txt12顧客From
+        cntTextBox(C_客層) = txt13客層From
         cntTextBox(C_酒級) = txt14酒級From
         cntTextBox(C_レジ番号) = txt15レジ番号From
-        cntTextBox(16) = txt16棚番号From
-        cntTextBox(17) = txt17端末番号From
+        cntTextBox(C_棚番号) = txt16棚番号From
+        cntTextBox(C_端末番号) = txt17端末番号From
         cntTextBox(C_区分) = txt18区分From
         cntTextBox(C_振替区分) = txt19振替区分From
         cntTextBox(C_伝票番号) = txt20伝票番号From
         cntTextBox(C_特売) = txt21特売From
-        cntTextBox(22) = txt22委託From
+        cntTextBox(C_委託) = txt22委託From
         cntTextBox(C_移動先店舗) = txt23移動先店舗From
         cntTextBox(C_年月) = txt24年月From
         cntTextBox(C_伝票日付) = txt25伝票日付From
@@ -236,13 +236,13 @@ Partial Public Class mFrmKMF_Out
 
         cntTextBox(31) = txt01日付To
         cntTextBox(32) = txt02時間To
-        cntTextBox(C_発注_T) = txt03店舗To
-        cntTextBox(C_売上_T) = txt04大分類To
+        cntTextBox(33) = txt03店舗To
+        cntTextBox(34) = txt04大分類To
         cntTextBox(35) = txt05分類To
-        cntTextBox(C_仕入_T) = txt06部門To
+        cntTextBox(36) = txt06部門To
         cntTextBox(37) = txt07仕入To
-        cntTextBox(C_移動_T) = txt08メーカーTo
-        cntTextBox(C_棚卸_T) = txt09クラスTo
+        cntTextBox(38) = txt08メーカーTo
+        cntTextBox(39) = txt09クラスTo
         cntTextBox(40) = txt10商品To
         cntTextBox(41) = txt11担当To
         cntTextBox(42) = txt12顧客To
@@ -277,66 +277,66 @@ Partial Public Class mFrmKMF_Out
         'ファンクション設定
         mcntFP_Init()
         mcntFPintF_FUNC(0) = True
-        mcntFPintF_FUNC(1) = True
-        mcntFPstrL_NAME(1) = "F" & CStr(1)
-        mcntFPstrB_NAME(1) = "終了"
-        mcntFPcolBColor(1) = Color.LightCoral
-        mcntFPcolFColor(1) = Color.Black
-        mcntFPintF_FUNC(3) = False
-        mcntFPstrL_NAME(3) = "F" & CStr(3)
-        mcntFPstrB_NAME(3) = "中止"
-        mcntFPcolBColor(3) = Color.LightPink
-        mcntFPcolFColor(3) = Color.Red
-        mcntFPintF_FUNC(5) = True
-        mcntFPstrL_NAME(5) = "F" & CStr(5)
-        mcntFPstrB_NAME(5) = "表示"
-        mcntFPcolBColor(5) = gcolB表示
-        mcntFPcolFColor(5) = gcolF表示
-        mcntFPintF_FUNC(6) = True
-        mcntFPstrL_NAME(6) = "F" & CStr(6)
-        mcntFPstrB_NAME(6) = "即印字"
-        mcntFPcolBColor(6) = gcolB即印字
-        mcntFPcolFColor(6) = gcolF即印字
-        mcntFPintF_FUNC(7) = True
-        mcntFPstrL_NAME(7) = "F" & CStr(7)
-        mcntFPstrB_NAME(7) = "ＰＤＦ"
-        mcntFPcolBColor(7) = gcolBＰＤＦ
-        mcntFPcolFColor(7) = gcolFＰＤＦ
-        mcntFPintF_FUNC(8) = True
-        mcntFPstrL_NAME(8) = "F" & CStr(8)
-        mcntFPstrB_NAME(8) = "ＣＳＶ"
-        mcntFPcolBColor(8) = gcolBＣＳＶ
-        mcntFPcolFColor(8) = gcolFＣＳＶ
+        mcntFPintF_FUNC(F終了) = True
+        mcntFPstrL_NAME(F終了) = "F" & CStr(1)
+        mcntFPstrB_NAME(F終了) = "終了"
+        mcntFPcolBColor(F終了) = Color.LightCoral
+        mcntFPcolFColor(F終了) = Color.Black
+        mcntFPintF_FUNC(F中止) = False
+        mcntFPstrL_NAME(F中止) = "F" & CStr(3)
+        mcntFPstrB_NAME(F中止) = "中止"
+        mcntFPcolBColor(F中止) = Color.LightPink
+        mcntFPcolFColor(F中止) = Color.Red
+        mcntFPintF_FUNC(F印刷) = True
+        mcntFPstrL_NAME(F印刷) = "F" & CStr(5)
+        mcntFPstrB_NAME(F印刷) = "表示"
+        mcntFPcolBColor(F印刷) = gcolB表示
+        mcntFPcolFColor(F印刷) = gcolF表示
+        mcntFPintF_FUNC(F即印刷) = True
+        mcntFPstrL_NAME(F即印刷) = "F" & CStr(6)
+        mcntFPstrB_NAME(F即印刷) = "即印字"
+        mcntFPcolBColor(F即印刷) = gcolB即印字
+        mcntFPcolFColor(F即印刷) = gcolF即印字
+        mcntFPintF_FUNC(FＰＤＦ) = True
+        mcntFPstrL_NAME(FＰＤＦ) = "F" & CStr(7)
+        mcntFPstrB_NAME(FＰＤＦ) = "ＰＤＦ"
+        mcntFPcolBColor(FＰＤＦ) = gcolBＰＤＦ
+        mcntFPcolFColor(FＰＤＦ) = gcolFＰＤＦ
+        mcntFPintF_FUNC(FＣＳＶ) = True
+        mcntFPstrL_NAME(FＣＳＶ) = "F" & CStr(8)
+        mcntFPstrB_NAME(FＣＳＶ) = "ＣＳＶ"
+        mcntFPcolBColor(FＣＳＶ) = gcolBＣＳＶ
+        mcntFPcolFColor(FＣＳＶ) = gcolFＣＳＶ
 
 
-        mcntFPintF_FUNC(11) = True
-        mcntFPstrL_NAME(11) = "F" & CStr(11)
-        mcntFPstrB_NAME(11) = "検索"
-        mcntFPcolBColor(11) = Color.LightGray
+        mcntFPintF_FUNC(F検索) = True
+        mcntFPstrL_NAME(F検索) = "F" & CStr(11)
+        mcntFPstrB_NAME(F検索) = "検索"
+        mcntFPcolBColor(F検索) = Color.LightGray
 
-        mcntFPcolFColor(11) = Color.Black
-        mcntFPintF_FUNC(12) = False
-        mcntFPstrL_NAME(12) = "F" & CStr(12)
-        mcntFPstrB_NAME(12) = "選択"
-        mcntFPcolBColor(12) = Color.WhiteSmoke
-        mcntFPcolFColor(12) = Color.DarkGreen
+        mcntFPcolFColor(F検索) = Color.Black
+        mcntFPintF_FUNC(F選択) = False
+        mcntFPstrL_NAME(F選択) = "F" & CStr(12)
+        mcntFPstrB_NAME(F選択) = "選択"
+        mcntFPcolBColor(F選択) = Color.WhiteSmoke
+        mcntFPcolFColor(F選択) = Color.DarkGreen
 
-        mcntFPintF_FUNC(13) = False
-        mcntFPstrL_NAME(13) = "F" & CStr(1)
-        mcntFPstrB_NAME(13) = "担当者"
-        mcntFPcolBColor(13) = Color.LightGray
-        mcntFPcolFColor(13) = Color.Black
+        mcntFPintF_FUNC(F担当) = False
+        mcntFPstrL_NAME(F担当) = "F" & CStr(1)
+        mcntFPstrB_NAME(F担当) = "担当者"
+        mcntFPcolBColor(F担当) = Color.LightGray
+        mcntFPcolFColor(F担当) = Color.Black
 
-        mcntFPintF_FUNC(17) = False
-        mcntFPstrL_NAME(17) = "F" & CStr(5)
-        mcntFPstrB_NAME(17) = "設定"
-        mcntFPcolBColor(17) = Color.LightGray
-        mcntFPcolFColor(17) = Color.Black
+        mcntFPintF_FUNC(F設定) = False
+        mcntFPstrL_NAME(F設定) = "F" & CStr(5)
+        mcntFPstrB_NAME(F設定) = "設定"
+        mcntFPcolBColor(F設定) = Color.LightGray
+        mcntFPcolFColor(F設定) = Color.Black
 
 
-        ' The enabled state of keys 1 to C_年月 is saved in Fkey, so subFkey_Function can restore it
+        ' The enabled state of keys 1 to 24 is saved in Fkey, so subFkey_Function can restore it
         ' later.
-        For i = 1 To C_年月
+        For i = 1 To 24
             Fkey(i) = mcntFPintF_FUNC(i)
 
         Next
@@ -374,7 +374,7 @@ Partial Public Class mFrmKMF_Out
 
     Private Sub subFkey_Function()
         Dim i As Integer
-        For i = 1 To C_年月
+        For i = 1 To 24
             mcntFPintF_FUNC(i) = Fkey(i)
         Next
         cntsubFP_Disp(1)

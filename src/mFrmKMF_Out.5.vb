@@ -66,13 +66,13 @@ Partial Public Class mFrmKMF_Out
             dgvBody.Visible = False
             ' 新規の場合は中止を無効にする
             If mintInMode = 0 Then
-                Fkey(12) = True
+                Fkey(F選択) = True
             End If
             intRowCount_Disp = gDBTable.Rows.Count
 
             If gDBTable.Rows.Count = 0 Then
-                Fkey(12) = False
-                If gobjCommDB.FncGET_MSG(C_レジ番号, C_レジ番号) = True Then
+                Fkey(F選択) = False
+                If gobjCommDB.FncGET_MSG(15, 15) = True Then
                     MsgBox(gobjCommDB.mstrMsg_1)
                 End If
                 If mintInTenpo = 0 Then
@@ -86,7 +86,7 @@ Partial Public Class mFrmKMF_Out
                 ' Results of 1000 rows or more ask for confirmation. The warning is shown only if
                 ' all three message lookups succeed; otherwise the data loads without asking.
                 If gDBTable.Rows.Count >= 1000 Then
-                    If gobjCommDB.FncGET_MSG(C_区分, C_振替区分) = True Then
+                    If gobjCommDB.FncGET_MSG(18, 19) = True Then
                         Dim msgOut_1 As String
                         Dim msgbuf1 As String
                         Dim msgbuf2 As String
@@ -162,9 +162,9 @@ Partial Public Class mFrmKMF_Out
         If e.KeyCode = Keys.ShiftKey Then Exit Sub
 
         'Cntrol_nameから画面項目インデックス番号をセット
-        If e.KeyCode >= 112 And e.KeyCode <= 135 Then
+        If e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24 Then
 
-            ' KeyCode 112 to 135 are F1 to F24, so subtracting 111 gives the function key number 1
+            ' Keys.F1 to Keys.F24 are 112 to 135, so subtracting 111 gives the function key number 1
             ' to 24 (F12 = 123 gives 12).
             Call CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
 

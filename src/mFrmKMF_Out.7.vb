@@ -8,7 +8,7 @@ Partial Public Class mFrmKMF_Out
     Inherits System.Windows.Forms.Form
 
     Private Sub lbl12顧客_Click(sender As Object, e As EventArgs) Handles lbl12顧客.Click '顧客From　コントロールのラベルがクリックされたら
-        intTag = 12
+        intTag = C_顧客
         ' The From or To box is made active before subHome_Key_Down runs, so the From and To
         ' labels differ only in which box is active.
         Me.ActiveControl = Me.txt12顧客From
@@ -16,7 +16,7 @@ Partial Public Class mFrmKMF_Out
     End Sub
 
     Private Sub lbl12顧客から_Click(sender As Object, e As EventArgs) Handles lbl12顧客から.Click    '顧客To　コントロールのラベルがクリックされたら
-        intTag = 12
+        intTag = C_顧客
         Me.ActiveControl = Me.txt12顧客To
         subHome_Key_Down(intTag)
     End Sub
@@ -193,7 +193,7 @@ Partial Public Class mFrmKMF_Out
             ElseIf Me.txt03店舗From.Text = Nothing Then
                 ' Defaults come from gudt項目Data at the same index as the field number, 3 for
                 ' store.
-                Me.txt03店舗From.Text = gudt項目Data(3).mlngInitFrom
+                Me.txt03店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
                 Me.txt03店舗From.Focus()
                 mblnERR_On = True
             Else
@@ -247,7 +247,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt03店舗To.NnsErrValue = True) Then
             ElseIf Me.txt03店舗To.Text = Nothing Then
-                Me.txt03店舗To.Text = gudt項目Data(3).mlngInitTo
+                Me.txt03店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                 Me.txt03店舗To.Focus()
                 mblnERR_On = True
             Else
@@ -308,7 +308,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt04大分類From.NnsErrValue = True) Then
             ElseIf Me.txt04大分類From.Text = Nothing Then
-                Me.txt04大分類From.Text = gudt項目Data(4).mlngInitFrom
+                Me.txt04大分類From.Text = gudt項目Data(C_大分類).mlngInitFrom
                 Me.txt04大分類From.Focus()
                 mblnERR_On = True
             Else
@@ -353,7 +353,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt04大分類To.NnsErrValue = True) Then
             ElseIf Me.txt04大分類To.Text = Nothing Then
-                Me.txt04大分類To.Text = gudt項目Data(4).mlngInitTo
+                Me.txt04大分類To.Text = gudt項目Data(C_大分類).mlngInitTo
                 Me.txt04大分類To.Focus()
                 mblnERR_On = True
             Else
@@ -412,7 +412,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt05分類From.NnsErrValue = True) Then
             ElseIf Me.txt05分類From.Text = Nothing Then
-                Me.txt05分類From.Text = gudt項目Data(5).mlngInitFrom
+                Me.txt05分類From.Text = gudt項目Data(C_分類).mlngInitFrom
                 Me.txt05分類From.Focus()
                 mblnERR_On = True
             Else
@@ -458,7 +458,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt05分類To.NnsErrValue = True) Then
             ElseIf Me.txt05分類To.Text = Nothing Then
-                Me.txt05分類To.Text = gudt項目Data(5).mlngInitTo
+                Me.txt05分類To.Text = gudt項目Data(C_分類).mlngInitTo
                 Me.txt05分類To.Focus()
                 mblnERR_On = True
             Else
@@ -515,7 +515,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt06部門From.NnsErrValue = True) Then
             ElseIf Me.txt06部門From.Text = Nothing Then
-                Me.txt06部門From.Text = gudt項目Data(6).mlngInitFrom
+                Me.txt06部門From.Text = gudt項目Data(C_部門).mlngInitFrom
                 Me.txt06部門From.Focus()
                 mblnERR_On = True
             Else
@@ -559,7 +559,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt06部門To.NnsErrValue = True) Then
             ElseIf Me.txt06部門To.Text = Nothing Then
-                Me.txt06部門To.Text = gudt項目Data(6).mlngInitTo
+                Me.txt06部門To.Text = gudt項目Data(C_部門).mlngInitTo
                 Me.txt06部門To.Focus()
                 mblnERR_On = True
             Else
@@ -617,7 +617,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt07仕入From.NnsErrValue = True) Then
             ElseIf Me.txt07仕入From.Text = Nothing Then
-                Me.txt07仕入From.Text = gudt項目Data(7).mlngInitFrom
+                Me.txt07仕入From.Text = gudt項目Data(C_仕入).mlngInitFrom
                 Me.txt07仕入From.Focus()
                 mblnERR_On = True
             Else
@@ -661,7 +661,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt07仕入To.NnsErrValue = True) Then
             ElseIf Me.txt07仕入To.Text = Nothing Then
-                Me.txt07仕入To.Text = gudt項目Data(7).mlngInitTo
+                Me.txt07仕入To.Text = gudt項目Data(C_仕入).mlngInitTo
                 Me.txt07仕入To.Focus()
                 mblnERR_On = True
             Else
@@ -720,7 +720,7 @@ Partial Public Class mFrmKMF_Out
             'Nnsタグでチェックされてエラーの場合はチェックしない
             If (mblnChk_Cancel = True) Or (txt08メーカーFrom.NnsErrValue = True) Then
             ElseIf Me.txt08メーカーFrom.Text = Nothing Then
-                Me.txt08メーカーFrom.Text = gudt項目Data(8).mlngInitFrom
+                Me.txt08メーカーFrom.Text = gudt項目Data(C_メーカー).mlngInitFrom
                 Me.txt08メーカーFrom.Focus()
                 mblnERR_On = True
             Else

@@ -12,8 +12,7 @@ Partial Public Class mFrmKMF_Out
     ' 振分項目の定数
     Private Const C_商品 As Integer = 10
     ''' <summary>
-    ''' These are indexes into gudt項目Data. Each equals the number in the control names, as do
-    ''' the literal indexes 8, 9, 11, 12 and 13 used in this class.
+    ''' These are indexes into gudt項目Data. Each equals the number in the control names.
     ''' </summary>
     Private Const C_酒級 As Integer = 14
 
@@ -39,7 +38,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf Me.mblnChk_Cancel = True Or txt08メーカーTo.NnsErrValue = True Then
         ElseIf Me.txt08メーカーTo.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt08メーカーTo.Text = gudt項目Data(8).mlngInitTo
+            Me.txt08メーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
             '↑↑2023/09/12 MOD
             Me.txt08メーカーTo.Focus()
             ' An empty field gets the default From or To value of its item and keeps focus. No
@@ -103,7 +102,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf Me.mblnChk_Cancel = True Or txt09クラスFrom.NnsErrValue = True Then
         ElseIf Me.txt09クラスFrom.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt09クラスFrom.Text = gudt項目Data(9).mlngInitFrom     '従コードの一番若い値
+            Me.txt09クラスFrom.Text = gudt項目Data(C_クラス).mlngInitFrom     '従コードの一番若い値
             '↑↑2023/09/12 MOD
             Me.txt09クラスFrom.Focus()
             mblnERR_On = True
@@ -142,7 +141,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf Me.mblnChk_Cancel = True Or txt09クラスTo.NnsErrValue = True Then
         ElseIf Me.txt09クラスTo.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt09クラスTo.Text = gudt項目Data(9).mlngInitTo
+            Me.txt09クラスTo.Text = gudt項目Data(C_クラス).mlngInitTo
             '↑↑2023/09/12 MOD
             Me.txt09クラスTo.Focus()
             mblnERR_On = True
@@ -369,7 +368,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf Me.mblnChk_Cancel = True Or txt11担当From.NnsErrValue = True Then
         ElseIf Me.txt11担当From.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt11担当From.Text = gudt項目Data(11).mlngInitFrom     '従コードの一番若い値
+            Me.txt11担当From.Text = gudt項目Data(C_担当).mlngInitFrom     '従コードの一番若い値
             '↑↑2023/09/12 MOD
             Me.txt11担当From.Focus()
             mblnERR_On = True
@@ -408,7 +407,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf Me.mblnChk_Cancel = True Or txt11担当To.NnsErrValue = True Then
         ElseIf Me.txt11担当To.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt11担当To.Text = gudt項目Data(11).mlngInitTo
+            Me.txt11担当To.Text = gudt項目Data(C_担当).mlngInitTo
             '↑↑2023/09/12 MOD
             Me.txt11担当To.Focus()
             mblnERR_On = True
@@ -461,7 +460,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf mblnChk_Cancel = True Or txt12顧客From.NnsErrValue = True Then
         ElseIf txt12顧客From.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            txt12顧客From.Text = gudt項目Data(12).mlngInitFrom     '従コードの一番若い値
+            txt12顧客From.Text = gudt項目Data(C_顧客).mlngInitFrom     '従コードの一番若い値
             '↑↑2023/09/12 MOD
             txt12顧客From.Focus()
             mblnERR_On = True
@@ -507,7 +506,7 @@ Partial Public Class mFrmKMF_Out
         ElseIf mblnChk_Cancel = True Or txt12顧客To.NnsErrValue = True Then
         ElseIf txt12顧客To.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            txt12顧客To.Text = gudt項目Data(12).mlngInitTo
+            txt12顧客To.Text = gudt項目Data(C_顧客).mlngInitTo
             '↑↑2023/09/12 MOD
             txt12顧客To.Focus()
             mblnERR_On = True
@@ -560,7 +559,7 @@ Partial Public Class mFrmKMF_Out
         If Me.mblnChk_Cancel = True Or txt13客層From.NnsErrValue = True Then
         ElseIf Me.txt13客層From.Text = vbNullString Then
             '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-            Me.txt13客層From.Text = gudt項目Data(13).mlngInitFrom     '従コードの一番若い値
+            Me.txt13客層From.Text = gudt項目Data(C_客層).mlngInitFrom     '従コードの一番若い値
             '↑↑2023/09/12 MOD
             Me.txt13客層From.Focus()
             mblnERR_On = True
@@ -582,7 +581,7 @@ Partial Public Class mFrmKMF_Out
         Else
             If Me.txt13客層To.Text = vbNullString Then
                 '↓↓2023/09/12 MOD 従コード、前に戻る 変更キーが今は機能していないため。
-                Me.txt13客層To.Text = gudt項目Data(13).mlngInitTo
+                Me.txt13客層To.Text = gudt項目Data(C_客層).mlngInitTo
                 '↑↑2023/09/12 MOD
                 Me.txt13客層To.Focus()
                 mblnERR_On = True

@@ -40,8 +40,8 @@ Partial Public Class mFrmKMF_Out
                     Dim objDataRow As DataRow
 
                     '↓↓↓004↓↓↓
-                    If gudt項目Data(3).mintFlag = 1 Then
-                        If gudt項目Data(3).mintToTxtFlag = 1 Then
+                    If gudt項目Data(C_店舗).mintFlag = 1 Then
+                        If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then
                             ' When the store To box is in use, a name is found only if store From
                             ' and To hold the same text. For a store range the label is cleared,
                             ' because no single store key applies.
@@ -130,8 +130,8 @@ Partial Public Class mFrmKMF_Out
                     Dim objDataRow As DataRow
 
                     '↓↓↓004↓↓↓
-                    If gudt項目Data(3).mintFlag = 1 Then
-                        If gudt項目Data(3).mintToTxtFlag = 1 Then
+                    If gudt項目Data(C_店舗).mintFlag = 1 Then
+                        If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then
                             If Me.txt03店舗From.Text = Me.txt03店舗To.Text Then
                                 'RegMF変更 = 2009/07/02
 
@@ -211,7 +211,7 @@ Partial Public Class mFrmKMF_Out
         If Not (mblnChk_Cancel = True Or txt16棚番号From.NnsErrValue = True) Then
             '***コントロールから外れるときのFromToの初期チェック 2009/12/01***-----
             If Me.txt16棚番号From.Text = "" Then
-                Me.txt16棚番号From.Text = gudt項目Data(16).mlngInitFrom
+                Me.txt16棚番号From.Text = gudt項目Data(C_棚番号).mlngInitFrom
                 Me.txt16棚番号From.Focus()
                 mblnERR_On = True
             End If
@@ -232,7 +232,7 @@ Partial Public Class mFrmKMF_Out
             If Me.txt16棚番号To.Text = "" Then
                 ' If From is still empty, the check below compares against an empty From, and any
                 ' To text counts as in range.
-                Me.txt16棚番号To.Text = gudt項目Data(16).mlngInitTo
+                Me.txt16棚番号To.Text = gudt項目Data(C_棚番号).mlngInitTo
                 Me.txt16棚番号To.Focus()
                 mblnERR_On = True
             End If
@@ -265,7 +265,7 @@ Partial Public Class mFrmKMF_Out
         If Not (mblnChk_Cancel = True Or txt17端末番号From.NnsErrValue = True) Then
             '***コントロールから外れるときのFromToの初期チェック 2009/12/01***-----
             If Me.txt17端末番号From.Text = "" Then
-                Me.txt17端末番号From.Text = gudt項目Data(17).mlngInitFrom
+                Me.txt17端末番号From.Text = gudt項目Data(C_端末番号).mlngInitFrom
                 Me.txt17端末番号From.Focus()
                 mblnERR_On = True
             End If
@@ -282,7 +282,7 @@ Partial Public Class mFrmKMF_Out
             If Me.txt17端末番号To.Text = "" Then
                 ' The range check below runs after the default is filled in, so it sees the
                 ' default value.
-                Me.txt17端末番号To.Text = gudt項目Data(17).mlngInitTo
+                Me.txt17端末番号To.Text = gudt項目Data(C_端末番号).mlngInitTo
                 Me.txt17端末番号To.Focus()
                 mblnERR_On = True
             End If
@@ -508,7 +508,7 @@ Partial Public Class mFrmKMF_Out
         If Not (mblnChk_Cancel = True Or txt22委託From.NnsErrValue = True) Then
             '***コントロールから外れるときのFromToの初期チェック 2009/12/01***-----
             If Me.txt22委託From.Text = "" Then
-                Me.txt22委託From.Text = gudt項目Data(22).mlngInitFrom
+                Me.txt22委託From.Text = gudt項目Data(C_委託).mlngInitFrom
                 Me.txt22委託From.Focus()
                 mblnERR_On = True
             End If
@@ -523,7 +523,7 @@ Partial Public Class mFrmKMF_Out
         If Not (mblnChk_Cancel = True Or txt22委託To.NnsErrValue = True) Then
             '***コントロールから外れるときのFromToの初期チェック 2009/12/01***-----
             If Me.txt22委託To.Text = "" Then
-                Me.txt22委託To.Text = gudt項目Data(22).mlngInitTo
+                Me.txt22委託To.Text = gudt項目Data(C_委託).mlngInitTo
                 Me.txt22委託To.Focus()
                 mblnERR_On = True
             End If
