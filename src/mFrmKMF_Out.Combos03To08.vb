@@ -34,7 +34,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
     End Sub
 
-    Private Sub cbo08メーカー_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo08メーカー_F.DropDownClosed
+    Private Sub cbo08メーカー_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo08メーカー_F.DropDownClosed
         With cbo08メーカー_F
             .SetBounds(intSaveMakerLeft, .Top, intSaveMakerSize, .Height)
             ' Repaints at once so the narrowed list leaves no trace of its widened width.
@@ -123,7 +123,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
     End Sub
 
-    Private Sub cbo07仕入_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo07仕入_F.DropDownClosed
+    Private Sub cbo07仕入_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo07仕入_F.DropDownClosed
         With cbo07仕入_F
             .SetBounds(intSaveSiireLeft, .Top, intSaveSiireSize, .Height)
             .Refresh()
@@ -204,7 +204,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
     End Sub
 
-    Private Sub cbo05分類_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo05分類_F.DropDownClosed
+    Private Sub cbo05分類_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo05分類_F.DropDownClosed
         With cbo05分類_F
             .SetBounds(intSaveBunriLeft, .Top, intSaveBunriSize, .Height)
             .Refresh()
@@ -273,16 +273,16 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
     Private Sub cbo04大分類_F_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo04大分類_F.DropDown
         With cbo04大分類_F
             intSaveDbnriLeft = .Left
-            intsaveDbnriSize = .Width
+            intSaveDbnriSize = .Width
             ' Same leftward widening to the major category code text box.
             .SetBounds(Me.txt04大分類From.Left, .Top, intSaveDbnriLeft - Me.txt04大分類From.Left + .Size.Width, .Height)
             .MaxDropDownItems = 10
         End With
     End Sub
 
-    Private Sub cbo04大分類_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo04大分類_F.DropDownClosed
+    Private Sub cbo04大分類_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo04大分類_F.DropDownClosed
         With cbo04大分類_F
-            .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            .SetBounds(intSaveDbnriLeft, .Top, intSaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.SelectNextControl(Me.txt04大分類From, True, True, True, True)
@@ -294,7 +294,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
 
 
         With cbo04大分類_F
-            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intSaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.txt04大分類From.Text = Format(CLng(drv("CD")), "####0")
@@ -305,7 +305,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
     Private Sub cbo04大分類_T_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo04大分類_T.DropDown
         With cbo04大分類_T
             intSaveDbnriLeft = .Left
-            intsaveDbnriSize = .Width
+            intSaveDbnriSize = .Width
             .SetBounds(Me.txt04大分類To.Left, .Top, intSaveDbnriLeft - Me.txt04大分類To.Left + .Size.Width, .Height)
             .MaxDropDownItems = 10
         End With
@@ -313,7 +313,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
 
     Private Sub cbo04大分類_T_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo04大分類_T.DropDownClosed
         With cbo04大分類_T
-            .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            .SetBounds(intSaveDbnriLeft, .Top, intSaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.SelectNextControl(Me.txt04大分類To, True, True, True, True)
@@ -323,7 +323,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         Dim drv As System.Data.DataRow = gdtbDbnri.Rows(Me.cbo04大分類_T.SelectedIndex) '行を取得
 
         With cbo04大分類_T
-            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intsaveDbnriSize, .Height)
+            If .DroppedDown Then .SetBounds(intSaveDbnriLeft, .Top, intSaveDbnriSize, .Height)
             .Refresh()
         End With
         Me.txt04大分類To.Text = Format(CInt(drv("CD")), "####0")
@@ -355,7 +355,7 @@ Partial Public Class mFrmKMF_Out         '### 20060124障害票№1526の対応
         End With
     End Sub
 
-    Private Sub cbo03店舗_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo03店舗_F.DropDownClosed
+    Private Sub cbo03店舗_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo03店舗_F.DropDownClosed
         With cbo03店舗_F
             .SetBounds(intSaveTenpoLeft, .Top, intSaveTenpoSize, .Height)
             .Refresh()

@@ -635,7 +635,7 @@ Partial Public Class mFrmKMF_Out
         End With
     End Sub
 
-    Private Sub cbo09クラス_F_DropDownClose(sender As Object, e As EventArgs) Handles cbo09クラス_F.DropDownClosed
+    Private Sub cbo09クラス_F_DropDownClosed(sender As Object, e As EventArgs) Handles cbo09クラス_F.DropDownClosed
         With cbo09クラス_F
             .SetBounds(intSaveClassLeft, .Top, intSaveClassSize, .Height)
             .Refresh()

@@ -197,7 +197,7 @@ Partial Public Class mFrmKMF_Out
 
     End Sub
 
-    Private Sub FrmKMF_Out_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub mFrmKMF_Out_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Mono raises Shown even for a form that Load has closed.
         If Me.IsDisposed Then Exit Sub
         ' Slots 1 to 30 hold the From boxes and slots 31 to 60 the To boxes. The To box for item n
@@ -278,57 +278,57 @@ Partial Public Class mFrmKMF_Out
         mcntFP_Init()
         mcntFPintF_FUNC(0) = True
         mcntFPintF_FUNC(F終了) = True
-        mcntFPstrL_NAME(F終了) = "F" & CStr(1)
+        mcntFPstrL_NAME(F終了) = "F1"
         mcntFPstrB_NAME(F終了) = "終了"
         mcntFPcolBColor(F終了) = Color.LightCoral
         mcntFPcolFColor(F終了) = Color.Black
         mcntFPintF_FUNC(F中止) = False
-        mcntFPstrL_NAME(F中止) = "F" & CStr(3)
+        mcntFPstrL_NAME(F中止) = "F3"
         mcntFPstrB_NAME(F中止) = "中止"
         mcntFPcolBColor(F中止) = Color.LightPink
         mcntFPcolFColor(F中止) = Color.Red
         mcntFPintF_FUNC(F印刷) = True
-        mcntFPstrL_NAME(F印刷) = "F" & CStr(5)
+        mcntFPstrL_NAME(F印刷) = "F5"
         mcntFPstrB_NAME(F印刷) = "表示"
         mcntFPcolBColor(F印刷) = gcolB表示
         mcntFPcolFColor(F印刷) = gcolF表示
         mcntFPintF_FUNC(F即印刷) = True
-        mcntFPstrL_NAME(F即印刷) = "F" & CStr(6)
+        mcntFPstrL_NAME(F即印刷) = "F6"
         mcntFPstrB_NAME(F即印刷) = "即印字"
         mcntFPcolBColor(F即印刷) = gcolB即印字
         mcntFPcolFColor(F即印刷) = gcolF即印字
         mcntFPintF_FUNC(FＰＤＦ) = True
-        mcntFPstrL_NAME(FＰＤＦ) = "F" & CStr(7)
+        mcntFPstrL_NAME(FＰＤＦ) = "F7"
         mcntFPstrB_NAME(FＰＤＦ) = "ＰＤＦ"
         mcntFPcolBColor(FＰＤＦ) = gcolBＰＤＦ
         mcntFPcolFColor(FＰＤＦ) = gcolFＰＤＦ
         mcntFPintF_FUNC(FＣＳＶ) = True
-        mcntFPstrL_NAME(FＣＳＶ) = "F" & CStr(8)
+        mcntFPstrL_NAME(FＣＳＶ) = "F8"
         mcntFPstrB_NAME(FＣＳＶ) = "ＣＳＶ"
         mcntFPcolBColor(FＣＳＶ) = gcolBＣＳＶ
         mcntFPcolFColor(FＣＳＶ) = gcolFＣＳＶ
 
 
         mcntFPintF_FUNC(F検索) = True
-        mcntFPstrL_NAME(F検索) = "F" & CStr(11)
+        mcntFPstrL_NAME(F検索) = "F11"
         mcntFPstrB_NAME(F検索) = "検索"
         mcntFPcolBColor(F検索) = Color.LightGray
 
         mcntFPcolFColor(F検索) = Color.Black
         mcntFPintF_FUNC(F選択) = False
-        mcntFPstrL_NAME(F選択) = "F" & CStr(12)
+        mcntFPstrL_NAME(F選択) = "F12"
         mcntFPstrB_NAME(F選択) = "選択"
         mcntFPcolBColor(F選択) = Color.WhiteSmoke
         mcntFPcolFColor(F選択) = Color.DarkGreen
 
         mcntFPintF_FUNC(F担当) = False
-        mcntFPstrL_NAME(F担当) = "F" & CStr(1)
+        mcntFPstrL_NAME(F担当) = "F1"
         mcntFPstrB_NAME(F担当) = "担当者"
         mcntFPcolBColor(F担当) = Color.LightGray
         mcntFPcolFColor(F担当) = Color.Black
 
         mcntFPintF_FUNC(F設定) = False
-        mcntFPstrL_NAME(F設定) = "F" & CStr(5)
+        mcntFPstrL_NAME(F設定) = "F5"
         mcntFPstrB_NAME(F設定) = "設定"
         mcntFPcolBColor(F設定) = Color.LightGray
         mcntFPcolFColor(F設定) = Color.Black

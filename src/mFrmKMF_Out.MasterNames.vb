@@ -30,7 +30,7 @@ Partial Public Class mFrmKMF_Out
             .MaxDropDownItems = 10
         End With
     End Sub
-    Private Sub cbo06部門_F_DropDownClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo06部門_F.DropDownClosed
+    Private Sub cbo06部門_F_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo06部門_F.DropDownClosed
         With cbo06部門_F
             .SetBounds(intSaveBumonLeft, .Top, intSaveBumonSize, .Height)
             .Refresh()

@@ -156,7 +156,7 @@ Partial Public Class mFrmKMF_Out
 #End Region
 
 #Region "イベント　キー制御　KeyDown"
-    Private Sub FrmKMF_Out_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub mFrmKMF_Out_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim Index As Integer
 
         If e.KeyCode = Keys.ShiftKey Then Exit Sub
@@ -200,7 +200,7 @@ Partial Public Class mFrmKMF_Out
 
 
     End Sub
-    Private Sub FrmKMF_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub mFrmKMF_Out_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = System.Windows.Forms.Keys.ShiftKey Then
             Call CntFP.cntsubFP_Disp(1)

@@ -129,8 +129,7 @@ Partial Public Class mFrmKMF_Out
     ''' <summary>
     ''' The saved Left and size pairs are named for Class, Maker, Siire, Bunri, Dbnri, Tenpo and
     ''' Bumon. That is seven pairs, one for each of the seven items, 03 to 09, that have _F/_T combo
-    ''' boxes. intsaveDbnriSize differs only in letter case, and VB treats it as the same spelling
-    ''' style of identifier.
+    ''' boxes.
     ''' </summary>
     Dim intSaveClassLeft As Integer
     Dim intSaveClassSize As Integer
@@ -140,7 +139,7 @@ Partial Public Class mFrmKMF_Out
     Dim intSaveSiireSize As Integer
     Dim intSaveBunriLeft As Integer
     Dim intSaveBunriSize As Integer
-    Dim intsaveDbnriSize As Integer
+    Dim intSaveDbnriSize As Integer
     Dim intSaveDbnriLeft As Integer
     Dim intSaveTenpoLeft As Integer
     Dim intSaveTenpoSize As Integer
