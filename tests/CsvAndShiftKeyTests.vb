@@ -1,6 +1,6 @@
 Imports FrmKMF_Out
 
-''' <summary>Issue 6: F8 ＣＳＶ of the search result, Shift+F1 担当者 and Shift+F5 設定.</summary>
+''' <summary>F8 ＣＳＶ of the search result, Shift+F1 担当者 and Shift+F5 設定.</summary>
 Public Class CsvAndShiftKeyTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports FrmKMF_Out
 
-''' <summary>Issue 4: the checks on leaving a field, the go-back key, the master lookups, the combos and F3 中止.</summary>
+''' <summary>The checks on leaving a field, the go-back key, the master lookups, the combos and F3 中止.</summary>
 Public Class EntryTests
 
     ''' <summary>The shipped screen with the store (3) and category (18) items shown on a fourth and fifth row.</summary>

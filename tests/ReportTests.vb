@@ -1,6 +1,6 @@
 Imports FrmKMF_Out
 
-''' <summary>Issue 5: F5 表示, F6 即印字 and F7 ＰＤＦ of the searched customers.</summary>
+''' <summary>F5 表示, F6 即印字 and F7 ＰＤＦ of the searched customers.</summary>
 Public Class ReportTests
 
     Private Shared Sub Customers()

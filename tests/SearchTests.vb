@@ -1,6 +1,6 @@
 Imports FrmKMF_Out
 
-''' <summary>Issue 3: the search at the start, F11 検索, the state after a search, F12 選択 and F1 終了.</summary>
+''' <summary>The search at the start, F11 検索, the state after a search, F12 選択 and F1 終了.</summary>
 Public Class SearchTests
 
     Private Shared Sub Customers()

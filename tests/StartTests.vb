@@ -1,6 +1,6 @@
 Imports FrmKMF_Out
 
-''' <summary>Issue 2: the program starts as Sub Main starts it and shows its screen.</summary>
+''' <summary>The program starts as Sub Main starts it and shows its screen.</summary>
 Public Class StartTests
 
     <Fact>
